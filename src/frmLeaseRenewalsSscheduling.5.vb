@@ -1,0 +1,159 @@
+Imports System.Net.Http
+Imports Newtonsoft.Json
+
+Partial Public Class frmLeaseRenewalsSscheduling
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Returns one formatted line per clash found. The list is empty when nothing clashes.
+    ''' </summary>
+    Private Async Function CheckOverDueConflictsForRenewal(equipmentIdentifier As String, newStartTime As DateTime, newEndTime As DateTime, originalStartTime As DateTime, originalEndTime As DateTime) As Task(Of List(Of String))
+        Dim conflicts As New List(Of String)
+
+        Try
+            Using client As HttpClient = CreateHttpClient()
+                ' This is a relative path, so it resolves against the client's base address.
+                Dim jsonResponse As String = Await client.GetStringAsync("AgreementList/getAgreementListByOverDue")
+                Dim agreementLists As List(Of AgreementList) = JsonConvert.DeserializeObject(Of List(Of AgreementList))(jsonResponse)
+                ' DeserializeObject yields Nothing for an empty or "null" body, and that case adds
+                ' no clashes.
+                If agreementLists IsNot Nothing AndAlso agreementLists.Count > 0 Then
+                    For Each agreement As AgreementList In agreementLists
+                        ' The contract whose number is shown in frmContractlist.TextBox2 is
+                        ' skipped, so the agreement being renewed is never reported as clashing
+                        ' with itself. The reservation and maintenance checks have no such skip.
+                        If agreement.AgreementNr = frmContractlist.TextBox2.Text Then Continue For
+                        ' The key is plate, brand and model joined by single spaces. It must match
+                        ' equipmentIdentifier exactly, so the caller has to build its key in the
+                        ' same order and format.
+                        Dim veIdentifier As String = $"{agreement.VePlateNr} {agreement.VeBrand} {agreement.VeModel}"
+                        If veIdentifier = equipmentIdentifier AndAlso agreement.ReturnDate.HasValue Then
+                            Dim originalReturnDate As DateTime = agreement.ReturnDate.Value
+                            ' An overdue contract is treated as occupying the item from its due
+                            ' return date until the moment of this check, so this window grows
+                            ' with every call.
+                            Dim actualReturnDate As DateTime = Now
+                            If IsTimeOverlapExcludingOriginal(newStartTime, newEndTime, originalReturnDate, actualReturnDate, originalStartTime, originalEndTime) Then
+                                ' DateDiff with "h" counts hour boundaries crossed, not elapsed
+                                ' time. For example, due at 10:59 and checked at 11:01 gives 1.
+                                Dim overdueHours As Integer = CInt(DateDiff("h", originalReturnDate, actualReturnDate))
+                                Dim conflictDetails As String = $"• Overdue Contract {agreement.AgreementNr}: Should have returned at {originalReturnDate:yyyy-MM-dd HH:mm} (Currently {overdueHours} hours overdue) - Customer: {agreement.Fname} {agreement.Lname}"
+                                conflicts.Add(conflictDetails)
+                            End If
+                        End If
+                    Next
+                End If
+            End Using
+        Catch ex As Exception
+            ' Any failure, whether from the request or from JSON parsing, is only written to debug
+            ' output. The list is returned as far as it was built, so the caller cannot tell a
+            ' failed fetch from a result with no clashes.
+            Debug.WriteLine($"Error in CheckOverDueConflictsForRenewal: {ex.Message}")
+        End Try
+
+        Return conflicts
+    End Function
+
+    Private Async Function CheckBookingConflictsForRenewal(equipmentIdentifier As String, newStartTime As DateTime, newEndTime As DateTime, originalStartTime As DateTime, originalEndTime As DateTime) As Task(Of List(Of String))
+        Dim conflicts As New List(Of String)
+
+        Try
+            Using client As HttpClient = CreateHttpClient()
+                Dim jsonResponse As String = Await client.GetStringAsync("AgreementList/getAgreementListByBook")
+                Dim agreementLists As List(Of AgreementList) = JsonConvert.DeserializeObject(Of List(Of AgreementList))(jsonResponse)
+                If agreementLists IsNot Nothing AndAlso agreementLists.Count > 0 Then
+                    For Each agreement As AgreementList In agreementLists
+                        If agreement.AgreementNr = frmContractlist.TextBox2.Text Then Continue For
+                        Dim veIdentifier As String = $"{agreement.VePlateNr} {agreement.VeBrand} {agreement.VeModel}"
+                        ' Bookings missing either their pickup date or their return date are
+                        ' ignored.
+                        If veIdentifier = equipmentIdentifier AndAlso agreement.PickupDate.HasValue AndAlso agreement.ReturnDate.HasValue Then
+                            If IsTimeOverlapExcludingOriginal(newStartTime, newEndTime, agreement.PickupDate.Value, agreement.ReturnDate.Value, originalStartTime, originalEndTime) Then
+                                Dim conflictDetails As String = $"• Booking {agreement.AgreementNr}: {agreement.PickupDate.Value:yyyy-MM-dd HH:mm} to {agreement.ReturnDate.Value:yyyy-MM-dd HH:mm} (Customer: {agreement.Fname} {agreement.Lname})"
+                                conflicts.Add(conflictDetails)
+                            End If
+                        End If
+                    Next
+                End If
+            End Using
+        Catch ex As Exception
+            Debug.WriteLine($"Error in CheckBookingConflictsForRenewal: {ex.Message}")
+        End Try
+
+        Return conflicts
+    End Function
+
+
+    Private Async Function CheckReservedConflictsForRenewal(equipmentIdentifier As String, newStartTime As DateTime, newEndTime As DateTime, originalStartTime As DateTime, originalEndTime As DateTime) As Task(Of List(Of String))
+        Dim conflicts As New List(Of String)
+
+        Try
+            Using client As HttpClient = CreateHttpClient()
+                Dim jsonResponse As String = Await client.GetStringAsync("Reservation/getReservationlist")
+                Dim reservations As List(Of Reservation) = JsonConvert.DeserializeObject(Of List(Of Reservation))(jsonResponse)
+                If reservations IsNot Nothing AndAlso reservations.Count > 0 Then
+                    For Each reservation As Reservation In reservations
+                        Dim veIdentifier As String = $"{reservation.PlateNumber} {reservation.Make} {reservation.Model}"
+                        If veIdentifier = equipmentIdentifier AndAlso reservation.PickupDate.HasValue AndAlso reservation.ReturnDate.HasValue Then
+                            If IsTimeOverlapExcludingOriginal(newStartTime, newEndTime, reservation.PickupDate.Value, reservation.ReturnDate.Value, originalStartTime, originalEndTime) Then
+                                Dim conflictDetails As String = $"• Reservation {reservation.ReservationNr}: {reservation.PickupDate.Value:yyyy-MM-dd HH:mm} to {reservation.ReturnDate.Value:yyyy-MM-dd HH:mm} (Location: {reservation.Location})"
+                                conflicts.Add(conflictDetails)
+                            End If
+                        End If
+                    Next
+                End If
+            End Using
+        Catch ex As Exception
+            Debug.WriteLine($"Error in CheckReservedConflictsForRenewal: {ex.Message}")
+        End Try
+
+        Return conflicts
+    End Function
+
+    Private Async Function CheckMaintenanceConflictsForRenewal(equipmentIdentifier As String, newStartTime As DateTime, newEndTime As DateTime, originalStartTime As DateTime, originalEndTime As DateTime) As Task(Of List(Of String))
+        Dim conflicts As New List(Of String)
+
+        Try
+            Using client As HttpClient = CreateHttpClient()
+                Dim jsonResponse As String = Await client.GetStringAsync("QCLBK/getQclbkEQlist")
+                Dim qclbkList As List(Of QclbkEQ) = JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(jsonResponse)
+                If qclbkList IsNot Nothing AndAlso qclbkList.Count > 0 Then
+                    For Each qc As QclbkEQ In qclbkList
+                        ' Here the serial number takes the place the plate number has in the other
+                        ' checks.
+                        Dim veIdentifier As String = $"{qc.SerialNumber} {qc.Brand} {qc.Model}"
+                        If veIdentifier = equipmentIdentifier AndAlso qc.Nmd.HasValue Then
+                            ' Maintenance blocks the 24 hours before Nmd. For example, an Nmd of
+                            ' 09:00 gives a window from 09:00 the previous day up to 09:00 on that
+                            ' day.
+                            Dim maintenanceStartTime As DateTime = qc.Nmd.Value.AddDays(-1)
+                            Dim maintenanceEndTime As DateTime = qc.Nmd.Value
+                            If IsTimeOverlapExcludingOriginal(newStartTime, newEndTime, maintenanceStartTime, maintenanceEndTime, originalStartTime, originalEndTime) Then
+                                Dim conflictDetails As String = $"• Scheduled Maintenance: {maintenanceStartTime:yyyy-MM-dd HH:mm} to {maintenanceEndTime:yyyy-MM-dd HH:mm}"
+                                conflicts.Add(conflictDetails)
+                            End If
+                        End If
+                    Next
+                End If
+            End Using
+        Catch ex As Exception
+            Debug.WriteLine($"Error in CheckMaintenanceConflictsForRenewal: {ex.Message}")
+        End Try
+
+        Return conflicts
+    End Function
+
+
+    Private Async Function RefreshEventsAsync() As Task
+        Try
+            Dim eventList As New CustomEventList()
+            Await LoadAllEventsAsync(eventList) ' Load data within eventList
+            ' The data source is set only after loading finishes, so the scheduler binds to a
+            ' filled list. If loading throws, the previous data source stays in place.
+            SchedulerDataStorage1.Appointments.DataSource = eventList ' Set DataSource after loading
+        Catch ex As Exception
+            ShowError("RefreshEventsAsync", ex)
+        End Try
+    End Function
+
+End Class
