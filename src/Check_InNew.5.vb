@@ -90,9 +90,9 @@ Partial Public Class Check_InNew
         Dim strdesertName = JsonConvert.DeserializeObject(Of List(Of Vehicle))(strResult)
 
         ' Each record overwrites the box, so the last record's image path wins.
-        For Each Data In strdesertName
+        For Each ve In strdesertName
 
-            TextBox68.Text = Data.VehicleMakeImage
+            TextBox68.Text = ve.VehicleMakeImage
         Next
 
         ' Not awaited, so ModelShow can finish before the picture is set.

@@ -73,7 +73,7 @@ Partial Public Class Form2
 
             Case 179                '_查询某个会计月份的会计总账：查询聪奥计月份的会计总账
             Case 182                '_权限管理：通过员工查询权限
-                ' PictureBox102 opens frmPower1 and Label50 opens frmPower, so both are disabled
+                ' PictureBox102 and Label50 both open frmPower, so both are disabled
                 ' to cut off each route.
                 PictureBox102.Enabled = False
                 Label50.Enabled = False
@@ -167,14 +167,14 @@ Partial Public Class Form2
 
 
     Private Sub PictureBox96_Click(sender As Object, e As EventArgs)
-        frmGYSLY.Show()
+        frmGYSLX.Show()
     End Sub
 
 
     Private Sub Label47_Click(sender As Object, e As EventArgs)
 
 
-        frmGYSLY.Show()
+        frmGYSLX.Show()
     End Sub
 
     Private Sub PictureBox145_Click(sender As Object, e As EventArgs)
@@ -221,8 +221,8 @@ Partial Public Class Form2
         Label86.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
     Private Sub PictureBox102_Click(sender As Object, e As EventArgs) Handles PictureBox102.Click
-        frmPower1.MdiParent = frmMain
-        frmPower1.Show()
+        frmPower.MdiParent = frmMain
+        frmPower.Show()
     End Sub
 
     Private Sub Label50_Click(sender As Object, e As EventArgs) Handles Label50.Click

@@ -1314,4 +1314,5 @@ Partial Class frmDashboard
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
 End Class

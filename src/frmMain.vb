@@ -397,7 +397,7 @@ Public Class frmMain
     End Sub
 
     Private Sub 供应商来源ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-            frmGYSLY.Show()
+            frmGYSLX.Show()
     End Sub
 
     Private Sub 充值记录ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 充值记录ToolStripMenuItem.Click
@@ -419,8 +419,8 @@ Public Class frmMain
 
     Private Sub 权限设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 权限设置ToolStripMenuItem.Click
 
-            frmPower1.MdiParent = Me
-            frmPower1.Show()
+            frmPower.MdiParent = Me
+            frmPower.Show()
     End Sub
 
     Private Sub 修改密码ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 修改密码ToolStripMenuItem.Click
