@@ -630,13 +630,13 @@ Partial Public Class frmContractlist
 
                     ' Release COM objects
                     If xlWorksheet IsNot Nothing Then
-                        System.Runtime.InteropServices.Marshal.ReleaseComObject(xlWorksheet)
+                        If System.Runtime.InteropServices.Marshal.IsComObject(xlWorksheet) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlWorksheet)
                     End If
                     If xlWorkbook IsNot Nothing Then
-                        System.Runtime.InteropServices.Marshal.ReleaseComObject(xlWorkbook)
+                        If System.Runtime.InteropServices.Marshal.IsComObject(xlWorkbook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlWorkbook)
                     End If
                     If xlApp IsNot Nothing Then
-                        System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                        If System.Runtime.InteropServices.Marshal.IsComObject(xlApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
                     End If
 
                     ' Set to nothing and force garbage collection

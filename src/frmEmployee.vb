@@ -324,13 +324,13 @@ Public Class frmEmployee
                         excelApp.Quit()
                     End If
                     If worksheet IsNot Nothing Then
-                        System.Runtime.InteropServices.Marshal.ReleaseComObject(worksheet)
+                        If System.Runtime.InteropServices.Marshal.IsComObject(worksheet) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(worksheet)
                     End If
                     If workbook IsNot Nothing Then
-                        System.Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
+                        If System.Runtime.InteropServices.Marshal.IsComObject(workbook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
                     End If
                     If excelApp IsNot Nothing Then
-                        System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                        If System.Runtime.InteropServices.Marshal.IsComObject(excelApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
                     End If
                     worksheet = Nothing
                     workbook = Nothing

@@ -46,7 +46,7 @@ Public Partial Class frmInvoiceShow
             If _excelApp IsNot Nothing Then
                 ' ExportToExcelFile clears _excelApp in its Finally, so this branch only acts if
                 ' the form closes while an export still holds the instance.
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(_excelApp)
+                If System.Runtime.InteropServices.Marshal.IsComObject(_excelApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(_excelApp)
                 _excelApp = Nothing
             End If
 
@@ -313,9 +313,9 @@ Public Partial Class frmInvoiceShow
                     End If
 
                     ' 释放COM对象引用（顺序很重要）
-                    If worksheet IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(worksheet)
-                    If workbook IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
-                    If excelApp IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                    If worksheet IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(worksheet) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(worksheet)
+                    If workbook IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(workbook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
+                    If excelApp IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(excelApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
 
                     ' 强制垃圾回收确保所有COM引用被释放
                     worksheet = Nothing
@@ -472,17 +472,17 @@ Public Partial Class frmInvoiceShow
         Finally
             ' 确保释放COM对象
             If excelSheet IsNot Nothing Then
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(excelSheet)
+                If System.Runtime.InteropServices.Marshal.IsComObject(excelSheet) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelSheet)
             End If
             If excelBook IsNot Nothing Then
                 ' Close(False) discards changes. The file has already been written by SaveAs on
                 ' the success path.
                 excelBook.Close(False)
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(excelBook)
+                If System.Runtime.InteropServices.Marshal.IsComObject(excelBook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excelBook)
             End If
             If _excelApp IsNot Nothing Then
                 _excelApp.Quit()
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(_excelApp)
+                If System.Runtime.InteropServices.Marshal.IsComObject(_excelApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(_excelApp)
                 _excelApp = Nothing
             End If
         End Try

@@ -224,13 +224,13 @@ Public Class frmReturnSummary
                     ' collection below clears proxies left by unnamed calls such as Workbooks and
                     ' Cells, so the hidden Excel process can exit.
                     If workSheet IsNot Nothing Then
-                        Runtime.InteropServices.Marshal.ReleaseComObject(workSheet)
+                        If Runtime.InteropServices.Marshal.IsComObject(workSheet) Then Runtime.InteropServices.Marshal.ReleaseComObject(workSheet)
                     End If
                     If workBook IsNot Nothing Then
-                        Runtime.InteropServices.Marshal.ReleaseComObject(workBook)
+                        If Runtime.InteropServices.Marshal.IsComObject(workBook) Then Runtime.InteropServices.Marshal.ReleaseComObject(workBook)
                     End If
                     If excelApp IsNot Nothing Then
-                        Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                        If Runtime.InteropServices.Marshal.IsComObject(excelApp) Then Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
                     End If
 
                     workSheet = Nothing
