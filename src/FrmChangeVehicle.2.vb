@@ -40,50 +40,6 @@ Partial Public Class frmChangeVehicle
         End Try
     End Function
 
-    Private Async Function LoadAllEventsAsync(eventList As CustomEventList) As Task
-        Dim tasks As List(Of Task) = New List(Of Task)()
-
-        ' All five generators run at the same time and add into the same list. WhenAll waits for
-        ' every one, and the first failure is rethrown to the caller's handler.
-        tasks.Add(GenerateEvents(eventList))
-        tasks.Add(GenerateEventsOverDue(eventList))
-        tasks.Add(GenerateEventsBook(eventList))
-        tasks.Add(GenerateService(eventList))
-        tasks.Add(GenerateEventsReserved(eventList))
-
-        Await Task.WhenAll(tasks)
-    End Function
-
-    Private Async Function FillResourcesBase(storage As SchedulerDataStorage, url As String) As Task
-        Try
-            ' Storage and cache are cleared together so they stay in step. If the request fails
-            ' afterwards, both stay empty.
-            storage.Resources.Items.Clear()
-            resourceCache.Clear() ' Clear cache when resources are reset
-
-            Using client As HttpClient = CreateHttpClient()
-                Dim json As String = Await client.GetStringAsync(url)
-                Dim rsho As List(Of QclbkEQ) = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(json)
-                If rsho IsNot Nothing Then
-                    For Each item In rsho
-                        ' The same text is used as resource id and caption, e.g. serial "A12",
-                        ' brand "Ford", model "Transit" gives "A12 Ford Transit".
-                        Dim resourceName As String = $"{item.SerialNumber} {item.Brand} {item.Model}"
-                        Dim staff1 As Resource = storage.CreateResource(resourceName, resourceName)
-                        storage.Resources.Items.Add(staff1)
-                        ' A repeated name still adds a second resource, but the cache keeps only
-                        ' the first.
-                        If Not resourceCache.ContainsKey(resourceName) Then
-                            resourceCache.Add(resourceName, staff1)
-                        End If
-                    Next
-                End If
-            End Using
-        Catch ex As Exception
-            ShowError("FillResourcesBase", ex)
-        End Try
-    End Function
-
     Private Async Function FillResources1(storage As SchedulerDataStorage, count As Integer) As Task
         Await FillResourcesBase(storage, "QCLBK/getQclbkEQlist")
     End Function

@@ -183,14 +183,6 @@ Partial Public Class frmChangeVehicle
     End Sub
 
     ''' <summary>
-    ''' Treats periods as half-open, so back-to-back bookings do not clash: 10:00–12:00 and
-    ''' 12:00–14:00 gives False, while 10:00–12:00 and 11:59–14:00 gives True.
-    ''' </summary>
-    Private Function IsTimeOverlap(ByVal start1 As DateTime, ByVal end1 As DateTime, ByVal start2 As DateTime, ByVal end2 As DateTime) As Boolean
-        Return start1 < end2 AndAlso end1 > start2
-    End Function
-
-    ''' <summary>
     ''' With allowSameStartEnd left False this gives the same result as IsTimeOverlap. With True,
     ''' periods that only touch also count, so 10:00–12:00 and 12:00–14:00 gives True.
     ''' </summary>

@@ -5,8 +5,6 @@ Imports System.Net.Http.Headers
 Partial Public Class frmLeaseRenewalsSscheduling
     Inherits System.Windows.Forms.Form
 
-    Private resourceCache As New Dictionary(Of String, Resource)
-
     Private isDataLoaded As Boolean = False
 
     Public Sub New()
@@ -49,25 +47,6 @@ Partial Public Class frmLeaseRenewalsSscheduling
         DateTimePicker1.Value = Now
     End Sub
 
-    Private Sub ConfigureAppointmentMappings()
-        With SchedulerDataStorage1.Appointments.Mappings
-            .Start = "StartTime"
-            .End = "EndTime"
-            .Subject = "Subject"
-            .AllDay = "AllDay"
-            .Description = "Description"
-            .Label = "Label"
-            .Location = "Location"
-            .RecurrenceInfo = "RecurrenceInfo"
-            .ReminderInfo = "ReminderInfo"
-            ' "OwnerId" matches the property that CreateEvent sets from resourceId. Each mapped
-            ' name must exist on the bound items.
-            .ResourceId = "OwnerId"
-            .Status = "Status"
-            .Type = "EventType"
-        End With
-    End Sub
-
 
     Public Class QclbkEQ
         Public Property Qclbkid As Integer            ' Qclbk id
@@ -93,20 +72,6 @@ Partial Public Class frmLeaseRenewalsSscheduling
         Public Property PickupDate As Date?
         Public Property ReturnDate As Date?
     End Class
-
-    ''' <summary>
-    ''' Each call builds a new client, and the caller owns its disposal. Requests that run past 30
-    ''' seconds are cancelled with an exception.
-    ''' </summary>
-    Private Function CreateHttpClient() As HttpClient
-        Dim httpClient As New HttpClient With {
-    .BaseAddress = New Uri(myUrl)
-    }
-        httpClient.DefaultRequestHeaders.Accept.Clear()
-        httpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
-        httpClient.Timeout = TimeSpan.FromSeconds(30)
-        Return httpClient
-    End Function
 
     Private Sub SetupDataBindings()
         ' Bindings are cleared first because adding a second Text binding to the same control
@@ -144,50 +109,6 @@ Partial Public Class frmLeaseRenewalsSscheduling
         End If
     End Function
 
-    ''' <summary>
-    ''' This returns Nothing when construction fails, and the error goes only to the debug output,
-    ''' so callers must check the result.
-    ''' </summary>
-    Private Function CreateEvent(eventList As CustomEventList, subject As String, resourceId As Object, startTime As DateTime, endTime As DateTime, status As Integer, label As Integer) As CustomEvent
-        Try
-            Dim appointment As New CustomEvent(eventList) With {
-        .Subject = subject,
-        .OwnerId = resourceId,
-        .StartTime = startTime,
-        .EndTime = endTime,
-        .Status = status,
-        .Label = label
-    }
-            Return appointment
-        Catch ex As Exception
-            Debug.WriteLine($"CreateEvent Error: {ex.Message}")
-            Return Nothing
-        End Try
-    End Function
-
-
-    ''' <summary>
-    ''' A proposed period never counts as overlapping when either it or the other booking lies
-    ''' entirely inside the original period. For example, with a check of 10:00–12:00, a target of
-    ''' 11:00–13:00 and an original of 09:00–11:30, neither lies inside the original, and 10:00 &lt;
-    ''' 13:00 and 12:00 &gt; 11:00 give True.
-    ''' </summary>
-    Private Function IsTimeOverlapExcludingOriginal(checkStart As DateTime, checkEnd As DateTime,
-                                              targetStart As DateTime, targetEnd As DateTime,
-                                              originalStart As DateTime, originalEnd As DateTime) As Boolean
-        ' If the check times fall within the original period, they're not overlapping
-        If checkStart >= originalStart AndAlso checkEnd <= originalEnd Then
-            Return False
-        End If
-
-        ' If the target times fall within the original period, they're not overlapping
-        If targetStart >= originalStart AndAlso targetEnd <= originalEnd Then
-            Return False
-        End If
-
-        ' Check for overlap: the intervals overlap if each starts before the other ends
-        Return (checkStart < targetEnd) AndAlso (checkEnd > targetStart)
-    End Function
 
     ''' <summary>
     ''' Equal start and end times pass, and only a start later than the end is rejected. The start
@@ -246,10 +167,6 @@ Partial Public Class frmLeaseRenewalsSscheduling
         End If
     End Sub
 
-
-    Private Sub ShowError(ByVal methodName As String, ByVal ex As Exception)
-        MessageBox.Show($"Error in {methodName}: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-    End Sub
 
     Private Sub schedulerControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles schedulerControl1.DoubleClick
 

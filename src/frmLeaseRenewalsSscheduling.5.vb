@@ -84,65 +84,6 @@ Partial Public Class frmLeaseRenewalsSscheduling
     End Function
 
 
-    Private Async Function CheckReservedConflictsForRenewal(equipmentIdentifier As String, newStartTime As DateTime, newEndTime As DateTime, originalStartTime As DateTime, originalEndTime As DateTime) As Task(Of List(Of String))
-        Dim conflicts As New List(Of String)
-
-        Try
-            Using client As HttpClient = CreateHttpClient()
-                Dim jsonResponse As String = Await client.GetStringAsync("Reservation/getReservationlist")
-                Dim reservations As List(Of Reservation) = JsonConvert.DeserializeObject(Of List(Of Reservation))(jsonResponse)
-                If reservations IsNot Nothing AndAlso reservations.Count > 0 Then
-                    For Each reservation As Reservation In reservations
-                        Dim veIdentifier As String = $"{reservation.PlateNumber} {reservation.Make} {reservation.Model}"
-                        If veIdentifier = equipmentIdentifier AndAlso reservation.PickupDate.HasValue AndAlso reservation.ReturnDate.HasValue Then
-                            If IsTimeOverlapExcludingOriginal(newStartTime, newEndTime, reservation.PickupDate.Value, reservation.ReturnDate.Value, originalStartTime, originalEndTime) Then
-                                Dim conflictDetails As String = $"• Reservation {reservation.ReservationNr}: {reservation.PickupDate.Value:yyyy-MM-dd HH:mm} to {reservation.ReturnDate.Value:yyyy-MM-dd HH:mm} (Location: {reservation.Location})"
-                                conflicts.Add(conflictDetails)
-                            End If
-                        End If
-                    Next
-                End If
-            End Using
-        Catch ex As Exception
-            Debug.WriteLine($"Error in CheckReservedConflictsForRenewal: {ex.Message}")
-        End Try
-
-        Return conflicts
-    End Function
-
-    Private Async Function CheckMaintenanceConflictsForRenewal(equipmentIdentifier As String, newStartTime As DateTime, newEndTime As DateTime, originalStartTime As DateTime, originalEndTime As DateTime) As Task(Of List(Of String))
-        Dim conflicts As New List(Of String)
-
-        Try
-            Using client As HttpClient = CreateHttpClient()
-                Dim jsonResponse As String = Await client.GetStringAsync("QCLBK/getQclbkEQlist")
-                Dim qclbkList As List(Of QclbkEQ) = JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(jsonResponse)
-                If qclbkList IsNot Nothing AndAlso qclbkList.Count > 0 Then
-                    For Each qc As QclbkEQ In qclbkList
-                        ' Here the serial number takes the place the plate number has in the other
-                        ' checks.
-                        Dim veIdentifier As String = $"{qc.SerialNumber} {qc.Brand} {qc.Model}"
-                        If veIdentifier = equipmentIdentifier AndAlso qc.Nmd.HasValue Then
-                            ' Maintenance blocks the 24 hours before Nmd. For example, an Nmd of
-                            ' 09:00 gives a window from 09:00 the previous day up to 09:00 on that
-                            ' day.
-                            Dim maintenanceStartTime As DateTime = qc.Nmd.Value.AddDays(-1)
-                            Dim maintenanceEndTime As DateTime = qc.Nmd.Value
-                            If IsTimeOverlapExcludingOriginal(newStartTime, newEndTime, maintenanceStartTime, maintenanceEndTime, originalStartTime, originalEndTime) Then
-                                Dim conflictDetails As String = $"• Scheduled Maintenance: {maintenanceStartTime:yyyy-MM-dd HH:mm} to {maintenanceEndTime:yyyy-MM-dd HH:mm}"
-                                conflicts.Add(conflictDetails)
-                            End If
-                        End If
-                    Next
-                End If
-            End Using
-        Catch ex As Exception
-            Debug.WriteLine($"Error in CheckMaintenanceConflictsForRenewal: {ex.Message}")
-        End Try
-
-        Return conflicts
-    End Function
-
 
     Private Async Function RefreshEventsAsync() As Task
         Try
