@@ -96,10 +96,10 @@ Public Class ApiServer
             Dim ct = If(q.ContentType, "")
             If ct.Contains("multipart") Then
                 Dim l1 = Encoding.GetEncoding(28591), bd = "--" & Regex.Match(ct, "boundary=""?([^"";]+)").Groups(1).Value
-                For Each s In l1.GetString(ms.ToArray()).Split({bd}, StringSplitOptions.None)
-                    Dim h = s.IndexOf(vbCrLf & vbCrLf)
+                For Each sg In l1.GetString(ms.ToArray()).Split({bd}, StringSplitOptions.None)
+                    Dim h = sg.IndexOf(vbCrLf & vbCrLf)
                     If h < 0 Then Continue For
-                    Dim hd = s.Substring(0, h), bs = l1.GetBytes(s.Substring(h + 4, Math.Max(0, s.Length - h - 6)))
+                    Dim hd = sg.Substring(0, h), bs = l1.GetBytes(sg.Substring(h + 4, Math.Max(0, sg.Length - h - 6)))
                     Dim pt As New Part With {.Name = Regex.Match(hd, "[; ]name=""?([^"";\r\n]*)").Groups(1).Value,
                         .File = Regex.Match(hd, "[; ]filename=""?([^"";\r\n]*)").Groups(1).Value, .Data = bs}
                     If pt.File = "" Then r.B(pt.Name) = Encoding.UTF8.GetString(bs) Else r.Files.Add(pt)

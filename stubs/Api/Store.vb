@@ -5,7 +5,7 @@ Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 Imports Newtonsoft.Json.Serialization
 
-Public Module Helpers
+Friend Module Helpers
     Public Function G(x As JToken, f As String) As JToken
         Return TryCast(x, JObject)?.GetValue(f, StringComparison.OrdinalIgnoreCase)
     End Function
