@@ -24,18 +24,10 @@ Partial Public Class Form7
 
             ' Fetch all necessary data
             Dim tasks = New List(Of Task)
-            ' The nine requests run in parallel on thread-pool threads. Task.WhenAll rethrows a
-            ' failure, so cacheTime is stamped only when every request completed, and a failed
-            ' load is retried on the next call.
+            ' The request runs on a thread-pool thread. Task.WhenAll rethrows a failure, so
+            ' cacheTime is stamped only when it completed, and a failed load is retried on the
+            ' next call.
             tasks.Add(Task.Run(Function() GetEquipmentDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentLoanDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentMaintenanceDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentSWDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentFilesDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentEmployeeDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentLocationDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentQualificationDataAsync()))
-            tasks.Add(Task.Run(Function() GetEquipmentWarrantyDataAsync()))
 
             ' Wait for all tasks to be completed
             Await Task.WhenAll(tasks)
@@ -47,6 +39,29 @@ Partial Public Class Form7
             MessageBox.Show($"Error loading data: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
+
+    Private Async Function GetEquipmentDataAsync() As Task
+        Using client = CreateHttpClient()
+            allEquipment = JsonConvert.DeserializeObject(Of List(Of Equipment))(Await client.GetStringAsync("QCLBK/getQclbkEQlist"))
+        End Using
+    End Function
+
+    Private Async Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            Await FillFilters(ComboBox1, ComboBox2, ComboBox3, ComboBox4)
+            Await FillResourcesByFilters()
+            ConfigureAppointmentMappings(SchedulerDataStorage1)
+            Dim eventList As New CustomEventList
+            Await LoadAllEventsAsync(eventList)
+            SchedulerDataStorage1.Appointments.DataSource = eventList
+        Catch ex As Exception
+            ShowError("Form7_Load", ex)
+        End Try
+    End Sub
+
+    Private Async Sub ComboBox_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged, ComboBox2.TextChanged, ComboBox3.TextChanged, ComboBox4.TextChanged
+        Await FillResourcesByFilters()
+    End Sub
 
     ''' <summary>
     ''' Lists every equipment item as a scheduler resource. The label "serial brand model" is used

@@ -4,7 +4,7 @@ Partial Public Class Form7
     Inherits System.Windows.Forms.Form
 
 #Region "Filter Resource"
-    Private Async Function FillResourcesLocationType(ByVal storage As SchedulerDataStorage, ByVal count As Integer, ByVal sType As String, ByVal sCK As String) As Task
+    Friend Async Function FillResourcesLocationType(ByVal storage As SchedulerDataStorage, ByVal count As Integer, ByVal sType As String, ByVal sCK As String) As Task
         Try
 
             ' An empty filter value returns before the clear below, so the rows already in the
@@ -45,7 +45,7 @@ Partial Public Class Form7
     ''' <summary>
     ''' Same flow as FillResourcesLocationType, with brand also required and matched exactly.
     ''' </summary>
-    Private Async Function FillResourcesLocationTypeBrand(ByVal storage As SchedulerDataStorage, ByVal count As Integer, ByVal sType As String, ByVal sCK As String, ByVal sBrand As String) As Task
+    Friend Async Function FillResourcesLocationTypeBrand(ByVal storage As SchedulerDataStorage, ByVal count As Integer, ByVal sType As String, ByVal sCK As String, ByVal sBrand As String) As Task
         Try
             ' Validate input parameters
             If String.IsNullOrEmpty(sType) Or String.IsNullOrEmpty(sCK) Or String.IsNullOrEmpty(sBrand) Then
@@ -78,7 +78,7 @@ Partial Public Class Form7
     ''' <summary>
     ''' Brand and model are both required; type and office are not checked.
     ''' </summary>
-    Private Async Function FillResourcesBrandModel(ByVal storage As SchedulerDataStorage, ByVal count As Integer, ByVal sBrand As String, ByVal sModel As String) As Task
+    Friend Async Function FillResourcesBrandModel(ByVal storage As SchedulerDataStorage, ByVal count As Integer, ByVal sBrand As String, ByVal sModel As String) As Task
         Try
 
             If String.IsNullOrEmpty(sBrand) Or String.IsNullOrEmpty(sModel) Then

@@ -103,5 +103,30 @@ Partial Public Class Form7
         Public Property ID As Integer
         Public Property MC As String
     End Class
+
+    ' An equipment unit (QCLBK); its location Ck is also read as RespondingOffice.
+    Public Class Equipment
+        Public Property SerialNumber As String
+        Public Property Brand As String
+        Public Property Model As String
+        <JsonProperty("Dtype")> Public Property Type As String
+        Public Property CK As String
+        Public ReadOnly Property RespondingOffice As String
+            Get
+                Return CK
+            End Get
+        End Property
+    End Class
+
+    Private httpClient As New HttpClient
+    Private cacheTime As DateTime
+    Private cacheExpiryMinutes As Integer = 5
+    Private allEquipment As List(Of Equipment)
+    Private allOverdueAgreements, allBookedAgreements As List(Of AgreementList)
+    Private allReservations As List(Of Reservation)
+    Private allVehicleTypes As List(Of VehicleType)
+    Private allVehicles As List(Of Vehicle)
+    Private allRshops As List(Of Rshop)
+    Private allCclx As List(Of CCLX)
 #End Region
 End Class

@@ -21,11 +21,19 @@ Partial Public Class frmChangeVehicle
         End Try
     End Sub
 
+    ' The current unit, the rest of the line's period and the filter lists.
+    Private Async Sub LoadFormData()
+        TextBox6.Text = frmContractlist.TextBox59.Text
+        DateTimePicker2.Value = frmContractlist.DateTimePicker3.Value
+        DateTimePicker4.Value = frmContractlist.DateTimePicker3.Value
+        Await FillFilters(ComboBox1, ComboBox2, ComboBox3, ComboBox4)
+    End Sub
+
     Private Async Function InitializeAppointmentsAsync() As Task
         Try
             Cursor = Cursors.WaitCursor
             Await FillResources1(SchedulerDataStorage1, 7)
-            ConfigureAppointmentMappings()
+            ConfigureAppointmentMappings(SchedulerDataStorage1)
             Dim eventList As CustomEventList = New CustomEventList()
             Await LoadAllEventsAsync(eventList)
             ' With no events the data source is left as it was, rather than being set to an empty

@@ -1,4 +1,5 @@
 Imports Newtonsoft.Json
+Imports System.Net.Http
 
 Partial Public Class Sscheduling
     Inherits Form
@@ -75,4 +76,34 @@ Partial Public Class Sscheduling
         End Try
     End Function
 
+    ' Stores the chosen unit and period as a line of the opener's contract (frmBooking or frmBooking1)
+    ' and has the opener show it.
+    Private Async Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click, Button3.Click
+        If TextBox6.Text = "" Then
+            MessageBox.Show("Please choose the equipment in the schedule first", "Validation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
+        End If
+        Try
+            Cursor = Cursors.WaitCursor
+            RateCalculations()
+            Dim startTime = DateTimePicker1.Value.Date + DateTimePicker3.Value.TimeOfDay, endTime = DateTimePicker2.Value.Date + DateTimePicker4.Value.TimeOfDay
+            If Await CheckTimeConflicts($"{TextBox6.Text} {TextBox4.Text} {TextBox5.Text}", startTime, endTime) Then Return
+            Dim opener As Object = Owner, nr = Owner.Controls.Find("TextBox2", True)(0).Text
+            Dim line = New With {.AgreementNr = nr, .VeClass = TextBox9.Text, .VeYear = TextBox8.Text, .VeBrand = TextBox4.Text, .VeModel = TextBox5.Text,
+                .VePlateNr = TextBox6.Text, .PickupDate = startTime, .ReturnDate = endTime, .Totaldays = CInt(TextBox23.Text),
+                .MonthRate = TextBox24.Text, .F2 = Val(TextBox13.Text), .WeekRate = TextBox3.Text, .F3 = Val(TextBox2.Text), .DailyRate = TextBox15.Text,
+                .F4 = Val(TextBox11.Text), .HourlyRate = TextBox14.Text, .F5 = Val(TextBox10.Text), .ChangesTotal = Val(TextBox16.Text),
+                .InvoiceTotal = Val(TextBox12.Text), .Status = "CheckOut", .ActionType = If(TypeOf Owner Is frmBooking1, "Booking", "Rental Now")}
+            Using client = CreateHttpClient()
+                Dim response = Await client.PostAsync("AgreementList/addAgreementList", New StringContent(JsonConvert.SerializeObject(line), System.Text.Encoding.UTF8, "application/json"))
+                response.EnsureSuccessStatusCode()
+            End Using
+            Await opener.ShowItemlist(nr)
+            Close()
+        Catch ex As Exception
+            MessageBox.Show($"Error in Button4_Click: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Cursor = Cursors.Default
+        End Try
+    End Sub
 End Class

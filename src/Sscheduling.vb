@@ -5,9 +5,61 @@ Imports System.Web
 Imports System.Data.SqlClient
 Imports Newtonsoft.Json
 Imports System.Data.OleDb
+Imports drabeDex.frmLeaseRenewalsSscheduling
 
 Partial Public Class Sscheduling
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Async Sub Sscheduling_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        schedulerControl1.Start = Today
+        DateTimePicker1.Value = Now
+        DateTimePicker3.Value = Now
+        DateTimePicker2.Value = Now.AddDays(1)
+        DateTimePicker4.Value = Now
+        Await FillFilters(ComboBox1, ComboBox2, ComboBox3, ComboBox4)
+        Button2_Click(sender, e)
+    End Sub
+
+    ' The units that pass the filters that are set, and their rentals, bookings and maintenance.
+    Private Async Function LoadAllDataAsync() As Task
+        Dim f = {ComboBox1.Text, ComboBox2.Text, ComboBox3.Text, ComboBox4.Text}
+        Await FillResourcesBase(SchedulerDataStorage1, "QCLBK/getQclbkEQlist", Function(q) Enumerable.Range(0, 4).All(Function(i) f(i) = "" OrElse f(i) = {q.Dtype, q.Ck, q.Brand, q.Model}(i)))
+        ConfigureAppointmentMappings(SchedulerDataStorage1)
+        Dim eventList As New CustomEventList
+        Await LoadAllEventsAsync(eventList)
+        SchedulerDataStorage1.Appointments.DataSource = eventList
+    End Function
+
+    Private Async Sub schedulerControl1_Click(sender As Object, e As EventArgs) Handles schedulerControl1.Click
+        If schedulerControl1.SelectedResource IsNot Nothing Then Await ShowEquimentByStr(schedulerControl1.SelectedResource.Caption)
+    End Sub
+
+    ' Rent over From to To as Check_InNew rates a renewal: under a day by the hour, under a week by
+    ' the day, under 30 days by the week and the days left, else by 30-day months and the days left.
+    Private Sub RateCalculations()
+        Dim startTime = DateTimePicker1.Value.Date + DateTimePicker3.Value.TimeOfDay, endTime = DateTimePicker2.Value.Date + DateTimePicker4.Value.TimeOfDay
+        Dim days = DateDiff("d", startTime, endTime), hours = DateDiff("h", startTime, endTime), total = 0.0
+        Dim months = If(days >= 30, days \ 30, 0), weeks = If(days >= 7 And days < 30, days \ 7, 0)
+        Dim part = Sub(n As Long, unit As String, rate As TextBox, text As TextBox, amount As TextBox)
+                       text.Text = If(n = 0, "N/A", $"{n}{unit}(s) @{rate.Text}")
+                       amount.Text = n * Val(rate.Text)
+                       total += n * Val(rate.Text)
+                   End Sub
+        TextBox23.Text = days
+        part(months, "month", TextBox22, TextBox24, TextBox13)
+        part(weeks, "week", TextBox21, TextBox3, TextBox2)
+        part(If(hours < 24, 0, days - months * 30 - weeks * 7), "day", TextBox19, TextBox15, TextBox11)
+        part(If(hours < 24, hours, 0), "hour", TextBox20, TextBox14, TextBox10)
+        TextBox12.Text = total
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Close()
+    End Sub
 
     ''' <summary>
     ''' Async Sub handlers cannot be awaited, so every exception has to be caught here or it would

@@ -281,7 +281,7 @@ Partial Public Class frmBooking
             Return
         End If
 
-        My.Forms.Sscheduling.ShowDialog()
+        My.Forms.Sscheduling.ShowDialog(Me)
     End Sub
 
     Private Sub Button10_Click_1(sender As Object, e As EventArgs) Handles Button10.Click

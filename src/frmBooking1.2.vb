@@ -241,7 +241,7 @@ Partial Public Class frmBooking1
             Return
         End If
 
-        Sscheduling.ShowDialog()
+        Sscheduling.ShowDialog(Me)
     End Sub
 
     Private Sub Button10_Click_1(sender As Object, e As EventArgs) Handles Button10.Click

@@ -164,13 +164,13 @@ Partial Public Class frmChangeVehicle
 
                 Case "LocationType"
 
-                    Await FillResourcesLocationType(SchedulerDataStorage1, 7, ComboBox1.Text, ComboBox2.Text)
+                    Await Form7.FillResourcesLocationType(SchedulerDataStorage1, 7, ComboBox1.Text, ComboBox2.Text)
 
                 Case "LocationTypeBrand"
-                    Await FillResourcesLocationTypeBrand(SchedulerDataStorage1, 7, ComboBox1.Text, ComboBox2.Text, ComboBox3.Text)
+                    Await Form7.FillResourcesLocationTypeBrand(SchedulerDataStorage1, 7, ComboBox1.Text, ComboBox2.Text, ComboBox3.Text)
 
                 Case "BrandModel"
-                    Await FillResourcesBrandModel(SchedulerDataStorage1, 7, ComboBox3.Text, ComboBox4.Text)
+                    Await Form7.FillResourcesBrandModel(SchedulerDataStorage1, 7, ComboBox3.Text, ComboBox4.Text)
 
             End Select
 

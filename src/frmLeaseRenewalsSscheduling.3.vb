@@ -90,6 +90,25 @@ Partial Public Class frmLeaseRenewalsSscheduling
         End Try
     End Sub
 
+    ' The line being renewed: its original period, whether it was renewed before, and its unit.
+    Private Async Function ShowItemlist(agreementListId As Integer) As Task
+        Using client = CreateHttpClient()
+            Dim lines = JsonConvert.DeserializeObject(Of List(Of AgreementList))(Await client.GetStringAsync($"AgreementList/getAgreementListByAGNR{frmContractlist.TextBox2.Text}"))
+            Dim line = lines.First(Function(l) l.AgreementListId = agreementListId)
+            DateTimePicker8.Value = line.PickupDate.Value
+            DateTimePicker5.Value = line.PickupDate.Value
+            DateTimePicker6.Value = line.ReturnDate.Value
+            DateTimePicker7.Value = line.ReturnDate.Value
+            Label4.Text = line.Renewal
+            BindingSource1.DataSource = JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(Await client.GetStringAsync($"QCLBK/getQclbkEQByStrlist{line.VePlateNr} {line.VeBrand} {line.VeModel}"))
+            SetupDataBindings()
+        End Using
+    End Function
+
+    Private Function FillResourcesSN(storage As SchedulerDataStorage, count As Integer, sn As String) As Task
+        Return FillResourcesBase(storage, "QCLBK/getQclbkEQlist", Function(q) q.SerialNumber = sn)
+    End Function
+
     Private Async Function LoadDataAsync() As Task
         Try
             ' Do any time-consuming calls here, such as:
@@ -108,7 +127,7 @@ Partial Public Class frmLeaseRenewalsSscheduling
     Private Async Function InitializeAppointmentsAsync() As Task
         Try
             ' Initialize appointments or custom events if applicable
-            ConfigureAppointmentMappings()
+            ConfigureAppointmentMappings(SchedulerDataStorage1)
             Dim Events As New CustomEventList
             Await LoadAllEventsAsync(Events)
             ' With no events the data source is left as it was, so earlier appointments stay

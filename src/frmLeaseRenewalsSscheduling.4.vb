@@ -33,6 +33,17 @@ Partial Public Class frmLeaseRenewalsSscheduling
     End Function
 
 
+    ' The first renewal also keeps the original return date, from which check-in re-rates the line.
+    Private Function Renewal(agreementListId As Integer, startTime As Date, endTime As Date, certificateEnd As Date, notes As String, amount As Single, agreementNr As String) As Task
+        Return PostDataAsync("AgreementList/AgreementListRenewalAsync", New With {.AgreementListID = agreementListId, .AgreementNr = agreementNr, .ReturnDate = endTime,
+                             .BeforeRenewalDate = certificateEnd, .Renewal = "Yes", .RenewalDescription = notes, .RenewalCharges = amount}, HttpMethod.Put)
+    End Function
+
+    Private Function Renewal1(agreementListId As Integer, startTime As Date, endTime As Date, notes As String, amount As Single, agreementNr As String) As Task
+        Return PostDataAsync("AgreementList/AgreementListRenewalAsync", New With {.AgreementListID = agreementListId, .AgreementNr = agreementNr, .ReturnDate = endTime,
+                             .RenewalDescription = notes, .RenewalCharges = amount}, HttpMethod.Put)
+    End Function
+
     Private Async Sub Button6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
         Try
             Me.Cursor = Cursors.WaitCursor
