@@ -68,7 +68,7 @@ Partial Public Class frmBooking
     ''' </summary>
     Private Async Function InitializeFormAsync() As Task
         Await ShowTC()
-        InitializeDateTimePickers()
+        frmBooking1.InitializeDateTimePickers(DateTimePicker1, DateTimePicker2, DateTimePicker3, DateTimePicker4)
 
 
         Await DepositMethodShow()

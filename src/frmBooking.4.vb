@@ -33,6 +33,20 @@ Partial Public Class frmBooking
         End Try
     End Sub
 
+    Private Async Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If Not ValidateOrder() Then Return
+        Await AddAgreementNew()
+        Await AddChargesTax()
+        _isOrderSubmitted = True
+        UpdateButtonStates()
+    End Sub
+
+    Private Async Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click
+        If DataGridView2.CurrentRow Is Nothing Then Return
+        Await AgListDelete(CInt(DataGridView2.CurrentRow.Cells(0).Value))
+        Await ShowItemlist(TextBox2.Text)
+    End Sub
+
     Private Async Function AddAgreementNew() As Task
         Try
             ' The date comes from one picker and the time of day from another. Pickup pairs 4 with
@@ -62,7 +76,7 @@ Partial Public Class frmBooking
                 .DiscountTotal = ParseDecimal(TextBox48.Text),
                 .InvoiceTotal = ParseDecimal(TextBox42.Text),
                 .AmountPaid = ParseDecimal(TextBox41.Text),
-                .AmountDue = ParseDecimal(TextBox40.Text),
+                .AmountDue = ParseDecimal(TextBox42.Text),
                 .Status = "Accept",
                 .CheckoutTime = Now,
                 .OtherCharges = ParseDecimal(TextBox58.Text),

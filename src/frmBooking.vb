@@ -156,7 +156,7 @@ Partial Public Class frmBooking
     ''' </summary>
     Private _httpClient As HttpClient
 
-    Private Const DEFAULT_IMAGE As String = "20240409103048.jpg"
+    Friend Const DEFAULT_IMAGE As String = "20240409103048.jpg"
     ''' <summary>
     ''' In a .NET custom format string, "/" and ":" are not literal characters; they become the
     ''' current culture's date and time separators, so the output differs between cultures unless an
@@ -164,4 +164,13 @@ Partial Public Class frmBooking
     ''' 2:05:07 PM prints as 14:05:07.
     ''' </summary>
     Private Const TIME_FORMAT As String = "yyyy/MM/dd HH:mm:ss"
+
+    Public Sub New()
+        InitializeComponent()
+        _httpClient = frmBooking1.InitializeHttpClient()
+    End Sub
+
+    Private Sub UpdateButtonStates()
+        frmBooking1.UpdateButtonStates(_isOrderSubmitted, DataGridView2, Button6, Button9, Button10, ToolStripButton1, ToolStripButton8)
+    End Sub
 End Class

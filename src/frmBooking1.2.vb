@@ -168,7 +168,7 @@ Partial Public Class frmBooking1
             Dim defaultImagePath As String = Path.Combine(
                 Application.StartupPath,
                 "MakeImage",
-                DEFAULT_IMAGE
+                frmBooking.DEFAULT_IMAGE
             )
 
             If File.Exists(defaultImagePath) Then
@@ -513,7 +513,7 @@ Partial Public Class frmBooking1
         End If
 
         If Label21.Text = "yes" Then
-            TextBox30.Text = (ParseDecimal(TextBox27.Text) * ParseDecimal(Label8.Text)).ToString("F2")
+            TextBox30.Text = ((ParseDecimal(TextBox27.Text) - ParseDecimal(TextBox48.Text)) * ParseDecimal(Label8.Text)).ToString("F2")
         End If
     End Sub
 

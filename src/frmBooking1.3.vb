@@ -85,7 +85,7 @@ Partial Public Class frmBooking1
         Await ShowTC()
 
         ' Initialize UI elements
-        InitializeDateTimePickers()
+        InitializeDateTimePickers(DateTimePicker1, DateTimePicker2, DateTimePicker3, DateTimePicker4)
 
         ' Load data asynchronously
         Await DepositMethodShow()

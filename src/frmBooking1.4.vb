@@ -42,6 +42,20 @@ Partial Public Class frmBooking1
     End Sub
 
 
+    Private Async Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If Not ValidateOrder() Then Return
+        Await AddAgreementNew()
+        Await AddChargesTax()
+        _isOrderSubmitted = True
+        UpdateButtonStates()
+    End Sub
+
+    Private Async Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click
+        If DataGridView2.CurrentRow Is Nothing Then Return
+        Await AgListDelete(CInt(DataGridView2.CurrentRow.Cells(0).Value))
+        Await ShowItemlist(TextBox2.Text)
+    End Sub
+
     Private Async Function AddAgreementNew() As Task
         Try
             ' Pickup takes its parts from pickers 4 and 2, and return from pickers 3 and 1.
@@ -62,7 +76,7 @@ Partial Public Class frmBooking1
         .PickupDate = newd,
         .ReturnDate = newd2,
         .PickupLocation = ComboBox2.Text,
-        .ReturnLocation = ComboBox2.Text,
+        .ReturnLocation = ComboBox1.Text,
         .DepositMethod = ComboBox3.Text,
         .DepositAmount = ParseDecimal(TextBox3.Text),
         .CreditCardType = ComboBox4.Text,

@@ -76,11 +76,11 @@ Partial Public Class frmBooking1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
-        InitializeHttpClient()
+        _httpClient = InitializeHttpClient()
     End Sub
 
-    Private Sub InitializeHttpClient()
-        _httpClient = New HttpClient()
+    Friend Shared Function InitializeHttpClient() As HttpClient
+        Dim _httpClient As New HttpClient()
         ' Relative request paths resolve against this base address.
         _httpClient.BaseAddress = New Uri(myUrl)
         ' Clearing first leaves JSON as the only accepted response type.
@@ -88,9 +88,10 @@ Partial Public Class frmBooking1
         _httpClient.DefaultRequestHeaders.Accept.Add(New System.Net.Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
         ' Requests that take longer than 30 seconds are cancelled and raise an exception.
         _httpClient.Timeout = TimeSpan.FromSeconds(30)
-    End Sub
+        Return _httpClient
+    End Function
 
-    Private Sub InitializeDateTimePickers()
+    Friend Shared Sub InitializeDateTimePickers(DateTimePicker1 As DateTimePicker, DateTimePicker2 As DateTimePicker, DateTimePicker3 As DateTimePicker, DateTimePicker4 As DateTimePicker)
         DateTimePicker4.Value = Now ' Set DateTimePicker4 current date
 
         ' Configure DateTimePicker2 (Return time)
@@ -115,7 +116,7 @@ Partial Public Class frmBooking1
     ''' left to go, adding 8 minutes to give 10:15:42, then dropping 42 seconds to give 10:15:00. A
     ''' time of 10:52 rolls to 11:00, and AddMinutes carries across the hour or day.
     ''' </summary>
-    Private Function RoundToNearestQuarter(dt As DateTime) As DateTime
+    Private Shared Function RoundToNearestQuarter(dt As DateTime) As DateTime
         Dim minutes As Integer = dt.Minute
         Dim remainder As Integer = minutes Mod 15
         If remainder > 0 Then
@@ -130,6 +131,10 @@ Partial Public Class frmBooking1
     ''' saving also needs at least one line.
     ''' </summary>
     Private Sub UpdateButtonStates()
+        UpdateButtonStates(_isOrderSubmitted, DataGridView2, Button6, Button9, Button10, ToolStripButton1, ToolStripButton8)
+    End Sub
+
+    Friend Shared Sub UpdateButtonStates(_isOrderSubmitted As Boolean, DataGridView2 As DataGridView, Button6 As Button, Button9 As Button, Button10 As Button, ToolStripButton1 As ToolStripButton, ToolStripButton8 As ToolStripButton)
         Dim hasData As Boolean = DataGridView2.RowCount > 0
 
         ' Master Print/Save button (Button6)
