@@ -64,8 +64,8 @@ Partial Public Class frmBooking
 
     Private Sub AddDataBindings()
         Me.TextBox4.DataBindings.Add("text", Me.BindingSource3, "AgreementListId")
-        Me.DateTimePicker4.DataBindings.Add("text", Me.BindingSource3, "PickupDate")
-        Me.DateTimePicker3.DataBindings.Add("text", Me.BindingSource3, "ReturnDate")
+        Me.DateTimePicker4.DataBindings.Add("Value", Me.BindingSource3, "PickupDate")
+        Me.DateTimePicker3.DataBindings.Add("Value", Me.BindingSource3, "ReturnDate")
         Me.TextBox54.DataBindings.Add("text", Me.BindingSource3, "VeBrand")
         Me.TextBox50.DataBindings.Add("text", Me.BindingSource3, "VeModel")
         Me.TextBox56.DataBindings.Add("text", Me.BindingSource3, "VeClass")
@@ -168,9 +168,7 @@ Partial Public Class frmBooking
         ' box's size at the time of the call.
         Using ellipsePath As New GraphicsPath()
             ellipsePath.AddEllipse(PictureBox1.ClientRectangle)
-            Using pictureRegion = New Region(ellipsePath)
-                PictureBox1.Region = pictureRegion
-            End Using
+            PictureBox1.Region = New Region(ellipsePath)
         End Using
     End Sub
 

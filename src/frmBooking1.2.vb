@@ -40,8 +40,8 @@ Partial Public Class frmBooking1
 
     Private Sub AddDataBindings()
         Me.TextBox4.DataBindings.Add("text", BindingSource3, "AgreementListId")
-        Me.DateTimePicker4.DataBindings.Add("text", BindingSource3, "PickupDate")
-        Me.DateTimePicker3.DataBindings.Add("text", BindingSource3, "ReturnDate")
+        Me.DateTimePicker4.DataBindings.Add("Value", BindingSource3, "PickupDate")
+        Me.DateTimePicker3.DataBindings.Add("Value", BindingSource3, "ReturnDate")
         Me.TextBox54.DataBindings.Add("text", BindingSource3, "VeBrand")
         Me.TextBox50.DataBindings.Add("text", BindingSource3, "VeModel")
         Me.TextBox56.DataBindings.Add("text", BindingSource3, "VeClass")
@@ -136,9 +136,7 @@ Partial Public Class frmBooking1
             ' The picture box is clipped to an ellipse sized to its current client area; a later
             ' resize does not reshape it.
             ellipsePath.AddEllipse(PictureBox1.ClientRectangle)
-            Using ellipseRegion As New System.Drawing.Region(ellipsePath)
-                PictureBox1.Region = ellipseRegion
-            End Using
+            PictureBox1.Region = New System.Drawing.Region(ellipsePath)
         End Using
     End Sub
 

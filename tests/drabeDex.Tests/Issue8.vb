@@ -1,0 +1,134 @@
+Imports System.Reflection
+Imports drabeDex.My
+
+<Collection("App")>
+Public Class Issue8
+    Private ReadOnly fx As AppFixture
+
+    Public Sub New(fx As AppFixture)
+        Me.fx = fx
+    End Sub
+
+    ' Opens a booking form, fills the customer and stores one line per rent through the API, as the picker does.
+    Private Function Open(f As Form, ParamArray rents As Decimal()) As String
+        Dim c = Function(n As String) f.Controls.Find(n, True)(0)
+        f.Show()
+        AppFixture.WaitUntil(Function() c("TextBox2").Text <> "" AndAlso CType(c("DataGridView1"), DataGridView).RowCount = 4)
+        Dim nr = c("TextBox2").Text
+        c("CustomerNumberTextBox").Text = "C" & nr
+        c("CustomerNameTextBox").Text = "Issue8 Customer"
+        For Each rent In rents
+            fx.SendJson("POST", "AgreementList/addAgreementList", New With {.AgreementNr = nr, .VeBrand = "Caterpillar", .VeModel = "301.7",
+                .VePlateNr = "CAT-" & rent, .PickupDate = Now, .ReturnDate = Now.AddDays(2), .Totaldays = 2, .ChangesTotal = 0, .InvoiceTotal = rent, .Status = "CheckOut"})
+        Next
+        CObj(f).ShowItemlist(nr)
+        AppFixture.WaitUntil(Function() CType(c("DataGridView2"), DataGridView).RowCount = rents.Length)
+        Return nr
+    End Function
+
+    ' Clicks a charge row (2 = 5% discount, 3 = 10% tax in the seed).
+    Private Shared Sub Tick(grid As DataGridView, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
+    Private Function Contract(nr As String) As Newtonsoft.Json.Linq.JToken
+        Return fx.GetJson("AgreementNew/getByNr" & nr)(0)
+    End Function
+
+    <Fact>
+    Public Sub RentalIsSavedWithItsTotalsAndAPartPaymentLowersTheDue()
+        fx.Ui(Sub()
+                  Dim f = MyProject.Forms.frmBooking
+                  Dim nr = Open(f, 240D)
+                  Tick(f.DataGridView1, 2)
+                  Tick(f.DataGridView1, 3)
+                  Assert.Equal({"12.00", "22.80", "250.80"}, {f.TextBox48.Text, f.TextBox30.Text, f.TextBox42.Text})
+                  Assert.False(f.Button9.Enabled)
+                  f.Button6.PerformClick()
+                  AppFixture.WaitUntil(Function() f.Button9.Enabled)
+                  Assert.False(f.Button6.Enabled)
+                  Dim c = Contract(nr)
+                  Assert.Equal("Rental Now", CStr(c("actionType")))
+                  Assert.Equal({f.TextBox5, f.TextBox48, f.TextBox30, f.TextBox42, f.TextBox42}.Select(Function(t) CDec(t.Text)),
+                               {c("rentTotal"), c("discountTotal"), c("taxTotal"), c("invoiceTotal"), c("amountDue")}.Select(Function(v) CDec(v)))
+                  Assert.Single(fx.GetJson("AgreementList/getAgreementListByAGNR" & nr))
+                  Assert.Equal({"Loyalty discount", "Sales tax"}, fx.GetJson("ChargesTax/getChargesTaxesByAGNR" & nr).Select(Function(x) CStr(x("descri"))))
+
+                  Dim p As New frmInvoice1()
+                  p.Show()
+                  AppFixture.WaitUntil(Function() p.ComboBox1.Items.Count > 0)
+                  Assert.Equal("250.80", p.TextBox1.Text)
+                  p.ComboBox1.SelectedIndex = 0
+                  p.TextBox1.Text = "100"
+                  p.Button1.PerformClick()
+                  AppFixture.WaitUntil(Function() p.IsDisposed)
+                  c = Contract(nr)
+                  Assert.Equal({100D, 150.8D}, {CDec(c("amountPaid")), CDec(c("amountDue"))})
+                  Assert.Equal(100D, CDec(fx.GetJson("Payment/getPaymentbyAgreementNr/" & nr).Single()("paymentAmount")))
+                  f.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BookingStoresTheReturnLocationAndTaxesExtraChargesAfterDiscount()
+        fx.Ui(Sub()
+                  Dim f = MyProject.Forms.frmBooking1
+                  Dim nr = Open(f, 240D)
+                  f.ComboBox2.SelectedIndex = 0
+                  f.ComboBox1.SelectedIndex = 1
+                  Tick(f.DataGridView1, 2)
+                  Tick(f.DataGridView1, 3)
+                  f.TextBox58.Text = "10"
+                  Assert.Equal({"12.50", "23.75"}, {f.TextBox48.Text, f.TextBox30.Text})
+                  f.Button6.PerformClick()
+                  AppFixture.WaitUntil(Function() f.Button9.Enabled)
+                  Dim c = Contract(nr)
+                  Assert.Equal({"Booking", "Main Street Shop", "Harbour Depot", "23.75"},
+                               {c("actionType"), c("pickupLocation"), c("returnLocation"), c("taxTotal")}.Select(Function(v) CStr(v)))
+                  f.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheSelectedLineAndClosingUnsavedRemovesTheRest()
+        fx.Ui(Sub()
+                  Dim f = MyProject.Forms.frmBooking
+                  Dim nr = Open(f, 100D, 200D)
+                  fx.Messages.Clear()
+                  f.DataGridView2.CurrentCell = f.DataGridView2.Rows(1).Cells(1)
+                  f.ToolStripButton8.PerformClick()
+                  AppFixture.WaitUntil(Function() f.DataGridView2.RowCount = 1)
+                  Assert.Equal("100", CStr(fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Single()("invoiceTotal")))
+                  Assert.Contains("Message|The record was successfully deleted", fx.Messages)
+                  f.Button4.PerformClick()
+                  AppFixture.WaitUntil(Function() Not fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Any())
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentNeedsATypeAndAmountAndAlsoPaysTheContractsInvoice()
+        Dim nr = "P8" & Guid.NewGuid().ToString("N").Substring(0, 8), inv = "I" & nr
+        fx.SendJson("POST", "AgreementNew/addAgreementNew", New With {.AgreementNr = nr, .InvoiceTotal = 300, .AmountPaid = 0, .AmountDue = 300})
+        fx.SendJson("POST", "Invoice/addInvoice", New With {.agreementNr = nr, .invoiceNr = inv, .Payments = 0, .BalanceDue = 300})
+        fx.Ui(Sub()
+                  Dim f = MyProject.Forms.frmBooking
+                  f.TextBox2.Text = nr
+                  Dim p As New frmInvoice1()
+                  p.Show()
+                  AppFixture.WaitUntil(Function() p.ComboBox1.Items.Count > 0)
+                  fx.Messages.Clear()
+                  p.TextBox1.Text = "120"
+                  p.Button1.PerformClick()
+                  AppFixture.WaitUntil(Function() fx.Messages.Any())
+                  Assert.StartsWith("Validation|", fx.Messages(0))
+                  p.ComboBox1.SelectedIndex = 1
+                  p.Button1.PerformClick()
+                  AppFixture.WaitUntil(Function() p.IsDisposed)
+                  f.Dispose()
+              End Sub)
+        Dim i = fx.GetJson("Invoice/getInvoicebynr" & inv), c = Contract(nr)
+        Assert.Equal({120D, 180D, 120D, 180D}, {CDec(i("payments")), CDec(i("balanceDue")), CDec(c("amountPaid")), CDec(c("amountDue"))})
+        Assert.Equal(nr, CStr(fx.GetJson("Payment/getPaymentbynrccgc/" & inv).Single()("agreementNr")))
+    End Sub
+End Class
