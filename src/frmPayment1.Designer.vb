@@ -48,7 +48,6 @@ Partial Class frmPayment1
         Me.DateTimePicker1.Location = New System.Drawing.Point(140, 50)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(200, 21)
-        Me.DateTimePicker1.TabIndex = 0
         '
         'Label2
         '
@@ -62,7 +61,6 @@ Partial Class frmPayment1
         Me.ComboBox1.Location = New System.Drawing.Point(140, 82)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(200, 21)
-        Me.ComboBox1.TabIndex = 1
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         '
         'Label3
@@ -77,7 +75,6 @@ Partial Class frmPayment1
         Me.TextBox1.Location = New System.Drawing.Point(140, 114)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(200, 21)
-        Me.TextBox1.TabIndex = 2
         '
         'Label4
         '
@@ -91,7 +88,6 @@ Partial Class frmPayment1
         Me.TextBox2.Location = New System.Drawing.Point(140, 146)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(200, 21)
-        Me.TextBox2.TabIndex = 3
         '
         'Label5
         '
@@ -105,7 +101,6 @@ Partial Class frmPayment1
         Me.TextBox3.Location = New System.Drawing.Point(140, 178)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(200, 21)
-        Me.TextBox3.TabIndex = 4
         '
         'Label6
         '
@@ -119,7 +114,6 @@ Partial Class frmPayment1
         Me.TextBox4.Location = New System.Drawing.Point(140, 210)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(200, 21)
-        Me.TextBox4.TabIndex = 5
         '
         'Label7
         '
@@ -133,7 +127,6 @@ Partial Class frmPayment1
         Me.TextBox5.Location = New System.Drawing.Point(140, 242)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(200, 21)
-        Me.TextBox5.TabIndex = 6
         '
         'Label8
         '
@@ -147,7 +140,6 @@ Partial Class frmPayment1
         Me.Button1.Location = New System.Drawing.Point(140, 282)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(95, 30)
-        Me.Button1.TabIndex = 7
         Me.Button1.Text = "Save"
         '
         'Button2
@@ -155,7 +147,6 @@ Partial Class frmPayment1
         Me.Button2.Location = New System.Drawing.Point(245, 282)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(95, 30)
-        Me.Button2.TabIndex = 8
         Me.Button2.Text = "Close"
         '
         'frmPayment1
