@@ -45,9 +45,6 @@ Partial Class Form7
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(1200, 40)
-        '
-        'Label1
-        '
         Label1.AutoSize = True
         Label1.Location = New System.Drawing.Point(12, 13)
         Label1.Text = "Type"
@@ -57,9 +54,6 @@ Partial Class Form7
         Me.ComboBox1.Location = New System.Drawing.Point(60, 10)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(180, 20)
-        '
-        'Label2
-        '
         Label2.AutoSize = True
         Label2.Location = New System.Drawing.Point(260, 13)
         Label2.Text = "Location"
@@ -69,9 +63,6 @@ Partial Class Form7
         Me.ComboBox2.Location = New System.Drawing.Point(320, 10)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(180, 20)
-        '
-        'Label3
-        '
         Label3.AutoSize = True
         Label3.Location = New System.Drawing.Point(520, 13)
         Label3.Text = "Brand"
@@ -81,9 +72,6 @@ Partial Class Form7
         Me.ComboBox3.Location = New System.Drawing.Point(570, 10)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(180, 20)
-        '
-        'Label4
-        '
         Label4.AutoSize = True
         Label4.Location = New System.Drawing.Point(770, 13)
         Label4.Text = "Model"

@@ -92,81 +92,42 @@ Partial Class frmChangeVehicle
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(1380, 140)
-        '
-        'Label10
-        '
         Label10.AutoSize = True
         Label10.Location = New System.Drawing.Point(12, 15)
         Label10.Text = "From"
-        '
-        'Label11
-        '
         Label11.AutoSize = True
         Label11.Location = New System.Drawing.Point(270, 15)
         Label11.Text = "To"
-        '
-        'Label12
-        '
         Label12.AutoSize = True
         Label12.Location = New System.Drawing.Point(12, 47)
         Label12.Text = "Type"
-        '
-        'Label13
-        '
         Label13.AutoSize = True
         Label13.Location = New System.Drawing.Point(270, 47)
         Label13.Text = "Location"
-        '
-        'Label14
-        '
         Label14.AutoSize = True
         Label14.Location = New System.Drawing.Point(12, 79)
         Label14.Text = "Brand"
-        '
-        'Label15
-        '
         Label15.AutoSize = True
         Label15.Location = New System.Drawing.Point(270, 79)
         Label15.Text = "Model"
-        '
-        'Label16
-        '
         Label16.AutoSize = True
         Label16.Location = New System.Drawing.Point(640, 15)
         Label16.Text = "Current SerialNumber"
-        '
-        'Label17
-        '
         Label17.AutoSize = True
         Label17.Location = New System.Drawing.Point(640, 47)
         Label17.Text = "SerialNumber"
-        '
-        'Label18
-        '
         Label18.AutoSize = True
         Label18.Location = New System.Drawing.Point(640, 79)
         Label18.Text = "Brand"
-        '
-        'Label19
-        '
         Label19.AutoSize = True
         Label19.Location = New System.Drawing.Point(640, 111)
         Label19.Text = "Model"
-        '
-        'Label20
-        '
         Label20.AutoSize = True
         Label20.Location = New System.Drawing.Point(920, 15)
         Label20.Text = "Equipment Type"
-        '
-        'Label21
-        '
         Label21.AutoSize = True
         Label21.Location = New System.Drawing.Point(920, 47)
         Label21.Text = "Date of manufacture"
-        '
-        'Label22
-        '
         Label22.AutoSize = True
         Label22.Location = New System.Drawing.Point(920, 79)
         Label22.Text = "Technical summary"

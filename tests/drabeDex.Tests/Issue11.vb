@@ -122,6 +122,10 @@ Public Class Issue11
                   f.Show()
                   AppFixture.WaitUntil(Function() f.ComboBox1.Items.Count > 0)
                   Assert.Equal("CAT-0001", f.TextBox6.Text)
+                  ' Type and location together go through Form7's filter.
+                  f.ComboBox1.Text = "Excavator" : f.ComboBox2.Text = "Main Street Shop"
+                  f.Button2.PerformClick()
+                  AppFixture.WaitUntil(Function() f.SchedulerDataStorage1.Resources.Items.Select(Function(x) x.Caption).SequenceEqual({Cat1}))
                   f.DateTimePicker1.Value = d : f.DateTimePicker3.Value = d
                   For Each u In {(Cat2, $"Booking {Tag}occupied"), (Hon, "The Equipment has been replaced!")}
                       fx.Messages.Clear()
