@@ -79,8 +79,8 @@ Public Class Issue11
                   Dim b As New frmBooking1
                   b.TextBox2.Text = Tag & "add"
                   ' Under a day by the hour, a few days by the day, weeks and days, 30-day months and days.
-                  For Each p In {(Cat1, 0, 5 / 24, 100D), (Cat2, 0, 3, 360D), (Hon, 0, 9, 310D), (Cat1, 1, 41, 3200D)}
-                      Dim s = Pick(b, p.Item1, d.AddDays(p.Item2), d.AddDays(p.Item2 + p.Item3))
+                  For Each p In {(Cat1, 5 / 24), (Cat2, 3.0), (Hon, 9.0), (Cat1, 41.0)}
+                      Dim s = Pick(b, p.Item1, d, d.AddDays(p.Item2))
                       AppFixture.WaitUntil(Function() s.IsDisposed)
                       d = d.AddDays(50)
                   Next
