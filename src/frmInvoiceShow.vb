@@ -940,6 +940,7 @@ Public Partial Class frmInvoiceShow
             ' 4. 执行更新操作
             Await UpdatePayment(PaymentNr, paymentsDec)
             Await UpdateAgreementNew(InvoiceNr, paymentsDec)
+            Await PaymentID(result)
 
 
             ' 5. 刷新显示
