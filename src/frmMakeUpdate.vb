@@ -72,7 +72,7 @@ Public Class frmMakeUpdate
         Try
 
             Dim VehicleTypeName As String = TextBox5.Text
-            Dim imagePath As String = TextBox1.Text
+            Dim imagePath As String = TextBox2.Text
             ' GetRandomSeed can return Int32.MinValue, and Math.Abs throws OverflowException for
             ' it. The Catch below then shows that message and nothing is sent.
             Dim VehicleTypeId As Integer = Math.Abs(GetRandomSeed()).ToString()
@@ -82,7 +82,7 @@ Public Class frmMakeUpdate
                 Dim content As New MultipartFormDataContent()
                 content.Add(New StringContent(VehicleTypeId), "VehicleTypeId")
                 content.Add(New StringContent(VehicleTypeName), "VehicleTypeName")
-                ' This reads TextBox1 as a local file. If it is missing, an exception is thrown
+                ' This reads TextBox2 as a local file. If it is missing, an exception is thrown
                 ' before any request goes out. The part is always named "image.jpg" whatever the
                 ' file type.
                 content.Add(New StreamContent(File.OpenRead(imagePath)), "image", "image.jpg")
