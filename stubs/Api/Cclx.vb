@@ -4,7 +4,7 @@ Class CclxRoutes
 
     Public Overrides Sub Register(a As ApiServer)
         a.Map("POST", "BasicInf/CCLX/addCclx", Function(r)
-                                                  r.B("id") = r.Db.T("cclx").Select(Function(x) N(x, "id")).DefaultIfEmpty(0).Max() + 1
+                                                  r.B("id") = CLng(r.Db.T("cclx").Select(Function(x) N(x, "id")).DefaultIfEmpty(0).Max()) + 1
                                                   Return r.Add("cclx")
                                               End Function)
         a.Map("DELETE", "BasicInf/CCLX/deleteCclx", Function(r) r.Del("cclx", "id"))
