@@ -18,7 +18,7 @@ Public Class frmContractPrint
     End Class
     Private Shared ReadOnly _httpClient As New HttpClient()
     ' 定义方法：从 API 加载数据并返回 DataTable
-    Private Async Function GetDataTableAsync(apiUrl As String) As Threading.Tasks.Task(Of DataTable)
+    Friend Shared Async Function GetDataTableAsync(apiUrl As String) As Threading.Tasks.Task(Of DataTable)
         Try
             ' 设置请求头
             _httpClient.DefaultRequestHeaders.Accept.Clear()

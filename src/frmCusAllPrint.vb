@@ -1,0 +1,13 @@
+' Customer List: every customer.
+Public Class frmCusAllPrint
+    Inherits frmReportPrint
+
+    Public Sub New()
+        Text = "Customer List"
+        Ranged = False
+    End Sub
+
+    Protected Overrides Async Function GetReportAsync(d1 As Date, d2 As Date) As Task(Of DataTable())
+        Return {Await GetDataTableAsync("Customer/getCustomerlist")}
+    End Function
+End Class
