@@ -13,9 +13,6 @@ Public Class frmReportPrint
         If Not Ranged Then Button1_Click(Nothing, Nothing)
     End Sub
 
-    ''' <summary>
-    ''' This is an Async Sub that nothing awaits, so every exception must be caught inside it.
-    ''' </summary>
     Private Async Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
             Dim sets = Await GetReportAsync(DateTimePicker1.Value.Date, DateTimePicker2.Value.Date)
