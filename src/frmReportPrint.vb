@@ -39,7 +39,7 @@ Public Class frmReportPrint
         Return rows.Sum(Function(r) If(IsDBNull(r(column)), 0D, CDec(r(column))))
     End Function
 
-    ' One row per distinct value of the key columns (one row in all when there are none): the keys, Count and the sums.
+    ' One row per distinct value of the key columns (all rows in one group when there are no keys): keys, Count, sums.
     Protected Shared Function Total(t As DataTable, keys As String(), ParamArray sums As String()) As DataTable
         Dim r As New DataTable
         For Each k In keys : r.Columns.Add(k) : Next
