@@ -40,8 +40,8 @@ Partial Public Class frmBooking1
 
     Private Sub AddDataBindings()
         Me.TextBox4.DataBindings.Add("text", BindingSource3, "AgreementListId")
-        Me.DateTimePicker4.DataBindings.Add("text", BindingSource3, "PickupDate")
-        Me.DateTimePicker3.DataBindings.Add("text", BindingSource3, "ReturnDate")
+        Me.DateTimePicker4.DataBindings.Add("Value", BindingSource3, "PickupDate")
+        Me.DateTimePicker3.DataBindings.Add("Value", BindingSource3, "ReturnDate")
         Me.TextBox54.DataBindings.Add("text", BindingSource3, "VeBrand")
         Me.TextBox50.DataBindings.Add("text", BindingSource3, "VeModel")
         Me.TextBox56.DataBindings.Add("text", BindingSource3, "VeClass")
@@ -136,9 +136,7 @@ Partial Public Class frmBooking1
             ' The picture box is clipped to an ellipse sized to its current client area; a later
             ' resize does not reshape it.
             ellipsePath.AddEllipse(PictureBox1.ClientRectangle)
-            Using ellipseRegion As New System.Drawing.Region(ellipsePath)
-                PictureBox1.Region = ellipseRegion
-            End Using
+            PictureBox1.Region = New System.Drawing.Region(ellipsePath)
         End Using
     End Sub
 
@@ -168,7 +166,7 @@ Partial Public Class frmBooking1
             Dim defaultImagePath As String = Path.Combine(
                 Application.StartupPath,
                 "MakeImage",
-                DEFAULT_IMAGE
+                frmBooking.DEFAULT_IMAGE
             )
 
             If File.Exists(defaultImagePath) Then
@@ -241,7 +239,7 @@ Partial Public Class frmBooking1
             Return
         End If
 
-        Sscheduling.ShowDialog()
+        Sscheduling.ShowDialog(Me)
     End Sub
 
     Private Sub Button10_Click_1(sender As Object, e As EventArgs) Handles Button10.Click
@@ -513,7 +511,7 @@ Partial Public Class frmBooking1
         End If
 
         If Label21.Text = "yes" Then
-            TextBox30.Text = (ParseDecimal(TextBox27.Text) * ParseDecimal(Label8.Text)).ToString("F2")
+            TextBox30.Text = ((ParseDecimal(TextBox27.Text) - ParseDecimal(TextBox48.Text)) * ParseDecimal(Label8.Text)).ToString("F2")
         End If
     End Sub
 
