@@ -1,4 +1,3 @@
-Imports Newtonsoft.Json.Linq
 Imports drabeDex
 
 ' Issue 5: company details, tax and charges, equipment types, brands and models, payment options, general options,
@@ -199,6 +198,7 @@ Public Class Issue5
     End Sub
 
     ' The off-screen Save (Button4) sends the chosen file (TextBox2), not the stored path of the old picture (TextBox1).
+    ' Shown directly: on Mono its Dispose inside a modal run leaves forms opened later disabled.
     <Fact>
     Sub BrandPictureIsSentByTheMultipartSave()
         Dim before = BrandImage("Caterpillar")
@@ -207,7 +207,7 @@ Public Class Issue5
         Assert.Contains("Message|Update completed.", fx.Messages)
         Assert.NotEqual(before, BrandImage("Caterpillar"))
         Assert.Equal(bytes, fx.Server.Db.ReadFile(BrandImage("Caterpillar")))
-        Assert.Single(fx.GetJson("VehicleType/getVehicleTypeByNM" & "Caterpillar"))
+        Assert.Single(fx.GetJson("VehicleType/getVehicleTypeByNMCaterpillar"))
     End Sub
 
     <Fact>
