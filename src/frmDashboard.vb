@@ -84,7 +84,7 @@ Partial Public Class frmDashboard
     ''' InitializeComponent runs first because every later call reads controls it creates. The count
     ''' and list loaders run after the chart setup.
     ''' </summary>
-    Private Sub frmDashboard_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmDashboard_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         InitializeComponent()
         InitChartCus()
         InitializeChart()
@@ -129,9 +129,7 @@ Partial Public Class frmDashboard
         End If
 
 
-        ' This runs after the location checks, so an "All" class puts the unfiltered series back
-        ' even when a location was chosen.
-        If EmployeeNameComboBox.Text = "All" Then
+        If EmployeeNameComboBox.Text = "All" And RShopNameComboBox.Text = "All" Then
             InitializeChart()
         End If
         If EmployeeNameComboBox.Text <> "All" Then

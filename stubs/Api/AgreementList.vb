@@ -8,6 +8,7 @@ Class AgreementListRoutes
         Const C = "agreementList", P = "AgreementList/"
         Dim Out = Function(x As JObject) Not Eq(S(x, "status"), "CheckIn")
         Dim Q = Sub(n As String, w As Func(Of JObject, Boolean)) a.Map("GET", P & n, Function(r) Lines(r.Db).Where(w).ToList())
+        Q("getAgreementListlist", Function(x) True)
         Q("getAgreementListByOverDue", Function(x) Out(x) AndAlso D(x, "returnDate") < Now)
         Q("getAgreementListByBook", Function(x) Out(x) AndAlso Eq(S(x, "actionType"), "Booking"))
         Q("getAgreementListByRentNow", Function(x) Out(x) AndAlso Eq(S(x, "actionType"), "Rental Now") AndAlso D(x, "returnDate") >= Now)
