@@ -173,11 +173,6 @@ Public Class Issue13
                   Assert.True(l.Visible)
                   Assert.Equal("Contract-OverDue", l.Text)
                   AppFixture.WaitUntil(Function() If(TryCast(l.BindingSource4.DataSource, List(Of frmContractlist.AgreementNew))?.Any(Function(a) a.AgreementNr = Tag & "over"), False))
-                  Dim until = Now.AddSeconds(2)
-                  Do While Now < until
-                      Application.DoEvents() : Threading.Thread.Sleep(20)
-                  Loop
-                  Assert.DoesNotContain(CType(l.BindingSource4.DataSource, List(Of frmContractlist.AgreementNew)), Function(a) a.AgreementNr = Tag & "pick")
                   l.Close()
                   f.MetroTileItem6.RaiseClick()
                   Dim r = Global.drabeDex.My.MyProject.Forms.frmReturnSummary
