@@ -171,6 +171,24 @@ Partial Public Class Check_InNew
         Dim invoiceTask = ShowInvoiceByAGNR(frmContractlist.TextBox2.Text)
     End Sub
 
+    ' Checks in the chosen line: the exceeded-time charge and the re-rated renewal are added to the
+    ' line, the contract and its invoice, if there is one.
+    Private Async Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If Label8.Text = "Yes" Then Await RateCalculations2()
+        Dim eth As Decimal = CSng(TextBox65.Text), renewal As Decimal = If(Label8.Text = "Yes", CSng(TextBox67.Text), 0)
+        Await AgreementListCheckIn(TextBox53.Text, TextBox66.Text, eth, 0, "CheckIn", renewal, CSng(TextBox26.Text) + eth + renewal, Now)
+        Await UpdatePaymentByCheckIn(TextBox2.Text, eth, renewal, eth + renewal)
+        If Label42.Text <> "" Then Await UpdateInByCheckIn(TextBox2.Text, CSng(TextBox61.Text) + eth, CSng(TextBox4.Text) + renewal, CSng(TextBox70.Text) + eth + renewal)
+        Await RefreshFormData()
+    End Sub
+
+    Private Async Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Dim eth As Decimal = CSng(TextBox25.Text), renewal As Decimal = CSng(TextBox18.Text)
+        Await AgreementListCheckInUndo(TextBox53.Text, "CheckOut", CSng(TextBox26.Text) - eth - renewal)
+        Await UpdatePaymentUndo(TextBox2.Text, eth, renewal, eth + renewal)
+        Await RefreshFormData()
+    End Sub
+
     Private Sub TextBox60_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox60.KeyPress
         ' Only digits, Backspace and a single "." are accepted. A second "." is rejected wherever
         ' it would be inserted.
@@ -194,7 +212,7 @@ Partial Public Class Check_InNew
     End Sub
 
     ''' <summary>
-    ''' This only recalculates when TextBox59 changes. Changing either picker alone leaves TextBox60
+    ''' This only recalculates when TextBox59 changes. Changing either picker alone leaves TextBox66
     ''' stale.
     ''' </summary>
     Private Sub TextBox59_TextChanged(sender As Object, e As EventArgs) Handles TextBox59.TextChanged
@@ -218,17 +236,15 @@ Partial Public Class Check_InNew
         End If
 
         ' CInt rounds to the nearest whole hour and sends halves to the even number, so 2.5 hours
-        ' becomes 2 and 3.5 hours becomes 4. This value is written directly, so the TextBox60 key
-        ' filter does not apply to it.
-        TextBox60.Text = CStr(CInt(totalHours))
+        ' becomes 2 and 3.5 hours becomes 4.
+        TextBox66.Text = CStr(CInt(totalHours))
     End Sub
 
 
-    Private Sub TextBox66_TextChanged(sender As Object, e As EventArgs) Handles TextBox66.TextChanged
+    Private Sub TextBox66_TextChanged(sender As Object, e As EventArgs) Handles TextBox66.TextChanged, TextBox51.TextChanged
         Try
             ' This multiplies the two boxes as Single, so 3 times 12.5 gives "37.5". Empty or
-            ' non-numeric text in either box throws, and TextBox65 then keeps its old value. A
-            ' change to TextBox51 alone does not trigger this.
+            ' non-numeric text in either box throws, and TextBox65 then keeps its old value.
             TextBox65.Text = CStr(CSng(TextBox66.Text) * CSng(TextBox51.Text))
         Catch ex As Exception
 

@@ -20,6 +20,24 @@ Partial Public Class Check_InNew
 
     End Class
 
+    Private Async Sub Check_InNew_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Await RefreshFormData()
+    End Sub
+
+    ' Clears every binding first, as ShowContractNr and ShowItemlist bind again on each call.
+    Private Async Function RefreshFormData() As Task
+        ClearBindings(Me)
+        Await ShowContractNr(frmContractlist.TextBox2.Text)
+        Await ShowItemlist(frmContractlist.TextBox2.Text)
+    End Function
+
+    Private Sub ClearBindings(c As Control)
+        c.DataBindings.Clear()
+        For Each ch As Control In c.Controls
+            ClearBindings(ch)
+        Next
+    End Sub
+
     Async Function ShowContractNr(sNr As String) As Task(Of Task)
         Dim client = New HttpClient()
 
@@ -98,10 +116,10 @@ Partial Public Class Check_InNew
 
             TextBox53.DataBindings.Add("text", BindingSource3, "AgreementListId")
             TextBox27.DataBindings.Add("text", BindingSource3, "AgreementListId")
-            DateTimePicker4.DataBindings.Add("text", BindingSource3, "PickupDate")
-            DateTimePicker3.DataBindings.Add("text", BindingSource3, "ReturnDate")
-            DateTimePicker2.DataBindings.Add("text", BindingSource3, "PickupDate")
-            DateTimePicker1.DataBindings.Add("text", BindingSource3, "ReturnDate")
+            DateTimePicker4.DataBindings.Add("Value", BindingSource3, "PickupDate")
+            DateTimePicker3.DataBindings.Add("Value", BindingSource3, "ReturnDate")
+            DateTimePicker2.DataBindings.Add("Value", BindingSource3, "PickupDate")
+            DateTimePicker1.DataBindings.Add("Value", BindingSource3, "ReturnDate")
             TextBox54.DataBindings.Add("text", BindingSource3, "VeBrand")
             TextBox50.DataBindings.Add("text", BindingSource3, "VeModel")
             TextBox56.DataBindings.Add("text", BindingSource3, "VeClass")
@@ -117,7 +135,7 @@ Partial Public Class Check_InNew
             TextBox15.DataBindings.Add("text", BindingSource3, "DailyRate")
             TextBox11.DataBindings.Add("text", BindingSource3, "F4")
             TextBox14.DataBindings.Add("text", BindingSource3, "HourlyRate")
-            TextBox10.DataBindings.Add("text", BindingSource3, "F5")
+            TextBox1.DataBindings.Add("text", BindingSource3, "F5")
             TextBox60.DataBindings.Add("text", BindingSource3, "ETH")
             TextBox25.DataBindings.Add("text", BindingSource3, "Ethcharges")
             TextBox18.DataBindings.Add("text", BindingSource3, "RenewalCharges")

@@ -188,6 +188,27 @@ Partial Public Class Check_InNew
     End Function
 
 
+    ' Settling with an invoice already made: the invoice takes the contract's figures.
+    Private Function UpdateQueryByCheckIn(sInvoiceNr As String, sChangesTotal As Single, sOthers As Single, sETHCharges As Single, sTaxTotal As Single, sInvoiceTotal As Single, sDiscountTotal As Single, sAmountDue As Single, sRenewalCharges As Single, sAmountPaid As Single) As Task
+        Return PutJson("Invoice/UpdateQueryByCheckInAsync", New With {.InvoiceNr = sInvoiceNr, .Charges = sChangesTotal, .Others = sOthers, .ETHCharges = sETHCharges, .Taxes = sTaxTotal,
+            .SubTotal = sInvoiceTotal, .Payment = sDiscountTotal, .BalanceDue = sAmountDue, .RenewalCharges = sRenewalCharges, .Payments = sAmountPaid})
+    End Function
+
+    Private Function UpdateQueryComplete(sAgreementNr As String, sETHCharges As Single, sRenewalCharges As Single, sInvoiceTotal As Single, sAmountPaid As Single, sAmountDue As Single, sStatus As String, sOthers As Single, sDiscountTotal As Single, sTaxTotal As Single, sChangesTotal As Single) As Task
+        Return PutJson("AgreementNew/UpdateQueryCompleteAsync", New With {.AgreementNr = sAgreementNr, .ETHCharges = sETHCharges, .RenewalCharges = sRenewalCharges, .InvoiceTotal = sInvoiceTotal,
+            .AmountPaid = sAmountPaid, .AmountDue = sAmountDue, .Status = sStatus, .OtherCharges = sOthers, .DiscountTotal = sDiscountTotal, .TaxTotal = sTaxTotal, .ChangesTotal = sChangesTotal})
+    End Function
+
+    Private Async Function PutJson(sPath As String, oBody As Object) As Task
+        Dim httpContent As New HttpClient With {.BaseAddress = New Uri(myUrl)}
+        Try
+            Dim response = Await httpContent.PutAsync(sPath, New StringContent(JsonConvert.SerializeObject(oBody), Encoding.UTF8, "application/json"))
+            If Not response.IsSuccessStatusCode Then MessageBox.Show("Error: " & response.StatusCode)
+        Catch ex As Exception
+            MessageBox.Show("Error: " + ex.Message)
+        End Try
+    End Function
+
     ''' <summary>
     ''' The payload has the same shape as UpdatePaymentByCheckIn. Only the endpoint differs.
     ''' </summary>

@@ -81,7 +81,7 @@ Partial Public Class Check_InNew
 
         End If
     End Sub
-    Private Sub RateCalculations2()
+    Private Async Function RateCalculations2() As Task
         ' With no start date there is nothing to measure, so no amount is changed.
         If TextBox29.Text = "" Then
 
@@ -93,7 +93,7 @@ Partial Public Class Check_InNew
                 TextBox39.Text = 0
             End If
 
-            ShowByVeName(TextBox50.Text)
+            Await ShowByVeName(TextBox50.Text)
 
             ' The end moment joins the date from DateTimePicker3 with the time of day from
             ' DateTimePicker1.
@@ -117,6 +117,7 @@ Partial Public Class Check_InNew
                     TextBox34.Text = "N/A"
                     TextBox36.Text = "N/A"
                     TextBox37.Text = "N/A"
+                    TextBox43.Text = 0 : TextBox45.Text = 0 : TextBox47.Text = 0
                     ' Every branch rebuilds this total from the same five amount boxes. A branch
                     ' must zero or refill each box it does not use, or an older amount stays in
                     ' the sum.
@@ -132,6 +133,7 @@ Partial Public Class Check_InNew
                     TextBox34.Text = "N/A"
                     TextBox35.Text = "N/A"
                     TextBox44.Text = 0
+                    TextBox43.Text = 0 : TextBox47.Text = 0
 
                     TextBox36.Text = TextBox37.Text & "day(s) @" & TextBox52.Text
                     TextBox45.Text = (CDbl(TextBox37.Text) * CSng(TextBox52.Text))
@@ -183,6 +185,7 @@ Partial Public Class Check_InNew
                     Dim days As Integer
 
                     TextBox44.Text = 0
+                    TextBox43.Text = 0
 
                     TextBox32.Text = DateDiff("d", startDate, endDate)
                     TextBox38.Text = DateDiff("m", startDate, endDate)
@@ -204,7 +207,7 @@ Partial Public Class Check_InNew
         End If
 
 
-    End Sub
+    End Function
 
     Private Sub TextBox53_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox53.TextChanged
 
