@@ -21,11 +21,19 @@ Partial Public Class frmChangeVehicle
         End Try
     End Sub
 
+    ' The current unit, the rest of the line's period and the filter lists.
+    Private Async Sub LoadFormData()
+        TextBox6.Text = frmContractlist.TextBox59.Text
+        DateTimePicker2.Value = frmContractlist.DateTimePicker3.Value
+        DateTimePicker4.Value = frmContractlist.DateTimePicker3.Value
+        Await FillFilters(ComboBox1, ComboBox2, ComboBox3, ComboBox4)
+    End Sub
+
     Private Async Function InitializeAppointmentsAsync() As Task
         Try
             Cursor = Cursors.WaitCursor
             Await FillResources1(SchedulerDataStorage1, 7)
-            ConfigureAppointmentMappings()
+            ConfigureAppointmentMappings(SchedulerDataStorage1)
             Dim eventList As CustomEventList = New CustomEventList()
             Await LoadAllEventsAsync(eventList)
             ' With no events the data source is left as it was, rather than being set to an empty
@@ -37,50 +45,6 @@ Partial Public Class frmChangeVehicle
             ShowError("InitializeAppointmentsAsync", ex)
         Finally
             Cursor = Cursors.Default
-        End Try
-    End Function
-
-    Private Async Function LoadAllEventsAsync(eventList As CustomEventList) As Task
-        Dim tasks As List(Of Task) = New List(Of Task)()
-
-        ' All five generators run at the same time and add into the same list. WhenAll waits for
-        ' every one, and the first failure is rethrown to the caller's handler.
-        tasks.Add(GenerateEvents(eventList))
-        tasks.Add(GenerateEventsOverDue(eventList))
-        tasks.Add(GenerateEventsBook(eventList))
-        tasks.Add(GenerateService(eventList))
-        tasks.Add(GenerateEventsReserved(eventList))
-
-        Await Task.WhenAll(tasks)
-    End Function
-
-    Private Async Function FillResourcesBase(storage As SchedulerDataStorage, url As String) As Task
-        Try
-            ' Storage and cache are cleared together so they stay in step. If the request fails
-            ' afterwards, both stay empty.
-            storage.Resources.Items.Clear()
-            resourceCache.Clear() ' Clear cache when resources are reset
-
-            Using client As HttpClient = CreateHttpClient()
-                Dim json As String = Await client.GetStringAsync(url)
-                Dim rsho As List(Of QclbkEQ) = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(json)
-                If rsho IsNot Nothing Then
-                    For Each item In rsho
-                        ' The same text is used as resource id and caption, e.g. serial "A12",
-                        ' brand "Ford", model "Transit" gives "A12 Ford Transit".
-                        Dim resourceName As String = $"{item.SerialNumber} {item.Brand} {item.Model}"
-                        Dim staff1 As Resource = storage.CreateResource(resourceName, resourceName)
-                        storage.Resources.Items.Add(staff1)
-                        ' A repeated name still adds a second resource, but the cache keeps only
-                        ' the first.
-                        If Not resourceCache.ContainsKey(resourceName) Then
-                            resourceCache.Add(resourceName, staff1)
-                        End If
-                    Next
-                End If
-            End Using
-        Catch ex As Exception
-            ShowError("FillResourcesBase", ex)
         End Try
     End Function
 

@@ -1,4 +1,5 @@
 Imports Newtonsoft.Json
+Imports System.Net.Http
 
 Partial Public Class Sscheduling
     Inherits Form
@@ -75,143 +76,34 @@ Partial Public Class Sscheduling
         End Try
     End Function
 
-    ''' <summary>
-    ''' Any failure here, including a failed request or bad JSON, is only logged, so this check then
-    ''' adds no conflict lines.
-    ''' </summary>
-    Private Async Function CheckOverDueConflicts(equipmentIdentifier As String, startTime As Date, endTime As Date) As Task(Of List(Of String))
-        Dim conflicts As New List(Of String)
+    ' Stores the chosen unit and period as a line of the opener's contract (frmBooking or frmBooking1)
+    ' and has the opener show it.
+    Private Async Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click, Button3.Click
+        If TextBox6.Text = "" Then
+            MessageBox.Show("Please choose the equipment in the schedule first", "Validation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
+        End If
         Try
-
-            Using client As New Http.HttpClient()
-                client.BaseAddress = New Uri(Module2.myUrl)
-                client.DefaultRequestHeaders.Accept.Clear()
-                client.DefaultRequestHeaders.Accept.Add(New Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
-
-                ' GetStringAsync throws on a non-success status, which lands in the Catch below.
-                Dim response As String = Await client.GetStringAsync("AgreementList/getAgreementListByOverDue")
-
-                Dim jsonResult As String = response
-                ' A JSON body of null gives Nothing here, which the next test skips.
-                Dim agreements As List(Of AgreementList) = JsonConvert.DeserializeObject(Of List(Of AgreementList))(jsonResult)
-
-                If agreements IsNot Nothing AndAlso agreements.Count > 0 Then
-                    For Each agreement In agreements
-                        Dim equipmentInfo As String = $"{agreement.VePlateNr} {agreement.VeBrand} {agreement.VeModel}"
-
-                        ' Equipment is matched by rebuilding "plate brand model" with single
-                        ' spaces, e.g. "AB-123 Ford Transit", so the identifier passed in must be
-                        ' built the same way or nothing matches.
-                        If equipmentInfo = equipmentIdentifier AndAlso agreement.ReturnDate.HasValue Then
-                            Dim overDueStart As Date = agreement.ReturnDate.Value
-                            ' An overdue item is taken to occupy the equipment from its due return
-                            ' until the current local time, so this window grows on every check.
-                            Dim overDueEnd As Date = Now
-
-                            If IsTimeOverlap(startTime, endTime, overDueStart, overDueEnd) Then
-                                ' DateDiff with "h" counts whole hours between the two times, e.g.
-                                ' due 08:00 and now 11:45 gives 3.
-                                Dim overdueHours As Integer = CInt(DateDiff("h", overDueStart, overDueEnd))
-                                Dim conflictInfo As String = $"• Overdue Contract {agreement.AgreementNr}: Should have returned at {overDueStart:yyyy-MM-dd HH:mm} (Currently {overdueHours} hours overdue) - Customer: {agreement.Fname} {agreement.Lname}"
-                                conflicts.Add(conflictInfo)
-                            End If
-                        End If
-                    Next
-                End If
+            Cursor = Cursors.WaitCursor
+            RateCalculations()
+            Dim startTime = DateTimePicker1.Value.Date + DateTimePicker3.Value.TimeOfDay, endTime = DateTimePicker2.Value.Date + DateTimePicker4.Value.TimeOfDay
+            If Await CheckTimeConflicts($"{TextBox6.Text} {TextBox4.Text} {TextBox5.Text}", startTime, endTime) Then Return
+            Dim opener As Object = Owner, nr = Owner.Controls.Find("TextBox2", True)(0).Text
+            Dim line = New With {.AgreementNr = nr, .VeClass = TextBox9.Text, .VeYear = TextBox8.Text, .VeBrand = TextBox4.Text, .VeModel = TextBox5.Text,
+                .VePlateNr = TextBox6.Text, .PickupDate = startTime, .ReturnDate = endTime, .Totaldays = CInt(TextBox23.Text),
+                .MonthRate = TextBox24.Text, .F2 = Val(TextBox13.Text), .WeekRate = TextBox3.Text, .F3 = Val(TextBox2.Text), .DailyRate = TextBox15.Text,
+                .F4 = Val(TextBox11.Text), .HourlyRate = TextBox14.Text, .F5 = Val(TextBox10.Text), .ChangesTotal = Val(TextBox16.Text),
+                .InvoiceTotal = Val(TextBox12.Text), .Status = "CheckOut", .ActionType = If(TypeOf Owner Is frmBooking1, "Booking", "Rental Now")}
+            Using client = CreateHttpClient()
+                Dim response = Await client.PostAsync("AgreementList/addAgreementList", New StringContent(JsonConvert.SerializeObject(line), System.Text.Encoding.UTF8, "application/json"))
+                response.EnsureSuccessStatusCode()
             End Using
+            Await opener.ShowItemlist(nr)
+            Close()
         Catch ex As Exception
-            Debug.WriteLine($"Error in CheckOverDueConflicts: {ex.Message}")
+            MessageBox.Show($"Error in Button4_Click: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Cursor = Cursors.Default
         End Try
-
-        Return conflicts
-    End Function
-
-    ''' <summary>
-    ''' Active rentals occupy the equipment from pickup to planned return; rows missing either date
-    ''' are skipped.
-    ''' </summary>
-    Private Async Function CheckRentalConflicts(equipmentIdentifier As String, startTime As Date, endTime As Date) As Task(Of List(Of String))
-        Dim conflicts As New List(Of String)
-
-        Try
-            Using client As New Http.HttpClient()
-                client.BaseAddress = New Uri(Module2.myUrl)
-                client.DefaultRequestHeaders.Accept.Clear()
-                client.DefaultRequestHeaders.Accept.Add(New Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
-
-                Dim response = Await client.GetStringAsync("AgreementList/getAgreementListByRentNow")
-                Dim result As String = response
-                Dim agreements As List(Of AgreementList) = JsonConvert.DeserializeObject(Of List(Of AgreementList))(result)
-
-                If agreements IsNot Nothing AndAlso agreements.Count > 0 Then
-                    For Each agreement In agreements
-                        Dim equipmentInfo As String = $"{agreement.VePlateNr} {agreement.VeBrand} {agreement.VeModel}"
-
-                        ' Check if this rental uses our selected equipment
-                        If equipmentInfo = equipmentIdentifier _
-                    AndAlso agreement.PickupDate.HasValue _
-                    AndAlso agreement.ReturnDate.HasValue Then
-
-                            If IsTimeOverlap(startTime, endTime,
-                                    agreement.PickupDate.Value,
-                                    agreement.ReturnDate.Value) Then
-
-                                Dim conflictInfo As String = $"• Active Rental Contract {agreement.AgreementNr}: {agreement.PickupDate.Value:yyyy-MM-dd HH:mm} to {agreement.ReturnDate.Value:yyyy-MM-dd HH:mm} (Customer: {agreement.Fname} {agreement.Lname})"
-                                conflicts.Add(conflictInfo)
-                            End If
-                        End If
-                    Next
-                End If
-            End Using
-
-        Catch ex As Exception
-            Debug.WriteLine($"Error in CheckRentalConflicts: {ex.Message}")
-        End Try
-
-        Return conflicts
-    End Function
-
-    ''' <summary>
-    ''' Bookings use the same pickup-to-return window as active rentals, and are skipped when either
-    ''' date is missing.
-    ''' </summary>
-    Private Async Function CheckBookingConflicts(equipmentIdentifier As String, startTime As Date, endTime As Date) As Task(Of List(Of String))
-        Dim conflicts As New List(Of String)
-        Try
-
-            Using client As New Http.HttpClient()
-                client.BaseAddress = New Uri(Module2.myUrl)
-                client.DefaultRequestHeaders.Accept.Clear()
-                client.DefaultRequestHeaders.Accept.Add(New Http.Headers.MediaTypeWithQualityHeaderValue("application/json"))
-
-                Dim response As String = Await client.GetStringAsync("AgreementList/getAgreementListByBook")
-
-                Dim jsonResult As String = response
-                Dim agreements As List(Of AgreementList) = JsonConvert.DeserializeObject(Of List(Of AgreementList))(jsonResult)
-
-                If agreements IsNot Nothing AndAlso agreements.Count > 0 Then
-                    For Each agreement In agreements
-                        Dim equipmentInfo As String = $"{agreement.VePlateNr} {agreement.VeBrand} {agreement.VeModel}"
-
-                        If equipmentInfo = equipmentIdentifier _
-                    AndAlso agreement.PickupDate.HasValue _
-                    AndAlso agreement.ReturnDate.HasValue Then
-
-                            If IsTimeOverlap(startTime, endTime,
-                                        agreement.PickupDate.Value, agreement.ReturnDate.Value) Then
-
-                                Dim conflictInfo As String = $"• Booking {agreement.AgreementNr}: {agreement.PickupDate.Value:yyyy-MM-dd HH:mm} to {agreement.ReturnDate.Value:yyyy-MM-dd HH:mm} (Customer: {agreement.Fname} {agreement.Lname})"
-                                conflicts.Add(conflictInfo)
-                            End If
-                        End If
-                    Next
-                End If
-            End Using
-        Catch ex As Exception
-            Debug.WriteLine($"Error in CheckBookingConflicts: {ex.Message}")
-        End Try
-
-        Return conflicts
-    End Function
-
+    End Sub
 End Class
