@@ -178,8 +178,8 @@ Partial Public Class Check_InNew
         Dim eth As Decimal = CSng(TextBox65.Text), renewal As Decimal = If(Label8.Text = "Yes", CSng(TextBox67.Text), 0)
         Await AgreementListCheckIn(TextBox53.Text, TextBox66.Text, eth, 0, "CheckIn", renewal, CSng(TextBox26.Text) + eth + renewal, Now)
         Await UpdatePaymentByCheckIn(TextBox2.Text, eth, renewal, eth + renewal)
-        If Label42.Text <> "" Then Await UpdateInByCheckIn(TextBox2.Text, CSng(TextBox61.Text) + eth, CSng(TextBox4.Text) + renewal, CSng(TextBox70.Text) + eth + renewal)
         Await RefreshFormData()
+        If Label42.Text <> "" Then Await UpdateInByCheckIn(TextBox2.Text, CSng(TextBox61.Text), CSng(TextBox4.Text), CSng(TextBox70.Text))
     End Sub
 
     Private Async Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
