@@ -1,7 +1,5 @@
-Imports System.Net.Http
 Imports DevComponents.DotNetBar
 Imports DevComponents.DotNetBar.Charts
-Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
 Partial Public Class frmDashboard
@@ -31,9 +29,7 @@ Partial Public Class frmDashboard
 
     Private Async Function GetList(Of T)(route As String) As Task(Of List(Of T))
         Try
-            Using client As New HttpClient With {.BaseAddress = New Uri(myUrl)}
-                Return JsonConvert.DeserializeObject(Of List(Of T))(Await client.GetStringAsync(route))
-            End Using
+            Return Await WebApi.GetList(Of T)(route)
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)
             Return New List(Of T)

@@ -35,7 +35,7 @@ Public Class Issue13
         For Each y In {("y1", "2011-01-03", 100), ("y1", "2011-01-04", 200), ("y2", "2011-02-15", 50), ("y3", "2011-05-20", 70), ("y4", "2011-05-20", 30)}
             Line(y.Item1, "S5", "M3", y.Item3, CDate(y.Item2), CDate(y.Item2).AddDays(1), "CheckIn", "Y")
         Next
-        fx.SendJson("POST", "Customer/addCustomer", New With {.CustomerNumber = Tag, .CustomerName = "Dash"})
+        fx.Server.Db.Add("cus", JObject.FromObject(New With {.CustomerNumber = Tag, .CustomerName = "Dash"}))
     End Sub
 
     Private Sub Unit(sn As String, location As String, type As String, model As String)
