@@ -25,7 +25,7 @@ Partial Public Class frmDashboard
 
     ' The last request for each chart; an answer that arrives after a later request is dropped.
     Private ReadOnly Asked As New Dictionary(Of ChartContainer, Object)
-    Private total, avail As Integer
+    Private total, avail As Integer?
 
     Private Async Function GetList(Of T)(route As String) As Task(Of List(Of T))
         Try
@@ -39,7 +39,7 @@ Partial Public Class frmDashboard
     ' Fills a filter box with "All" and the names in field of the records whose key field holds value.
     Private Async Sub Fill(box As ComboBox, route As String, field As String, Optional key As String = "", Optional value As String = "All")
         Dim f = Function(x As JObject, n As String) CStr(x.GetValue(n, StringComparison.OrdinalIgnoreCase))
-        Dim names = (From x In Await GetList(Of JObject)(route) Where value = "All" OrElse f(x, key) = value Select f(x, field)).Distinct().ToArray()
+        Dim names = (From x In Await GetList(Of JObject)(route) Where value = "All" OrElse f(x, key) = value Select f(x, field)).Distinct().Where(Function(n) n <> "").ToArray()
         box.Items.Clear()
         box.Items.Add("All")
         box.Items.AddRange(names)
@@ -121,7 +121,7 @@ Partial Public Class frmDashboard
     End Sub
 
     Private Sub ShowCars()
-        MetroTileItem1.Text = "Equipment: " & total & "<br/>Available: " & avail
+        If total.HasValue And avail.HasValue Then MetroTileItem1.Text = "Equipment: " & total & "<br/>Available: " & avail
     End Sub
 
     Private Sub AddSeriesNew(chart As PieChart)

@@ -185,30 +185,34 @@ Public Class Issue13
 
     <Fact>
     Sub ReturnSummaryExportsTodaysReturns()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Tag & ".xls")
-        fx.Ui(Sub()
-                  Dim r As New frmReturnSummary
-                  r.Show()
-                  AppFixture.WaitUntil(Function() r.DataGridView1.Rows.Count > 0)
-                  fx.Messages.Clear()
-                  Dim answer As New Timer With {.Interval = 50}
-                  AddHandler answer.Tick, Sub()
-                                              Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
-                                              If d Is Nothing Then Return
-                                              answer.Stop()
-                                              Dim dlg = d.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
-                                              Dim fld = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
-                                              fld("fileNameComboBox").Text = file
-                                              fld("openSaveButton").PerformClick()
-                                          End Sub
-                  answer.Start()
-                  r.Button1.PerformClick()
-                  Assert.Contains(fx.Messages, Function(m) m.EndsWith(file))
-                  Dim rows = IO.File.ReadAllLines(file)
-                  Assert.StartsWith("ID,Contract#,ActionType,", rows(0))
-                  Assert.Equal(r.DataGridView1.Rows.Count, rows.Length - 1)
-                  Assert.Contains(rows, Function(x) x.Contains("," & Tag & "ret,"))
-                  r.Close()
-              End Sub)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Tag & ".xls"), dir = Environment.CurrentDirectory
+        Try
+            fx.Ui(Sub()
+                      Dim r As New frmReturnSummary
+                      r.Show()
+                      AppFixture.WaitUntil(Function() r.DataGridView1.Rows.Count > 0)
+                      fx.Messages.Clear()
+                      Dim answer As New Timer With {.Interval = 50}
+                      AddHandler answer.Tick, Sub()
+                                                  Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
+                                                  If d Is Nothing Then Return
+                                                  answer.Stop()
+                                                  Dim dlg = d.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
+                                                  Dim fld = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
+                                                  fld("fileNameComboBox").Text = file
+                                                  fld("openSaveButton").PerformClick()
+                                              End Sub
+                      answer.Start()
+                      r.Button1.PerformClick()
+                      Assert.Contains(fx.Messages, Function(m) m.EndsWith(file))
+                      Dim rows = IO.File.ReadAllLines(file)
+                      Assert.StartsWith("ID,Contract#,ActionType,", rows(0))
+                      Assert.Equal(r.DataGridView1.Rows.Count, rows.Length - 1)
+                      Assert.Contains(rows, Function(x) x.Contains("," & Tag & "ret,"))
+                      r.Close()
+                  End Sub)
+        Finally
+            Environment.CurrentDirectory = dir
+        End Try
     End Sub
 End Class
