@@ -450,7 +450,7 @@
     ''' ID is stored like every other field; nothing here keeps it unique or stops it changing after
     ''' it is set.
     ''' </summary>
-    Public Property ID() As Object
+    <Newtonsoft.Json.JsonProperty("EmployeeId")> Public Property ID() As Object
         '用于将值赋给对象的属性
         '语法: X.ID = Form1
         Set(ByVal avForm As Object)

@@ -171,7 +171,7 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub Label47_Click(sender As Object, e As EventArgs)
+    Private Sub Label47_Click(sender As Object, e As EventArgs) Handles Label47.Click
 
 
         frmGYSLX.Show()
@@ -220,7 +220,7 @@ Partial Public Class Form2
     Private Sub Label86_MouseEnter(sender As Object, e As EventArgs)
         Label86.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
-    Private Sub PictureBox102_Click(sender As Object, e As EventArgs) Handles PictureBox102.Click
+    Private Sub PictureBox102_Click(sender As Object, e As EventArgs) Handles PictureBox102.Click, ButtonItem13.Click
         frmPower.MdiParent = frmMain
         frmPower.Show()
     End Sub
@@ -258,13 +258,17 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub PictureBox205_Click(sender As Object, e As EventArgs) Handles PictureBox205.Click
+    Private Sub PictureBox205_Click(sender As Object, e As EventArgs) Handles PictureBox205.Click, Label2.Click, PictureBox3.Click
         frmEquipment.MdiParent = frmMain
         frmEquipment.Show()
     End Sub
 
     Private Sub PictureBox205_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox205.MouseEnter
         PictureBox205.Cursor = System.Windows.Forms.Cursors.Hand
+    End Sub
+
+    Private Sub PictureBox3_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox3.MouseEnter
+        PictureBox3.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
     Private Sub PictureBox201_Click(sender As Object, e As EventArgs) Handles PictureBox201.Click
@@ -389,16 +393,16 @@ Partial Public Class Form2
         PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox212_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox212_Click(sender As Object, e As EventArgs) Handles PictureBox212.Click
         frmCusAllPrint.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem16_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem16_Click(sender As Object, e As EventArgs) Handles ButtonItem16.Click
         frmCusAllPrint.ShowDialog()
     End Sub
 
 
-    Private Sub PictureBox214_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox214_Click(sender As Object, e As EventArgs) Handles PictureBox214.Click
         frmDBPrint.Show()
     End Sub
 
@@ -416,51 +420,51 @@ Partial Public Class Form2
 
 
 
-    Private Sub PictureBox213_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox213_Click(sender As Object, e As EventArgs) Handles PictureBox213.Click
         frmVehicleAllPrint.ShowDialog()
     End Sub
 
-    Private Sub PictureBox44_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox44_Click(sender As Object, e As EventArgs) Handles PictureBox44.Click
         frmExpensesPrint.ShowDialog()
     End Sub
 
-    Private Sub PictureBox211_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox211_Click(sender As Object, e As EventArgs) Handles PictureBox211.Click
         frmRentalsByDatePrint.ShowDialog()
     End Sub
 
-    Private Sub PictureBox210_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox210_Click(sender As Object, e As EventArgs) Handles PictureBox210.Click
         frmRentalsByVehiclePrint.ShowDialog()
     End Sub
 
-    Private Sub PictureBox209_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox209_Click(sender As Object, e As EventArgs) Handles PictureBox209.Click
         frmRentalsGroupByCustomerPrint.ShowDialog()
     End Sub
 
-    Private Sub PictureBox122_Click_1(sender As Object, e As EventArgs)
+    Private Sub PictureBox122_Click_1(sender As Object, e As EventArgs) Handles PictureBox122.Click
         frmInvoiceByDatePrint.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem15_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem15_Click(sender As Object, e As EventArgs) Handles ButtonItem15.Click
         frmVehicleAllPrint.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem17_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem17_Click(sender As Object, e As EventArgs) Handles ButtonItem17.Click
         frmExpensesPrint.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem18_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem18_Click(sender As Object, e As EventArgs) Handles ButtonItem18.Click
         frmRentalsByDatePrint.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem19_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem19_Click(sender As Object, e As EventArgs) Handles ButtonItem19.Click
         frmRentalsByVehiclePrint.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem20_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem20_Click(sender As Object, e As EventArgs) Handles ButtonItem20.Click
         frmRentalsGroupByCustomerPrint.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem22_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem22_Click(sender As Object, e As EventArgs) Handles ButtonItem22.Click
         frmInvoiceByDatePrint.ShowDialog()
     End Sub
 
@@ -468,7 +472,7 @@ Partial Public Class Form2
         PictureBox102.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox106_Click(sender As Object, e As EventArgs) Handles PictureBox106.Click
+    Private Sub PictureBox106_Click(sender As Object, e As EventArgs) Handles PictureBox106.Click, ButtonItem14.Click
         ' frmPassword is modal, so the rest of the application cannot take input until it closes.
         frmPassword.ShowDialog()
     End Sub
@@ -490,7 +494,7 @@ Partial Public Class Form2
         frmInvoiceShow.Show()
     End Sub
 
-    Private Sub ButtonItem25_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem25_Click(sender As Object, e As EventArgs) Handles ButtonItem25.Click
         frmInvoiceShow.MdiParent = frmMain
         frmInvoiceShow.Show()
     End Sub
@@ -500,7 +504,7 @@ Partial Public Class Form2
         frmPaymentsList.Show()
     End Sub
 
-    Private Sub ButtonItem23_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem23_Click(sender As Object, e As EventArgs) Handles ButtonItem23.Click
         frmPaymentsList.MdiParent = frmMain
         frmPaymentsList.Show()
     End Sub
@@ -513,50 +517,50 @@ Partial Public Class Form2
         PictureBox216.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox212_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox212_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox212.MouseEnter
         PictureBox212.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox213_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox213_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox213.MouseEnter
         PictureBox213.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox44_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox44_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox44.MouseEnter
         PictureBox44.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox211_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox211_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox211.MouseEnter
         PictureBox211.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox210_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox210_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox210.MouseEnter
         PictureBox210.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox209_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox209_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox209.MouseEnter
         PictureBox209.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox122_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox122_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox122.MouseEnter
         PictureBox122.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox208_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox208_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox208.MouseEnter
         PictureBox208.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox214_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub PictureBox214_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox214.MouseEnter
         PictureBox214.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
 
 
-    Private Sub bDrafts_Click(sender As Object, e As EventArgs)
+    Private Sub bDrafts_Click(sender As Object, e As EventArgs) Handles bDrafts.Click
         frmEquipment.MdiParent = frmMain
         frmEquipment.Show()
     End Sub
 
-    Private Sub bOutbox_Click(sender As Object, e As EventArgs)
+    Private Sub bOutbox_Click(sender As Object, e As EventArgs) Handles bOutbox.Click
         Form7.ShowDialog()
     End Sub
 
@@ -564,17 +568,17 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub bJournal_Click(sender As Object, e As EventArgs)
+    Private Sub bJournal_Click(sender As Object, e As EventArgs) Handles bJournal.Click
         frmOtherFee.MdiParent = frmMain
         frmOtherFee.Show()
     End Sub
 
-    Private Sub bUpdate_Click(sender As Object, e As EventArgs)
+    Private Sub bUpdate_Click(sender As Object, e As EventArgs) Handles bUpdate.Click
         frmCLZT.MdiParent = frmMain
         frmCLZT.Show()
     End Sub
 
-    Private Sub bInbox_Click(sender As Object, e As EventArgs)
+    Private Sub bInbox_Click(sender As Object, e As EventArgs) Handles bInbox.Click
         frmCus.MdiParent = frmMain
         frmCus.Show()
     End Sub
@@ -582,18 +586,18 @@ Partial Public Class Form2
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
     End Sub
 
-    Private Sub ButtonItem3_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem3_Click(sender As Object, e As EventArgs) Handles ButtonItem3.Click
         frmContractlist.MdiParent = frmMain
         frmContractlist.Show()
 
     End Sub
 
-    Private Sub ButtonItem5_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem5_Click(sender As Object, e As EventArgs) Handles ButtonItem5.Click
         frmEmployee.MdiParent = frmMain
         frmEmployee.Show()
     End Sub
 
-    Private Sub ButtonItem4_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem4_Click(sender As Object, e As EventArgs) Handles ButtonItem4.Click
         frmCompanyInf.Show()
 
     End Sub
@@ -602,15 +606,15 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub ButtonItem7_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem7_Click(sender As Object, e As EventArgs) Handles ButtonItem7.Click
         frmCLSZ.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem6_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem6_Click(sender As Object, e As EventArgs) Handles ButtonItem6.Click
         frmCCLX.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem8_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem8_Click(sender As Object, e As EventArgs) Handles ButtonItem8.Click
         General_Options.ShowDialog()
     End Sub
 End Class
