@@ -1,18 +1,62 @@
+Imports System.Net.Http
+Imports System.Text
+Imports Newtonsoft.Json
+
 Partial Friend Class frmPower
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' With no Handles clause, this runs on Load only if attached with AddHandler.
-    ''' </summary>
-    Private Sub frmPower_Load(sender As Object, e As EventArgs)
+    Private Async Sub frmPower_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            Dim client As New HttpClient()
+            client.BaseAddress = New Uri(myUrl)
+            Dim data = Await client.GetStringAsync("Employee/getemployeelist")
+            EmployeeBindingSource.DataSource = JsonConvert.DeserializeObject(Of List(Of Employee))(data)
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
+    End Sub
 
+    ' CheckBoxN stands for permission id N.
+    Private Function Box(i As Integer) As CheckBox
+        Return GetType(frmPower).GetProperty("CheckBox" & i, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Me)
+    End Function
+
+    Private Sub EmployeeBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles EmployeeBindingSource.CurrentChanged
+        Dim emp As Employee = EmployeeBindingSource.Current
+        If emp Is Nothing Then Return
+        ToolStripTextBox2.Text = emp.UserN & ""
+        ToolStripTextBox3.Text = emp.Password & ""
+        For i = 1 To 238
+            Box(i).Checked = InStr(emp.Powers & "", "," & i & ",") > 0
+        Next
     End Sub
 
     ''' <summary>
     ''' ToolStripButton9 must be a WithEvents field of this class. Renaming or removing that control
     ''' stops this Handles clause from compiling.
     ''' </summary>
-    Private Sub ToolStripButton9_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton9.Click
-
+    Private Async Sub ToolStripButton9_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton9.Click
+        Dim emp As Employee = EmployeeBindingSource.Current
+        If emp Is Nothing Then Return
+        emp.UserN = ToolStripTextBox2.Text
+        emp.Password = ToolStripTextBox3.Text
+        emp.Powers = ","
+        For i = 1 To 238
+            If Box(i).Checked Then emp.Powers &= i & ","
+        Next
+        Try
+            Dim content As New StringContent(JsonConvert.SerializeObject(emp), Encoding.UTF8, "application/json")
+            Dim client As New HttpClient()
+            client.BaseAddress = New Uri(myUrl)
+            Dim response = Await client.PutAsync($"Employee/updateEmployee{emp.ID}", content)
+            If response.IsSuccessStatusCode Then
+                EmployeeBindingSource.ResetCurrentItem()
+                MessageBox.Show("Saved.", "Message")
+            Else
+                MessageBox.Show("Error: " & CInt(response.StatusCode))
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Sub
 End Class

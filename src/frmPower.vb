@@ -5,8 +5,8 @@ Partial Class frmPower
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs)
-
+    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+        Close()
     End Sub
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs)
