@@ -241,9 +241,8 @@ Public Class frmMain
                 e.Cancel = True
             Else
 
-                ' Closing and disposing happen only after the user confirms.
+                ' Closing happens only after the user confirms.
                 LoginForm.Close()
-                Dispose()
             End If
 
         Catch err As DBConcurrencyException
@@ -429,8 +428,6 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        LoginForm.Dispose()
-        Call Dispose()
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
