@@ -345,12 +345,10 @@ Partial Class frmPower
         Me.ToolStripButton9.Text = "Save"
         Me.ToolStripButton2.Name = "ToolStripButton2"
         Me.ToolStripButton2.Text = "Close"
-        Me.ToolStripTextBox2.AutoSize = False
         Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
-        Me.ToolStripTextBox2.Size = New Size(120, 25)
-        Me.ToolStripTextBox3.AutoSize = False
+        Me.ToolStripTextBox2.TextBox.MinimumSize = New Size(120, 0)
         Me.ToolStripTextBox3.Name = "ToolStripTextBox3"
-        Me.ToolStripTextBox3.Size = New Size(120, 25)
+        Me.ToolStripTextBox3.TextBox.MinimumSize = New Size(120, 0)
         '
         'HYBindingNavigator
         '
