@@ -45,7 +45,7 @@ Partial Friend Class frmPower
             If Box(i).Checked Then emp.Powers &= i & ","
         Next
         Try
-            Dim content As New StringContent(JsonConvert.SerializeObject(emp, New JsonSerializerSettings With {.NullValueHandling = NullValueHandling.Ignore}), Encoding.UTF8, "application/json")
+            Dim content As New StringContent(JsonConvert.SerializeObject(emp), Encoding.UTF8, "application/json")
             Dim client As New HttpClient()
             client.BaseAddress = New Uri(myUrl)
             Dim response = Await client.PutAsync($"Employee/updateEmployee{emp.ID}", content)

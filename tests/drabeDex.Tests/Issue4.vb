@@ -38,7 +38,7 @@ Public Class Issue4
 
     <Fact>
     Public Sub WrongOrEmptyEntryIsRefused()
-        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = "Issue4 No Login"})
+        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = "Issue4 No Login", .Birthday = Today, .PyTime = Today})
         fx.Ui(Sub()
                   For Each entry In {({"admin", "wrong"}), ({"", ""})}
                       Assert.Null(LogIn(fx, entry(0), entry(1)))

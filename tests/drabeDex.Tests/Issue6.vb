@@ -65,7 +65,7 @@ Public Class Issue6
     <Fact>
     Public Sub PermissionGrantedAndRevokedInFrmPowerDecidesTheMenuAtLogin()
         Dim user = "u" & Guid.NewGuid().ToString("N").Substring(0, 8), name = "Issue6 " & user
-        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = name})
+        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = name, .Birthday = Today, .PyTime = Today})
         fx.Ui(Sub()
                   SavePowers(name, user, True, True)
                   Dim m = Issue4.LogIn(fx, user, "pw")
@@ -84,7 +84,7 @@ Public Class Issue6
     <Fact>
     Public Sub FrmEmployeeAndFrmPowerEditOneRecordWithoutLosingTheOtherFields()
         Dim user = "u" & Guid.NewGuid().ToString("N").Substring(0, 8), name = "Issue6 " & user
-        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = name, .Gender = "Female", .Birthday = New Date(1990, 5, 6)})
+        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = name, .Gender = "Female", .Birthday = New Date(1990, 5, 6), .PyTime = Today})
         fx.Ui(Sub()
                   SavePowers(name, user, True, False)
                   MyProject.Forms.LoginForm.Label5.Text = ",148,"
