@@ -1,0 +1,56 @@
+Imports System.Net.Http
+Imports Newtonsoft.Json
+Imports Newtonsoft.Json.Linq
+
+' Shared by the customer and equipment forms: requests to the web API at myUrl and the binding of a form's boxes to its record.
+Module WebApi
+    Async Function Send(verb As String, route As String, Optional body As Object = Nothing) As Task(Of String)
+        Using client As New HttpClient With {.BaseAddress = New Uri(myUrl)}
+            Dim request As New HttpRequestMessage(New HttpMethod(verb), route)
+            If body IsNot Nothing Then request.Content = New StringContent(JsonConvert.SerializeObject(body), Text.Encoding.UTF8, "application/json")
+            Dim response = Await client.SendAsync(request)
+            If Not response.IsSuccessStatusCode Then Throw New HttpRequestException(CInt(response.StatusCode))
+            Return Await response.Content.ReadAsStringAsync()
+        End Using
+    End Function
+
+    Async Function GetList(Of T)(route As String) As Task(Of List(Of T))
+        Return JsonConvert.DeserializeObject(Of List(Of T))(Await Send("GET", route))
+    End Function
+
+    ' Fills a ComboBox or ListBox with one field of each record of a list route.
+    Async Sub Fill(box As Object, route As String, field As String)
+        Try
+            Dim list = JArray.Parse(Await Send("GET", route))
+            box.Items.Clear()
+            For Each x As JObject In list
+                box.Items.Add(CStr(x.GetValue(field, StringComparison.OrdinalIgnoreCase)))
+            Next
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
+    End Sub
+
+    ' Binds each box to its field of the current record, or (bound False) unbinds and empties them for a new entry.
+    ' The grid's columns take the captions of the boxes' labels.
+    Sub Bind(bs As BindingSource, grid As DataGridView, boxes As Control(), fields As String(), labels As Control(), Optional bound As Boolean = True)
+        For i = 0 To boxes.Length - 1
+            boxes(i).DataBindings.Clear()
+            If bound Then boxes(i).DataBindings.Add("Text", bs, fields(i), True) Else boxes(i).Text = ""
+        Next
+        grid.DataSource = bs
+        For Each col As DataGridViewColumn In grid.Columns
+            Dim i = Array.FindIndex(fields, Function(f) String.Equals(f, col.DataPropertyName, StringComparison.OrdinalIgnoreCase))
+            If i >= 0 Then col.HeaderText = labels(i).Text
+        Next
+    End Sub
+
+    ' The boxes' values as a record to send: dates from the pickers, text from the rest.
+    Function Record(boxes As Control(), fields As String()) As Dictionary(Of String, Object)
+        Dim r As New Dictionary(Of String, Object)
+        For i = 0 To boxes.Length - 1
+            r(fields(i)) = If(TypeOf boxes(i) Is DateTimePicker, CType(boxes(i), DateTimePicker).Value, boxes(i).Text)
+        Next
+        Return r
+    End Function
+End Module
