@@ -32,16 +32,17 @@ Module WebApi
     End Sub
 
     ' Binds each box to its field of the current record, or (bound False) unbinds and empties them for a new entry.
-    ' The grid's columns take the captions of the boxes' labels.
+    ' The grid shows the boxes' fields under the captions of their labels.
     Sub Bind(bs As BindingSource, grid As DataGridView, boxes As Control(), fields As String(), labels As Control(), Optional bound As Boolean = True)
         For i = 0 To boxes.Length - 1
             boxes(i).DataBindings.Clear()
-            If bound Then boxes(i).DataBindings.Add("Text", bs, fields(i), True) Else boxes(i).Text = ""
+            If bound Then boxes(i).DataBindings.Add(If(TypeOf boxes(i) Is DateTimePicker, "Value", "Text"), bs, fields(i), True) Else boxes(i).Text = ""
         Next
         grid.DataSource = bs
         For Each col As DataGridViewColumn In grid.Columns
             Dim i = Array.FindIndex(fields, Function(f) String.Equals(f, col.DataPropertyName, StringComparison.OrdinalIgnoreCase))
-            If i >= 0 Then col.HeaderText = labels(i).Text
+            col.Visible = i >= 0
+            If col.Visible Then col.HeaderText = labels(i).Text
         Next
     End Sub
 

@@ -27,7 +27,7 @@ Partial Class frmCus
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripComboBox1 = New System.Windows.Forms.ToolStripComboBox()
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
@@ -115,7 +115,7 @@ Partial Class frmCus
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripButton8, Me.ToolStripTextBox1, Me.ToolStripButton5, Me.ToolStripButton9})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripButton8, Me.ToolStripComboBox1, Me.ToolStripButton5, Me.ToolStripButton9})
         Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         '
@@ -147,10 +147,10 @@ Partial Class frmCus
         Me.ToolStripButton8.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.ToolStripButton8.Name = "ToolStripButton8"
         '
-        'ToolStripTextBox1
+        'ToolStripComboBox1
         '
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(160, 48)
-        Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
+        Me.ToolStripComboBox1.Size = New System.Drawing.Size(160, 25)
+        Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         '
         'ToolStripButton5
         '
@@ -406,7 +406,7 @@ Partial Class frmCus
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource

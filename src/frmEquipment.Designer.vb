@@ -28,7 +28,7 @@ Partial Class frmEquipment
         Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripComboBox1 = New System.Windows.Forms.ToolStripComboBox()
-        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripComboBox2 = New System.Windows.Forms.ToolStripComboBox()
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
@@ -94,7 +94,7 @@ Partial Class frmEquipment
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton8, Me.ToolStripLabel1, Me.ToolStripComboBox1, Me.ToolStripTextBox1, Me.ToolStripButton5, Me.ToolStripButton9})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton8, Me.ToolStripLabel1, Me.ToolStripComboBox1, Me.ToolStripComboBox2, Me.ToolStripButton5, Me.ToolStripButton9})
         Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         '
@@ -131,10 +131,10 @@ Partial Class frmEquipment
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(160, 48)
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         '
-        'ToolStripTextBox1
+        'ToolStripComboBox2
         '
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(160, 48)
-        Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
+        Me.ToolStripComboBox2.Size = New System.Drawing.Size(160, 25)
+        Me.ToolStripComboBox2.Name = "ToolStripComboBox2"
         '
         'ToolStripButton5
         '
@@ -243,6 +243,7 @@ Partial Class frmEquipment
         '
         Me.DateTimePicker1.Location = New System.Drawing.Point(844, 14)
         Me.DateTimePicker1.Size = New System.Drawing.Size(200, 23)
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Name = "DateTimePicker1"
         '
         'Label8
@@ -256,6 +257,7 @@ Partial Class frmEquipment
         '
         Me.DateTimePicker2.Location = New System.Drawing.Point(844, 48)
         Me.DateTimePicker2.Size = New System.Drawing.Size(200, 23)
+        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker2.Name = "DateTimePicker2"
         '
         'Label9
@@ -317,7 +319,7 @@ Partial Class frmEquipment
     Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripComboBox2 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource

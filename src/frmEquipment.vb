@@ -49,7 +49,7 @@ Public Class frmEquipment
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
         Dim i = ToolStripComboBox1.SelectedIndex
-        ShowEQ("QCLBK/" & Filters(i) & If(i > 0, ToolStripTextBox1.Text, ""))
+        ShowEQ("QCLBK/" & Filters(i) & If(i > 0, ToolStripComboBox2.Text, ""))
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click

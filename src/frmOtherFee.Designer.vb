@@ -73,6 +73,7 @@ Partial Class frmOtherFee
         '
         Me.DateTimePicker1.Location = New System.Drawing.Point(112, 14)
         Me.DateTimePicker1.Size = New System.Drawing.Size(200, 23)
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Name = "DateTimePicker1"
         '
         'Label2
