@@ -44,6 +44,7 @@ Public Class Issue7
 
     <Fact>
     Public Sub EmptySearchFindsNothingAndSaysSo()
+        fx.SendJson("POST", "Customer/addCustomer", New With {.customerNumber = "E7", .customerName = "Edith Empty7"})
         fx.Ui(Sub()
                   fx.Messages.Clear()
                   Dim s As New frmCusSe
@@ -52,6 +53,7 @@ Public Class Issue7
                   AppFixture.WaitUntil(Function() fx.Messages.Count > 0)
                   Assert.Contains("No customer found", fx.Messages(0))
                   Assert.Equal(0, s.BindingSource1.Count)
+                  s.Close()
               End Sub)
     End Sub
 
@@ -84,7 +86,7 @@ Public Class Issue7
                   f.UploadPicture(file)
                   AppFixture.WaitUntil(Function() f.PictureBox1.Image.Width = 7)
                   f.Command1.PerformClick()
-                  AppFixture.WaitUntil(Function() Not f.Command1.Visible)
+                  AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text3.Text <> "")
                   f.ToolStripComboBox1.Text = "Turing7"
                   f.ToolStripButton5.PerformClick()
                   AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text2.Text = "Alan Turing7")
@@ -117,7 +119,7 @@ Public Class Issue7
                   f.Text1.Text = "SN-7-1"
                   f.ComboBox4.Text = "Main Street Shop"
                   f.Command1.PerformClick()
-                  AppFixture.WaitUntil(Function() Not f.Command1.Visible)
+                  AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text2.Text <> "")
                   f.ToolStripComboBox1.SelectedIndex = 1
                   f.ToolStripComboBox2.Text = "Brand7"
                   f.ToolStripButton5.PerformClick()
@@ -138,8 +140,9 @@ Public Class Issue7
                   f.Text2.Text = "85.5"
                   f.Button1.PerformClick()
                   AppFixture.WaitUntil(Function() f.BindingSource1.List.Cast(Of frmOtherFee.OtherFee).Any(Function(x) x.Descri = "Oil change 7"))
-                  Dim fee = f.BindingSource1.List.Cast(Of frmOtherFee.OtherFee).First(Function(x) x.Descri = "Oil change 7")
-                  Assert.Equal({"CAT-0001", "85.5"}, {fee.SerialNumber, CStr(fee.Amount)})
+                  Dim fee = fx.GetJson("OtherFee/getOtherFeelist").Children().First(Function(x) CStr(x("descri")) = "Oil change 7")
+                  Assert.Equal({"CAT-0001", "85.5"}, {CStr(fee("serialNumber")), CStr(fee("amount"))})
+                  Assert.Equal(Newtonsoft.Json.Linq.JTokenType.Float, fee("amount").Type)
                   Assert.Equal("", f.Text1.Text)
                   f.Close()
               End Sub)
@@ -160,6 +163,7 @@ Public Class Issue7
                   AppFixture.WaitUntil(Function() fx.Messages.Count >= 2)
                   Assert.Contains("Please choose a customer", fx.Messages(0))
                   Assert.Contains("Amount", fx.Messages(1))
+                  s.Close()
                   f.Close()
               End Sub)
     End Sub
