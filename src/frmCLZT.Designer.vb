@@ -19,41 +19,29 @@ Partial Class frmCLZT
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ListBox1 = New System.Windows.Forms.ListBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ListBox1 = New ListBox()
+        Me.Button1 = New Button()
+        Me.Button2 = New Button()
         Me.SuspendLayout()
-        '
-        'ListBox1
-        '
-        Me.ListBox1.Location = New System.Drawing.Point(12, 12)
-        Me.ListBox1.Size = New System.Drawing.Size(260, 199)
+        Me.ListBox1.Location = New Point(12, 12)
+        Me.ListBox1.Size = New Size(260, 199)
         Me.ListBox1.Name = "ListBox1"
-        '
-        'Button1
-        '
-        Me.Button1.Location = New System.Drawing.Point(285, 12)
-        Me.Button1.Size = New System.Drawing.Size(93, 27)
+        Me.Button1.Location = New Point(285, 12)
+        Me.Button1.Size = New Size(93, 27)
         Me.Button1.Text = "New"
         Me.Button1.Name = "Button1"
-        '
-        'Button2
-        '
-        Me.Button2.Location = New System.Drawing.Point(285, 46)
-        Me.Button2.Size = New System.Drawing.Size(93, 27)
+        Me.Button2.Location = New Point(285, 46)
+        Me.Button2.Size = New Size(93, 27)
         Me.Button2.Text = "Delete"
         Me.Button2.Name = "Button2"
-        '
-        'frmCLZT
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(390, 225)
+        Me.ClientSize = New Size(390, 225)
         Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.FormBorderStyle = FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmCLZT"
         Me.Text = "Status Settings"
@@ -62,7 +50,7 @@ Partial Class frmCLZT
 
     End Sub
 
-    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
 End Class

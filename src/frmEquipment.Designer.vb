@@ -20,56 +20,50 @@ Partial Class frmEquipment
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
-        Me.ToolStripComboBox1 = New System.Windows.Forms.ToolStripComboBox()
-        Me.ToolStripComboBox2 = New System.Windows.Forms.ToolStripComboBox()
-        Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
-        Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Text2 = New System.Windows.Forms.TextBox()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
-        Me.Label4 = New System.Windows.Forms.Label()
-        Me.ComboBox3 = New System.Windows.Forms.ComboBox()
-        Me.Label5 = New System.Windows.Forms.Label()
-        Me.Text1 = New System.Windows.Forms.TextBox()
-        Me.Label6 = New System.Windows.Forms.Label()
-        Me.ComboBox4 = New System.Windows.Forms.ComboBox()
-        Me.Label7 = New System.Windows.Forms.Label()
-        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
-        Me.Label8 = New System.Windows.Forms.Label()
-        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
-        Me.Label9 = New System.Windows.Forms.Label()
-        Me.Text3 = New System.Windows.Forms.TextBox()
-        Me.Command1 = New System.Windows.Forms.Button()
-        Me.Command2 = New System.Windows.Forms.Button()
+        Me.DataGridView1 = New DataGridView()
+        Me.Panel1 = New Panel()
+        Me.ToolStrip1 = New ToolStrip()
+        Me.ToolStripButton1 = New ToolStripButton()
+        Me.ToolStripButton2 = New ToolStripButton()
+        Me.ToolStripButton8 = New ToolStripButton()
+        Me.ToolStripLabel1 = New ToolStripLabel()
+        Me.ToolStripComboBox1 = New ToolStripComboBox()
+        Me.ToolStripComboBox2 = New ToolStripComboBox()
+        Me.ToolStripButton5 = New ToolStripButton()
+        Me.ToolStripButton9 = New ToolStripButton()
+        Me.BindingSource1 = New BindingSource(Me.components)
+        Me.Label1 = New Label()
+        Me.Text1 = New TextBox()
+        Me.Label2 = New Label()
+        Me.ComboBox1 = New ComboBox()
+        Me.Label3 = New Label()
+        Me.ComboBox2 = New ComboBox()
+        Me.Label4 = New Label()
+        Me.ComboBox3 = New ComboBox()
+        Me.Label5 = New Label()
+        Me.Text2 = New TextBox()
+        Me.Label6 = New Label()
+        Me.ComboBox4 = New ComboBox()
+        Me.Label7 = New Label()
+        Me.DateTimePicker1 = New DateTimePicker()
+        Me.Label8 = New Label()
+        Me.DateTimePicker2 = New DateTimePicker()
+        Me.Label9 = New Label()
+        Me.Text3 = New TextBox()
+        Me.Command1 = New Button()
+        Me.Command2 = New Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DataGridView1
-        '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
-        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Dock = DockStyle.Fill
         Me.DataGridView1.Name = "DataGridView1"
-        '
-        'Panel1
-        '
         Me.Panel1.Controls.Add(Me.Label1)
-        Me.Panel1.Controls.Add(Me.Text2)
+        Me.Panel1.Controls.Add(Me.Text1)
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.ComboBox1)
         Me.Panel1.Controls.Add(Me.Label3)
@@ -77,7 +71,7 @@ Partial Class frmEquipment
         Me.Panel1.Controls.Add(Me.Label4)
         Me.Panel1.Controls.Add(Me.ComboBox3)
         Me.Panel1.Controls.Add(Me.Label5)
-        Me.Panel1.Controls.Add(Me.Text1)
+        Me.Panel1.Controls.Add(Me.Text2)
         Me.Panel1.Controls.Add(Me.Label6)
         Me.Panel1.Controls.Add(Me.ComboBox4)
         Me.Panel1.Controls.Add(Me.Label7)
@@ -88,212 +82,119 @@ Partial Class frmEquipment
         Me.Panel1.Controls.Add(Me.Text3)
         Me.Panel1.Controls.Add(Me.Command1)
         Me.Panel1.Controls.Add(Me.Command2)
-        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Panel1.Size = New System.Drawing.Size(100, 160)
+        Me.Panel1.Dock = DockStyle.Top
+        Me.Panel1.Size = New Size(100, 160)
         Me.Panel1.Name = "Panel1"
-        '
-        'ToolStrip1
-        '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton8, Me.ToolStripLabel1, Me.ToolStripComboBox1, Me.ToolStripComboBox2, Me.ToolStripButton5, Me.ToolStripButton9})
-        Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.ToolStrip1.Items.AddRange(New ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton8, Me.ToolStripLabel1, Me.ToolStripComboBox1, Me.ToolStripComboBox2, Me.ToolStripButton5, Me.ToolStripButton9})
+        Me.ToolStrip1.ImageScalingSize = New Size(24, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
-        '
-        'ToolStripButton1
-        '
         Me.ToolStripButton1.Image = My.Resources.Resources.icons8_add_100
         Me.ToolStripButton1.Text = "New"
-        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.ToolStripButton1.TextImageRelation = TextImageRelation.ImageAboveText
         Me.ToolStripButton1.Name = "ToolStripButton1"
-        '
-        'ToolStripButton2
-        '
         Me.ToolStripButton2.Image = My.Resources.Resources.Mac_OS_X_Modern_Icon_59
         Me.ToolStripButton2.Text = "Modify"
-        Me.ToolStripButton2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.ToolStripButton2.TextImageRelation = TextImageRelation.ImageAboveText
         Me.ToolStripButton2.Name = "ToolStripButton2"
-        '
-        'ToolStripButton8
-        '
         Me.ToolStripButton8.Image = My.Resources.Resources.eTrash_empty
         Me.ToolStripButton8.Text = "Delete"
-        Me.ToolStripButton8.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.ToolStripButton8.TextImageRelation = TextImageRelation.ImageAboveText
         Me.ToolStripButton8.Name = "ToolStripButton8"
-        '
-        'ToolStripLabel1
-        '
         Me.ToolStripLabel1.Text = "Filter By"
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
-        '
-        'ToolStripComboBox1
-        '
-        Me.ToolStripComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ToolStripComboBox1.DropDownStyle = ComboBoxStyle.DropDownList
         Me.ToolStripComboBox1.Items.AddRange(New Object() {"All", "Brand", "Equipment Type", "Location", "SerialNumber Brand Model"})
-        Me.ToolStripComboBox1.Size = New System.Drawing.Size(160, 48)
+        Me.ToolStripComboBox1.Size = New Size(160, 48)
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
-        '
-        'ToolStripComboBox2
-        '
-        Me.ToolStripComboBox2.Size = New System.Drawing.Size(160, 25)
+        Me.ToolStripComboBox2.Size = New Size(160, 25)
         Me.ToolStripComboBox2.Name = "ToolStripComboBox2"
-        '
-        'ToolStripButton5
-        '
         Me.ToolStripButton5.Image = My.Resources.Resources.Sherlock
         Me.ToolStripButton5.Text = "Search"
-        Me.ToolStripButton5.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.ToolStripButton5.TextImageRelation = TextImageRelation.ImageAboveText
         Me.ToolStripButton5.Name = "ToolStripButton5"
-        '
-        'ToolStripButton9
-        '
         Me.ToolStripButton9.Image = My.Resources.Resources.appico
         Me.ToolStripButton9.Text = "Close"
-        Me.ToolStripButton9.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.ToolStripButton9.TextImageRelation = TextImageRelation.ImageAboveText
         Me.ToolStripButton9.Name = "ToolStripButton9"
-        '
-        'BindingSource1
-        '
-        '
-        'Label1
-        '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 17)
+        Me.Label1.Location = New Point(12, 17)
         Me.Label1.Text = "ID"
         Me.Label1.Name = "Label1"
-        '
-        'Text2
-        '
-        Me.Text2.Location = New System.Drawing.Point(144, 14)
-        Me.Text2.Size = New System.Drawing.Size(200, 23)
-        Me.Text2.ReadOnly = True
-        Me.Text2.Name = "Text2"
-        '
-        'Label2
-        '
+        Me.Text1.Location = New Point(144, 14)
+        Me.Text1.Size = New Size(200, 23)
+        Me.Text1.ReadOnly = True
+        Me.Text1.Name = "Text1"
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(12, 51)
+        Me.Label2.Location = New Point(12, 51)
         Me.Label2.Text = "Equipment Type"
         Me.Label2.Name = "Label2"
-        '
-        'ComboBox1
-        '
-        Me.ComboBox1.Location = New System.Drawing.Point(144, 48)
-        Me.ComboBox1.Size = New System.Drawing.Size(200, 23)
+        Me.ComboBox1.Location = New Point(144, 48)
+        Me.ComboBox1.Size = New Size(200, 23)
         Me.ComboBox1.Name = "ComboBox1"
-        '
-        'Label3
-        '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(12, 85)
+        Me.Label3.Location = New Point(12, 85)
         Me.Label3.Text = "Brand"
         Me.Label3.Name = "Label3"
-        '
-        'ComboBox2
-        '
-        Me.ComboBox2.Location = New System.Drawing.Point(144, 82)
-        Me.ComboBox2.Size = New System.Drawing.Size(200, 23)
+        Me.ComboBox2.Location = New Point(144, 82)
+        Me.ComboBox2.Size = New Size(200, 23)
         Me.ComboBox2.Name = "ComboBox2"
-        '
-        'Label4
-        '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(362, 17)
+        Me.Label4.Location = New Point(362, 17)
         Me.Label4.Text = "Model"
         Me.Label4.Name = "Label4"
-        '
-        'ComboBox3
-        '
-        Me.ComboBox3.Location = New System.Drawing.Point(494, 14)
-        Me.ComboBox3.Size = New System.Drawing.Size(200, 23)
+        Me.ComboBox3.Location = New Point(494, 14)
+        Me.ComboBox3.Size = New Size(200, 23)
         Me.ComboBox3.Name = "ComboBox3"
-        '
-        'Label5
-        '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(362, 51)
+        Me.Label5.Location = New Point(362, 51)
         Me.Label5.Text = "SerialNumber"
         Me.Label5.Name = "Label5"
-        '
-        'Text1
-        '
-        Me.Text1.Location = New System.Drawing.Point(494, 48)
-        Me.Text1.Size = New System.Drawing.Size(200, 23)
-        Me.Text1.Name = "Text1"
-        '
-        'Label6
-        '
+        Me.Text2.Location = New Point(494, 48)
+        Me.Text2.Size = New Size(200, 23)
+        Me.Text2.Name = "Text2"
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(362, 85)
+        Me.Label6.Location = New Point(362, 85)
         Me.Label6.Text = "Location"
         Me.Label6.Name = "Label6"
-        '
-        'ComboBox4
-        '
-        Me.ComboBox4.Location = New System.Drawing.Point(494, 82)
-        Me.ComboBox4.Size = New System.Drawing.Size(200, 23)
+        Me.ComboBox4.Location = New Point(494, 82)
+        Me.ComboBox4.Size = New Size(200, 23)
         Me.ComboBox4.Name = "ComboBox4"
-        '
-        'Label7
-        '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(712, 17)
+        Me.Label7.Location = New Point(712, 17)
         Me.Label7.Text = "Date of manufacture"
         Me.Label7.Name = "Label7"
-        '
-        'DateTimePicker1
-        '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(844, 14)
-        Me.DateTimePicker1.Size = New System.Drawing.Size(200, 23)
-        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.DateTimePicker1.Location = New Point(844, 14)
+        Me.DateTimePicker1.Size = New Size(200, 23)
+        Me.DateTimePicker1.Format = DateTimePickerFormat.Short
         Me.DateTimePicker1.Name = "DateTimePicker1"
-        '
-        'Label8
-        '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(712, 51)
+        Me.Label8.Location = New Point(712, 51)
         Me.Label8.Text = "Next maintenance"
         Me.Label8.Name = "Label8"
-        '
-        'DateTimePicker2
-        '
-        Me.DateTimePicker2.Location = New System.Drawing.Point(844, 48)
-        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 23)
-        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.DateTimePicker2.Location = New Point(844, 48)
+        Me.DateTimePicker2.Size = New Size(200, 23)
+        Me.DateTimePicker2.Format = DateTimePickerFormat.Short
         Me.DateTimePicker2.Name = "DateTimePicker2"
-        '
-        'Label9
-        '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(712, 85)
+        Me.Label9.Location = New Point(712, 85)
         Me.Label9.Text = "Note"
         Me.Label9.Name = "Label9"
-        '
-        'Text3
-        '
-        Me.Text3.Location = New System.Drawing.Point(844, 82)
-        Me.Text3.Size = New System.Drawing.Size(200, 23)
+        Me.Text3.Location = New Point(844, 82)
+        Me.Text3.Size = New Size(200, 23)
         Me.Text3.Name = "Text3"
-        '
-        'Command1
-        '
-        Me.Command1.Location = New System.Drawing.Point(806, 116)
-        Me.Command1.Size = New System.Drawing.Size(93, 27)
+        Me.Command1.Location = New Point(806, 116)
+        Me.Command1.Size = New Size(93, 27)
         Me.Command1.Text = "Save"
         Me.Command1.Visible = False
         Me.Command1.Name = "Command1"
-        '
-        'Command2
-        '
-        Me.Command2.Location = New System.Drawing.Point(906, 116)
-        Me.Command2.Size = New System.Drawing.Size(93, 27)
+        Me.Command2.Location = New Point(906, 116)
+        Me.Command2.Size = New Size(93, 27)
         Me.Command2.Text = "Cancel"
         Me.Command2.Visible = False
         Me.Command2.Name = "Command2"
-        '
-        'frmEquipment
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1060, 560)
+        Me.ClientSize = New Size(1060, 560)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.ToolStrip1)
@@ -311,36 +212,36 @@ Partial Class frmEquipment
 
     End Sub
 
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents ToolStripComboBox2 As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Text2 As System.Windows.Forms.TextBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Text1 As System.Windows.Forms.TextBox
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents Text3 As System.Windows.Forms.TextBox
-    Friend WithEvents Command1 As System.Windows.Forms.Button
-    Friend WithEvents Command2 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents ToolStripButton2 As ToolStripButton
+    Friend WithEvents ToolStripButton8 As ToolStripButton
+    Friend WithEvents ToolStripLabel1 As ToolStripLabel
+    Friend WithEvents ToolStripComboBox1 As ToolStripComboBox
+    Friend WithEvents ToolStripComboBox2 As ToolStripComboBox
+    Friend WithEvents ToolStripButton5 As ToolStripButton
+    Friend WithEvents ToolStripButton9 As ToolStripButton
+    Friend WithEvents BindingSource1 As BindingSource
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Text1 As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Text2 As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents ComboBox4 As ComboBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents Label8 As Label
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Text3 As TextBox
+    Friend WithEvents Command1 As Button
+    Friend WithEvents Command2 As Button
 End Class

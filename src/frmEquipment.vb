@@ -17,7 +17,7 @@ Public Class frmEquipment
     End Class
 
     Private Function Boxes() As Control()
-        Return {Text2, ComboBox1, ComboBox2, ComboBox3, Text1, ComboBox4, DateTimePicker1, DateTimePicker2, Text3}
+        Return {Text1, ComboBox1, ComboBox2, ComboBox3, Text2, ComboBox4, DateTimePicker1, DateTimePicker2, Text3}
     End Function
 
     Private Function Labels() As Control()
@@ -64,12 +64,12 @@ Public Class frmEquipment
     End Sub
 
     Private Async Sub Command1_Click(sender As Object, e As EventArgs) Handles Command1.Click
-        If Text1.Text = "" OrElse ComboBox2.Text = "" OrElse ComboBox3.Text = "" Then
+        If Text2.Text = "" OrElse ComboBox2.Text = "" OrElse ComboBox3.Text = "" Then
             MessageBox.Show("Please enter the SerialNumber, Brand and Model", "Message")
             Return
         End If
         Try
-            Await Send(If(adding, "POST", "PUT"), If(adding, "QCLBK/addQclbkEQ", "QCLBK/updateQclbkEQ" & Text2.Text), Record(Boxes, Fields))
+            Await Send(If(adding, "POST", "PUT"), If(adding, "QCLBK/addQclbkEQ", "QCLBK/updateQclbkEQ" & Text1.Text), Record(Boxes, Fields))
             Editing(False)
             ShowEQ("QCLBK/getQclbkEQlist")
         Catch ex As Exception
@@ -85,7 +85,7 @@ Public Class frmEquipment
     Private Async Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click
         If BindingSource1.Current Is Nothing Then Return
         Try
-            Await Send("DELETE", "QCLBK/deleteQclbkEQ" & Text2.Text)
+            Await Send("DELETE", "QCLBK/deleteQclbkEQ" & Text1.Text)
             ShowEQ("QCLBK/getQclbkEQlist")
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)

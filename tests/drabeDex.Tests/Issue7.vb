@@ -13,11 +13,11 @@ Public Class Issue7
         f.Show()
         AppFixture.WaitUntil(Function() f.DataGridView1.DataSource IsNot Nothing)
         f.ToolStripButton1.PerformClick()
-        f.Text2.Text = name
+        f.Text3.Text = name
         f.Text4.Text = "Engines Ltd"
         f.Text6.Text = "555-7007"
         f.Text7.Text = "ada@example.com"
-        f.Text8.Text = "1 Analytical Way"
+        f.Text13.Text = "1 Analytical Way"
         Return f
     End Function
 
@@ -25,7 +25,7 @@ Public Class Issue7
     Public Sub CustomerAddedInFrmCusIsFoundInFrmCusSeAndFillsBooking()
         fx.Ui(Sub()
                   Dim f = NewCustomer("Ada Lovelace7")
-                  Dim nr = f.Text1.Text
+                  Dim nr = f.Text2.Text
                   f.Command1.PerformClick()
                   AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.BindingSource1.Count > 0)
                   f.Close()
@@ -86,20 +86,20 @@ Public Class Issue7
                   f.UploadPicture(file)
                   AppFixture.WaitUntil(Function() f.PictureBox1.Image.Width = 7)
                   f.Command1.PerformClick()
-                  AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text3.Text <> "")
+                  AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text1.Text <> "")
                   f.ToolStripComboBox1.Text = "Turing7"
                   f.ToolStripButton5.PerformClick()
-                  AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text2.Text = "Alan Turing7")
-                  Dim id = f.Text3.Text
-                  Assert.StartsWith("avatar\", f.Text13.Text)
+                  AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text3.Text = "Alan Turing7")
+                  Dim id = f.Text1.Text
+                  Assert.StartsWith("avatar\", f.Text12.Text)
                   f.ToolStripButton2.PerformClick()
-                  f.Text2.Text = "Alan M. Turing7"
+                  f.Text3.Text = "Alan M. Turing7"
                   f.Command1.PerformClick()
                   AppFixture.WaitUntil(Function() Not f.Command1.Visible)
                   Dim stored = fx.GetJson("Customer/getCustomerByStr" & "Turing7")
                   Assert.Equal({id, "Alan M. Turing7"}, {CStr(stored(0)("cusId")), CStr(stored(0)("customerName"))})
                   f.ToolStripButton5.PerformClick()
-                  AppFixture.WaitUntil(Function() f.Text3.Text = id)
+                  AppFixture.WaitUntil(Function() f.Text1.Text = id)
                   f.ToolStripButton8.PerformClick()
                   AppFixture.WaitUntil(Function() fx.GetJson("Customer/getCustomerByStrTuring7").Count = 0)
                   f.Close()
@@ -116,14 +116,14 @@ Public Class Issue7
                   f.ComboBox1.Text = "Excavator"
                   f.ComboBox2.Text = "Brand7"
                   f.ComboBox3.Text = "M7"
-                  f.Text1.Text = "SN-7-1"
+                  f.Text2.Text = "SN-7-1"
                   f.ComboBox4.Text = "Main Street Shop"
                   f.Command1.PerformClick()
-                  AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text2.Text <> "")
+                  AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text1.Text <> "")
                   f.ToolStripComboBox1.SelectedIndex = 1
                   f.ToolStripComboBox2.Text = "Brand7"
                   f.ToolStripButton5.PerformClick()
-                  AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text1.Text = "SN-7-1")
+                  AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text2.Text = "SN-7-1")
                   Assert.Equal({"Excavator", "M7", "Main Street Shop"}, {f.ComboBox1.Text, f.ComboBox3.Text, f.ComboBox4.Text})
                   f.Close()
               End Sub)
