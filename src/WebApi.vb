@@ -1,29 +1,29 @@
 Imports System.Net.Http
+Imports System.Text
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
-' Shared by the customer and equipment forms: requests to the web API at myUrl and the binding of a form's boxes to its record.
 Module WebApi
-    Async Function Send(verb As String, route As String, Optional body As Object = Nothing) As Task(Of String)
-        Using client As New HttpClient With {.BaseAddress = New Uri(myUrl)}
-            Dim request As New HttpRequestMessage(New HttpMethod(verb), route)
-            If body IsNot Nothing Then request.Content = New StringContent(JsonConvert.SerializeObject(body), Text.Encoding.UTF8, "application/json")
-            Dim response = Await client.SendAsync(request)
-            If Not response.IsSuccessStatusCode Then Throw New HttpRequestException(CInt(response.StatusCode))
-            Return Await response.Content.ReadAsStringAsync()
+    Public Async Function GetList(Of T)(route As String) As Task(Of List(Of T))
+        Using client = CreateHttpClient()
+            Return JsonConvert.DeserializeObject(Of List(Of T))(Await client.GetStringAsync(route))
         End Using
     End Function
 
-    Async Function GetList(Of T)(route As String) As Task(Of List(Of T))
-        Return JsonConvert.DeserializeObject(Of List(Of T))(Await Send("GET", route))
+    Public Async Function Send(method As String, route As String, Optional body As Object = Nothing) As Task
+        Using client = CreateHttpClient(), request As New HttpRequestMessage(New HttpMethod(method), route)
+            If body IsNot Nothing Then request.Content = New StringContent(JsonConvert.SerializeObject(body), Encoding.UTF8, "application/json")
+            Dim response = Await client.SendAsync(request)
+            If Not response.IsSuccessStatusCode Then Throw New HttpRequestException(CInt(response.StatusCode).ToString())
+        End Using
     End Function
 
     ' Fills a ComboBox or ListBox with one field of each record of a list route.
     Async Sub Fill(box As Object, route As String, field As String)
         Try
-            Dim list = JArray.Parse(Await Send("GET", route))
+            Dim list = Await GetList(Of JObject)(route)
             box.Items.Clear()
-            For Each x As JObject In list
+            For Each x In list
                 box.Items.Add(CStr(x.GetValue(field, StringComparison.OrdinalIgnoreCase)))
             Next
         Catch ex As Exception

@@ -4,18 +4,6 @@ Public Class frmEquipment
     Private ReadOnly Filters As String() = {"getQclbkEQlist", "getQclbkEQByBrandlist", "getQclbkEQByTypelist", "getQclbkEQByLocalist", "getQclbkEQByStrlist"}
     Private adding As Boolean
 
-    Public Class QclbkEQ
-        Public Property Qclbkid As Integer
-        Public Property Dtype As String
-        Public Property Brand As String
-        Public Property Model As String
-        Public Property SerialNumber As String
-        Public Property Ck As String
-        Public Property DOM As Date?
-        Public Property Nmd As Date?
-        Public Property Descri As String
-    End Class
-
     Private Function Boxes() As Control()
         Return {Text1, ComboBox1, ComboBox2, ComboBox3, Text2, ComboBox4, DateTimePicker1, DateTimePicker2, Text3}
     End Function
@@ -35,7 +23,7 @@ Public Class frmEquipment
 
     Private Async Sub ShowEQ(route As String)
         Try
-            BindingSource1.DataSource = Await GetList(Of QclbkEQ)(route)
+            BindingSource1.DataSource = Await GetList(Of frmChangeVehicle.QclbkEQ)(route)
             Bind(BindingSource1, DataGridView1, Boxes, Fields, Labels)
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)
