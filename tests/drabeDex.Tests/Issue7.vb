@@ -113,18 +113,18 @@ Public Class Issue7
                   f.Show()
                   AppFixture.WaitUntil(Function() f.BindingSource1.Count > 0 AndAlso f.ComboBox4.Items.Count > 0 AndAlso f.ComboBox3.Items.Count > 0)
                   f.ToolStripButton1.PerformClick()
-                  f.ComboBox1.Text = "Excavator"
+                  f.ComboBox1.Text = "Loader7"
                   f.ComboBox2.Text = "Brand7"
                   f.ComboBox3.Text = "M7"
                   f.Text2.Text = "SN-7-1"
-                  f.ComboBox4.Text = "Main Street Shop"
+                  f.ComboBox4.Text = "Depot7"
                   f.Command1.PerformClick()
                   AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text1.Text <> "")
                   f.ToolStripComboBox1.SelectedIndex = 1
                   f.ToolStripComboBox2.Text = "Brand7"
                   f.ToolStripButton5.PerformClick()
                   AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text2.Text = "SN-7-1")
-                  Assert.Equal({"Excavator", "M7", "Main Street Shop"}, {f.ComboBox1.Text, f.ComboBox3.Text, f.ComboBox4.Text})
+                  Assert.Equal({"Loader7", "M7", "Depot7"}, {f.ComboBox1.Text, f.ComboBox3.Text, f.ComboBox4.Text})
                   f.Close()
               End Sub)
     End Sub
