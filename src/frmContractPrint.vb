@@ -43,7 +43,7 @@ Public Class frmContractPrint
         Try
 
             ' 获取 Contractlist 窗体的 TextBox2 值，并增加空值和空字符串检查
-            Dim textBox2Value As String = frmContractlist.TextBox2.Text?.Trim()
+            Dim textBox2Value As String = ContractNr()?.Trim()
 
             If String.IsNullOrWhiteSpace(textBox2Value) Then
                 MessageBox.Show("合同编号不能为空，请先选择合同！", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -79,6 +79,9 @@ Public Class frmContractPrint
         End Try
 
     End Sub
+    Protected Overridable Function ContractNr() As String
+        Return frmContractlist.TextBox2.Text
+    End Function
     Protected Overrides Sub OnClosing(e As System.ComponentModel.CancelEventArgs)
         MyBase.OnClosing(e)
         Me.ReportViewer1.LocalReport.ReleaseSandboxAppDomain()

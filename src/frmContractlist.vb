@@ -7,6 +7,10 @@ Partial Public Class frmContractlist
 
     Private Shared allCustomerImages As New ConcurrentDictionary(Of String, Image)()
     Private Shared allVehicleImages As New ConcurrentDictionary(Of String, Image)()
+    Private allAgreementNews As List(Of AgreementNew)
+    Private allCustomers As ConcurrentDictionary(Of String, CustomersModel)
+    Private ReadOnly allAgreementLists As New ConcurrentDictionary(Of String, List(Of AgreementList))()
+    Private ReadOnly allChargesTaxes As New ConcurrentDictionary(Of String, List(Of ChargesTax))()
     Private Shared ReadOnly httpClient As New HttpClient()
     Private Shared cacheTime As DateTime = DateTime.MinValue
     Private Shared cacheExpiryMinutes As Integer = 5 ' Cache expires after 5 minutes
