@@ -35,7 +35,6 @@ Partial Public Class frmContractlist
             Dim rg As New Region(gp)
             PictureBox1.Region = rg
             gp.Dispose()
-            rg.Dispose()
         Catch ex As Exception
             Debug.WriteLine($"Error in SurroundingSub: {ex.Message}")
         End Try
