@@ -251,13 +251,13 @@ Partial Public Class frmContractlist
 
         ' Set up data bindings
         TextBox27.DataBindings.Add("text", BindingSource3, "AgreementListId")
-        DateTimePicker4.DataBindings.Add("text", BindingSource3, "PickupDate")
-        DateTimePicker3.DataBindings.Add("text", BindingSource3, "ReturnDate")
+        DateTimePicker4.DataBindings.Add("Value", BindingSource3, "PickupDate")
+        DateTimePicker3.DataBindings.Add("Value", BindingSource3, "ReturnDate")
         ' DateTimePicker2 and DateTimePicker1 repeat the PickupDate and ReturnDate bindings of
         ' DateTimePicker4 and DateTimePicker3, so both pairs show and edit the same row values
         ' through BindingSource3.
-        DateTimePicker2.DataBindings.Add("text", BindingSource3, "PickupDate")
-        DateTimePicker1.DataBindings.Add("text", BindingSource3, "ReturnDate")
+        DateTimePicker2.DataBindings.Add("Value", BindingSource3, "PickupDate")
+        DateTimePicker1.DataBindings.Add("Value", BindingSource3, "ReturnDate")
         TextBox54.DataBindings.Add("text", BindingSource3, "VeBrand")
         TextBox50.DataBindings.Add("text", BindingSource3, "VeModel")
         TextBox56.DataBindings.Add("text", BindingSource3, "VeClass")

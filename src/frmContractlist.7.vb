@@ -70,26 +70,19 @@ Partial Public Class frmContractlist
             MessageBox.Show($"Error loading data: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
-    Private Shared Async Function GetListAsync(Of T)(route As String) As Task(Of List(Of T))
-        Using client As New System.Net.Http.HttpClient()
-            client.BaseAddress = New Uri(myUrl)
-            Return JsonConvert.DeserializeObject(Of List(Of T))(Await client.GetStringAsync(route))
-        End Using
-    End Function
     Private Async Function LoadAllAgreementNews() As Task
-        allAgreementNews = Await GetListAsync(Of AgreementNew)("AgreementNew/getByOnRent")
+        allAgreementNews = Await GetList(Of AgreementNew)("AgreementNew/getByOnRent")
     End Function
     Private Async Function LoadAllCustomers() As Task
         Dim customers As New ConcurrentDictionary(Of String, CustomersModel)
-        For Each c In Await GetListAsync(Of CustomersModel)("Customer/getCustomerlist")
+        For Each c In Await GetList(Of CustomersModel)("Customer/getCustomerlist")
             If c.customerNumber IsNot Nothing Then customers(c.customerNumber) = c
         Next
         allCustomers = customers
     End Function
     Private Async Function LoadAllCustomerImages() As Task
-        Using client As New System.Net.Http.HttpClient()
-            client.BaseAddress = New Uri(myUrl)
-            For Each c In Await GetListAsync(Of CustomersModel)("Customer/getCustomerlist")
+        Using client = CreateHttpClient()
+            For Each c In Await GetList(Of CustomersModel)("Customer/getCustomerlist")
                 If String.IsNullOrEmpty(c.avatarPath) OrElse allCustomerImages.ContainsKey(c.avatarPath) Then Continue For
                 Dim response = Await client.GetAsync("VehicleType?fileroad=" & Uri.EscapeDataString(c.avatarPath))
                 If response.IsSuccessStatusCode Then allCustomerImages.TryAdd(c.avatarPath, Image.FromStream(New IO.MemoryStream(Await response.Content.ReadAsByteArrayAsync())))
@@ -101,10 +94,10 @@ Partial Public Class frmContractlist
         Return Task.CompletedTask
     End Function
     Private Async Function LoadchargesAndFees(key As String, agreementNr As String) As Task
-        allChargesTaxes(agreementNr) = Await GetListAsync(Of ChargesTax)($"ChargesTax/getChargesTaxesByAGNR{agreementNr}")
+        allChargesTaxes(agreementNr) = Await GetList(Of ChargesTax)($"ChargesTax/getChargesTaxesByAGNR{agreementNr}")
     End Function
     Private Async Function LoadCustomerinforAll(agreementNr As String) As Task
-        allAgreementLists(agreementNr) = Await GetListAsync(Of AgreementList)($"AgreementList/getAgreementListByAGNR{agreementNr}")
+        allAgreementLists(agreementNr) = Await GetList(Of AgreementList)($"AgreementList/getAgreementListByAGNR{agreementNr}")
     End Function
     ' Phương thức load ảnh khách hàng
     Private Async Function LoadCustomerImage(customerNumber As String) As Task

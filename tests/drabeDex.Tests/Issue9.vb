@@ -19,7 +19,7 @@ Public Class Issue9
     End Function
 
     Private Sub AddLine(nr As String, model As String)
-        fx.Server.Db.Add("agreementList", JObject.FromObject(New With {.AgreementNr = nr, .VeBrand = "Caterpillar", .VeModel = model, .Status = "CheckOut", .F4 = 120D, .InvoiceTotal = 120D}))
+        fx.SendJson("POST", "AgreementList/addAgreementList", New With {.AgreementNr = nr, .VeBrand = "Caterpillar", .VeModel = model, .VePlateNr = Tag & model, .PickupDate = Today, .ReturnDate = Today.AddDays(2), .Status = "CheckOut", .F4 = 120D, .InvoiceTotal = 120D})
     End Sub
 
     Private Sub AddCharge(nr As String, descri As String)
@@ -136,7 +136,7 @@ Public Class Issue9
         Dim done = AddContract("d1", "Rental Now", "Complete", Today, Today), active = AddContract("d2", "Rental Now", "Check Out", Today, Today)
         AddLine(done, "301.7")
         fx.SendJson("POST", "Invoice/addInvoice", New With {.agreementNr = done, .invoiceNr = done & "inv"})
-        fx.Server.Db.Add("payment", JObject.FromObject(New With {.InvoiceNr = done & "inv", .PaymentAmount = 50D}))
+        fx.SendJson("POST", "Payment/addPayment", New With {.InvoiceNr = done & "inv", .PaymentAmount = 50D})
         fx.Ui(Sub()
                   Dim f = Open()
                   For Each nr In {done, active}
@@ -159,7 +159,7 @@ Public Class Issue9
         Dim a = AddContract("p1", "Rental Now", "Accept", Today, Today.AddDays(2))
         Dim b = AddContract("p2", "Booking", "Accept", Today, Today.AddDays(2))
         AddLine(a, "301.7") : AddCharge(a, "Delivery")
-        fx.Server.Db.Add("payment", JObject.FromObject(New With {.AgreementNr = a, .PaymentAmount = 50D}))
+        fx.SendJson("POST", "Payment/addPayment", New With {.AgreementNr = a, .PaymentAmount = 50D})
         fx.Ui(Sub()
                   Search(Open(), "Contract #", a)
                   Global.drabeDex.My.MyProject.Forms.frmBooking.TextBox2.Text = b
