@@ -14,7 +14,7 @@ Public Class Issue9
     ' A contract header stored as frmBooking's AddAgreementNew sends it.
     Private Function AddContract(nr As String, action As String, status As String, pickup As Date, ret As Date, Optional due As Decimal = 0, Optional lname As String = "Smith") As String
         fx.SendJson("POST", "AgreementNew/addAgreementNew", New With {.AgreementNr = Tag & nr, .ActionType = action, .Status = status, .PickupDate = pickup,
-            .ReturnDate = ret, .InvoiceTotal = 100D, .AmountPaid = 100D - due, .AmountDue = due, .FName = "Acme", .LName = lname, .Cell = "555"})
+            .ReturnDate = ret, .InvoiceTotal = 100D, .AmountPaid = 100D - due, .AmountDue = due, .FName = "Acme", .LName = lname, .Cell = "555", .CusNr = Tag})
         Return Tag & nr
     End Function
 
@@ -99,8 +99,13 @@ Public Class Issue9
     End Sub
 
     <Fact>
-    Sub ChoosingAContractShowsItsLinesAndCharges()
+    Sub ChoosingAContractShowsItsLinesChargesAndCustomerPicture()
         Dim ln = Tag & "Choi"
+        Using ms As New IO.MemoryStream, bmp As New Bitmap(7, 5)
+            bmp.Save(ms, Imaging.ImageFormat.Png)
+            fx.Server.Db.SaveFile(Tag & ".png", ms.ToArray())
+        End Using
+        fx.Server.Db.Add("cus", JObject.FromObject(New With {.CustomerNumber = Tag, .CustomerName = "Choi", .AvatarPath = "avatar\" & Tag & ".png"}))
         Dim a = AddContract("c1", "Rental Now", "Accept", Today, Today.AddDays(2), lname:=ln)
         Dim b = AddContract("c2", "Rental Now", "Accept", Today, Today.AddDays(2), lname:=ln)
         AddLine(a, "301.7") : AddLine(a, "EU22i") : AddLine(b, "EU22i")
@@ -110,6 +115,7 @@ Public Class Issue9
                   Search(f, "Customer Name", ln)
                   AppFixture.WaitUntil(Function() f.TextBox2.Text = a AndAlso Rows(f.BindingSource3, "VeModel") = "301.7,EU22i")
                   Assert.Equal("Delivery,Cleaning", Rows(f.BindingSource1, "Descri"))
+                  AppFixture.WaitUntil(Function() f.PictureBox1.Image?.Width = 7)
                   f.BindingSource4.Position = 1
                   AppFixture.WaitUntil(Function() f.TextBox2.Text = b AndAlso Rows(f.BindingSource3, "VeModel") = "EU22i")
                   Assert.Equal("", Rows(f.BindingSource1, "Descri"))
