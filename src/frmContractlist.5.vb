@@ -65,8 +65,8 @@ Partial Public Class frmContractlist
             ' Load all data
             Await LoadAllData()
 
-            ' Load Contract List
-            Await ShowContractListInternal("OnRent")
+            ' Load Contract List, unless an opener has already asked for another list
+            If Me.Text = "Contract-OnRent" Then Await ShowContractListInternal("OnRent")
 
             ' Disable Menu Item.
             Dim screenItem As String = LoginForm.Label5.Text
