@@ -96,7 +96,6 @@ Public Partial Class frmInvoiceShow
         ToolStripButton2.Enabled = False
         ToolStripButton3.Enabled = False
         ToolStripButton4.Enabled = False
-        ToolStripButton5.Enabled = False
         ToolStripButton6.Enabled = False
         ToolStripButton8.Enabled = False
         ToolStripButton12.Enabled = False

@@ -32,8 +32,14 @@ Public Class Issue12
     Private Shared Sub Search(f As frmInvoiceShow, by As String, Optional text As String = "")
         f.ToolStripComboBox1.SelectedItem = by
         f.ToolStripTextBox1.Text = text
-        f.ToolStripButton5.PerformClick()
+        Click(f.ToolStripButton5)
         AppFixture.WaitUntil(Function() f.Cursor Is Cursors.Default)
+    End Sub
+
+    ' A click as the user can make it: only on a button the permissions enabled.
+    Private Shared Sub Click(b As ToolStripButton)
+        Assert.True(b.Enabled, b.Text)
+        b.PerformClick()
     End Sub
 
     ' Shows the invoice's payments as a click on its row does.
@@ -89,7 +95,7 @@ Public Class Issue12
                   ShowPayments(f, nr)
                   Assert.Equal(2, f.DataGridView2.RowCount)
                   f.DataGridView2.CurrentCell = f.DataGridView2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(4).Value = 50D).Cells(1)
-                  f.ToolStripButton12.PerformClick()
+                  Click(f.ToolStripButton12)
                   AppFixture.WaitUntil(Function() f.Cursor Is Cursors.Default AndAlso f.DataGridView2.RowCount = 1)
                   Assert.Equal(100D, CDec(f.DataGridView2.Rows(0).Cells(4).Value))
                   f.Close()
@@ -106,12 +112,12 @@ Public Class Issue12
                   Dim f = Open()
                   ShowPayments(f, nr)
                   fx.Messages.Clear()
-                  f.ToolStripButton8.PerformClick()
+                  Click(f.ToolStripButton8)
                   AppFixture.WaitUntil(Function() f.Cursor Is Cursors.Default)
                   Assert.Equal({"Confirm Delete|Are you sure that you want to delete the record?"}, fx.Messages)
                   Assert.Equal(2, fx.GetJson("Payment/getPaymentbynrccgc/" & nr).Count())
                   OnForm(Function(m) m.GetType().Name = "MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
-                  f.ToolStripButton8.PerformClick()
+                  Click(f.ToolStripButton8)
                   AppFixture.WaitUntil(Function() f.Cursor Is Cursors.Default AndAlso fx.Messages.Count = 2)
                   Assert.Equal("Message|The record was successfully deleted", fx.Messages(1))
                   Assert.DoesNotContain(nr, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)))
@@ -162,7 +168,7 @@ Public Class Issue12
                              shown = CType(m.Controls(0), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("vePlateNr").Value)).ToArray()
                              m.Close()
                          End Sub)
-                  f.ToolStripButton3.PerformClick()
+                  Click(f.ToolStripButton3)
                   f.Close()
               End Sub)
         Assert.Equal(plates, shown)
