@@ -16,6 +16,8 @@ Public Class AppFixture
     Public ReadOnly Server As drabeDex.Api.ApiServer
     Public ReadOnly BaseUrl As String
     Public ReadOnly Messages As New List(Of String)
+    ' Answers for the next message boxes (Yes, OK, ...); a box with none queued is closed.
+    Public ReadOnly Answers As New Queue(Of DialogResult)
     Private uiControl As Control
 
     Public Sub New()
@@ -57,13 +59,13 @@ Public Class AppFixture
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ' A message box would wait for a click: record its title and text, then close it.
+    ' A message box would wait for a click: record its title and text, then answer or close it.
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Messages.Add(f.Text & "|" & If(field?.GetValue(f), ""))
-                f.Close()
+                If Answers.Count > 0 Then f.DialogResult = Answers.Dequeue() Else f.Close()
             End If
         Next
     End Sub

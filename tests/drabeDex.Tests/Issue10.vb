@@ -52,19 +52,6 @@ Public Class Issue10
         AppFixture.WaitUntil(Function() CStr(Lines(nr)(row)("status")) = "CheckIn" AndAlso CStr(f.DataGridView2.Rows(row).Cells(21).Value) = "CheckIn")
     End Sub
 
-    ' Answers Yes to the next message box: a first box, closed by the fixture, starts the timer just after the fixture's tick.
-    Private Shared Sub AnswerYes()
-        MessageBox.Show("")
-        Dim t As New Timer With {.Interval = 1}
-        AddHandler t.Tick, Sub()
-                               Dim m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "MessageBoxForm")
-                               If m Is Nothing Then Return
-                               t.Dispose()
-                               m.DialogResult = DialogResult.Yes
-                           End Sub
-        t.Start()
-    End Sub
-
     <Fact>
     Sub CheckInChargesTheExceededTimeOfOneLineAndUndoTakesItBack()
         Dim nr = Contract("in", 100D)
@@ -101,7 +88,7 @@ Public Class Issue10
                   Assert.Equal({"Message|There is also equipment that has not been checkin, and the contract cannot be settled."}, fx.Messages)
                   Assert.Equal(JTokenType.Null, fx.GetJson("Invoice/getInvoicebyAGNR" & nr).Type)
                   CheckIn(f, nr, 1)
-                  AnswerYes()
+                  fx.Answers.Enqueue(DialogResult.Yes)
                   f.Button3.PerformClick()
                   AppFixture.WaitUntil(Function() fx.GetJson("Invoice/getInvoicebyAGNR" & nr).Type <> JTokenType.Null AndAlso CStr(Header(nr)("status")) = "Complete")
                   Dim inv = fx.GetJson("Invoice/getInvoicebyAGNR" & nr)
@@ -133,7 +120,7 @@ Public Class Issue10
                   CheckIn(f, nr, 0)
                   AppFixture.WaitUntil(Function() Amounts(inv(), "subTotal")(0) = 700D)
                   f.TextBox58.Text = "50"
-                  AnswerYes()
+                  fx.Answers.Enqueue(DialogResult.Yes)
                   f.Button3.PerformClick()
                   AppFixture.WaitUntil(Function() CStr(Header(nr)("status")) = "Complete" AndAlso Amounts(inv(), "subTotal")(0) = 750D)
                   Assert.Equal({50D, 750D, 0D}, Amounts(inv(), "others", "payments", "balanceDue"))

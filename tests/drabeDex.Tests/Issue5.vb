@@ -11,24 +11,19 @@ Public Class Issue5
         Me.fx = fx
     End Sub
 
-    ' Answers the next dialog that shows: a message box with Yes, or the InputBox (a plain Form) with OK and the given text.
-    ' For a Yes, a box shown first (the fixture closes it) starts this timer right after the fixture's 100 ms one has ticked,
-    ' so this one meets the message box before the fixture does.
-    Private Shared Sub Answer(Optional text As String = Nothing)
-        If text Is Nothing Then MessageBox.Show("")
+    ' Answers the next dialog: a message box with Yes, or the InputBox (a plain Form) with OK and the given text.
+    Private Sub Answer(Optional text As String = Nothing)
+        If text Is Nothing Then
+            fx.Answers.Enqueue(DialogResult.Yes)
+            Return
+        End If
         Dim t As New Timer With {.Interval = 1}
         AddHandler t.Tick, Sub()
-                               For Each m In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
-                                   If text Is Nothing And m.GetType().Name = "MessageBoxForm" Then
-                                       m.DialogResult = DialogResult.Yes
-                                   ElseIf text IsNot Nothing And m.GetType() Is GetType(Form) Then
-                                       m.Controls.OfType(Of TextBox).First().Text = text
-                                       m.DialogResult = DialogResult.OK
-                                   Else
-                                       Continue For
-                                   End If
-                                   t.Dispose()
-                               Next
+                               Dim m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.GetType() Is GetType(Form))
+                               If m Is Nothing Then Return
+                               t.Dispose()
+                               m.Controls.OfType(Of TextBox).First().Text = text
+                               m.DialogResult = DialogResult.OK
                            End Sub
         t.Start()
     End Sub

@@ -122,21 +122,6 @@ Public Class Issue9
               End Sub)
     End Sub
 
-    ' The delete asks Yes/No. Just after the fixture has closed a box (its next round is 100 ms away), the box of the
-    ' click gets Yes as its answer for when the fixture closes it.
-    Private Shared Function ClickYes(f As frmContractlist, b As Object) As String
-        MessageBox.Show("next: Yes")
-        Dim h As EventHandler = Nothing
-        h = Sub()
-                For Each m In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                    RemoveHandler Application.Idle, h
-                    AddHandler m.FormClosed, Sub() m.DialogResult = DialogResult.Yes
-                Next
-            End Sub
-        AddHandler Application.Idle, h
-        Return Click(f, b)
-    End Function
-
     <Fact>
     Sub DeleteRemovesACompleteContractWithItsLinesInvoiceAndPayments()
         Dim done = AddContract("d1", "Rental Now", "Complete", Today, Today), active = AddContract("d2", "Rental Now", "Check Out", Today, Today)
@@ -148,7 +133,8 @@ Public Class Issue9
                   For Each nr In {done, active}
                       Search(f, "Contract #", nr)
                       AppFixture.WaitUntil(Function() f.TextBox2.Text = nr)
-                      ClickYes(f, f.ToolStripButton8)
+                      fx.Answers.Enqueue(DialogResult.Yes)
+                      Click(f, f.ToolStripButton8)
                   Next
               End Sub)
         Assert.Contains("Message|The record was successfully deleted", fx.Messages)
