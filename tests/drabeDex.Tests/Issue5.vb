@@ -240,7 +240,7 @@ Public Class Issue5
                       f.Button1.PerformClick()
                   End Sub)
             Assert.Equal("http://127.0.0.1:5999/", Module2.myUrl)
-            Assert.Equal("http://127.0.0.1:5999/", Configuration.ConfigurationManager.AppSettings("myUrl"))
+            Assert.Equal("http://127.0.0.1:5999/", Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None).AppSettings.Settings("myUrl").Value)
         Finally
             Module2.myUrl = fx.BaseUrl
         End Try
