@@ -1,16 +1,9 @@
-Imports System.Net.Http
-Imports System.Text
-Imports Newtonsoft.Json
-
 Partial Friend Class frmPower
     Inherits System.Windows.Forms.Form
 
     Private Async Sub frmPower_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim client As New HttpClient()
-            client.BaseAddress = New Uri(myUrl)
-            Dim data = Await client.GetStringAsync("Employee/getemployeelist")
-            EmployeeBindingSource.DataSource = JsonConvert.DeserializeObject(Of List(Of Employee))(data)
+            EmployeeBindingSource.DataSource = Await GetList(Of Employee)("Employee/getemployeelist")
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)
         End Try
@@ -45,16 +38,9 @@ Partial Friend Class frmPower
             If Box(i).Checked Then emp.Powers &= i & ","
         Next
         Try
-            Dim content As New StringContent(JsonConvert.SerializeObject(emp), Encoding.UTF8, "application/json")
-            Dim client As New HttpClient()
-            client.BaseAddress = New Uri(myUrl)
-            Dim response = Await client.PutAsync($"Employee/updateEmployee{emp.ID}", content)
-            If response.IsSuccessStatusCode Then
-                EmployeeBindingSource.ResetCurrentItem()
-                MessageBox.Show("Saved.", "Message")
-            Else
-                MessageBox.Show("Error: " & CInt(response.StatusCode))
-            End If
+            Await Send("PUT", $"Employee/updateEmployee{emp.ID}", emp)
+            EmployeeBindingSource.ResetCurrentItem()
+            MessageBox.Show("Saved.", "Message")
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)
         End Try
