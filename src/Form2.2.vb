@@ -363,7 +363,7 @@ Partial Public Class Form2
         PictureBox74.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox82_Click_1(sender As Object, e As EventArgs) Handles PictureBox82.Click
+    Private Sub PictureBox82_Click_1(sender As Object, e As EventArgs) Handles PictureBox82.Click, ButtonItem9.Click
         frmTaxandCharges.MdiParent = frmMain
         frmTaxandCharges.Show()
 
@@ -373,7 +373,7 @@ Partial Public Class Form2
         PictureBox82.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
-    Private Sub PictureBox96_Click_1(sender As Object, e As EventArgs) Handles PictureBox96.Click
+    Private Sub PictureBox96_Click_1(sender As Object, e As EventArgs) Handles PictureBox96.Click, ButtonItem10.Click
         ' frmGYSLX is shown modally here. An exception from ShowDialog, such as when the form is
         ' already visible, is not caught and reaches the caller.
         frmGYSLX.ShowDialog()

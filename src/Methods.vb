@@ -385,6 +385,7 @@ Module Methods
                 Dim units = JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(Await client.GetStringAsync("QCLBK/getQclbkEQlist"))
                 For i = 0 To 3
                     Dim n = i
+                    boxes(i).Items.Clear()
                     boxes(i).Items.AddRange(units.Select(Function(q) {q.Dtype, q.Ck, q.Brand, q.Model}(n)).Where(Function(s) s <> "").Distinct().ToArray())
                 Next
             End Using

@@ -324,7 +324,7 @@ Partial Public Class frmContractlist
     Private Sub LoadDefaultCustomerImage()
         Try
             ' Set default customer image
-            Dim defaultCusImagePath As String = Application.StartupPath & "\avatar\avatar.jpg"
+            Dim defaultCusImagePath As String = Path.Combine(Application.StartupPath, "avatar", "avatar.jpg")
             ' A missing file leaves PictureBox1 with whatever image it already had.
             If File.Exists(defaultCusImagePath) Then
                 ' Image.FromFile keeps the file open until the image is disposed, so avatar.jpg

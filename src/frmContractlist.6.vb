@@ -54,6 +54,12 @@ Partial Public Class frmContractlist
             ' DefaultButton2 makes "No" the default, so pressing Enter does not delete.
             Dim Result As Object = MsgBox("Are you sure that you want to delete the record?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Message")
             If Result = MsgBoxResult.Yes Then
+                ' Only the exact status "Complete" allows deletion, and Exit Sub leaves before any
+                ' request is sent.
+                If Not TextBox4.Text = "Complete" Then
+                    MsgBox("This contract is not yet complete, The deletion cannot be made.", vbExclamation, "Message")
+                    Exit Sub
+                End If
                 ' Each step is awaited before the next starts, so if one throws, the later
                 ' deletions and the list refresh do not run. Payments and invoices are keyed by
                 ' TextBox2, while the empty check above tests TextBox32.

@@ -48,14 +48,6 @@ Partial Public Class frmContractlist
             ' With an empty grid nothing happens and no message is shown.
             If DataGridView3.RowCount > 0 Then
 
-                ' Only the exact status "Complete" allows deletion, and Return leaves before any
-                ' request is sent.
-                If Not TextBox4.Text = "Complete" Then
-                    MsgBox("This contract is not yet complete, The deletion cannot be made.", vbExclamation, "Message")
-                    Return
-
-                End If
-
                 ' The text is converted to Integer implicitly, so a non-numeric ID throws here and
                 ' is reported by the Catch below.
                 xID = TextBox32.Text

@@ -174,8 +174,10 @@ Partial Public Class frmDashboard
         Revenue(Xy(ChartControl4), Function(l) Trim(l.Fname & " " & l.Lname))
     End Sub
 
+    ' Revenue per brand, of the type chosen in ComboBox1 when one is.
     Private Sub InitChartMakeAll()
-        Revenue(Xy(ChartControl2), Function(l) l.VeBrand)
+        Dim type = ComboBox1.Text
+        Revenue(Xy(ChartControl2), Function(l) l.VeBrand, Function(l) type = "All" OrElse type = "" OrElse l.VeClass = type)
     End Sub
 
     Private Sub InitChartMake(make As String)

@@ -1281,6 +1281,7 @@ Partial Class frmDashboard
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1527, 925)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.ChartControl3)

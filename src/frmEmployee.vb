@@ -73,6 +73,34 @@ Public Class frmEmployee
         Dispose()
     End Sub
 
+    ' Search: lists the employees whose name or place of work holds the text, or whose gender is
+    ' the text; All lists every one.
+    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
+        Dim s As String = ToolStripTextBox1.Text
+        Select Case ToolStripComboBox1.Text
+            Case "All"
+                ShowEmployee()
+            Case "Employee name"
+                If Not String.IsNullOrEmpty(s) Then
+                    ShowEmployee(Function(x) InStr(x.EmployeeName, s, CompareMethod.Text) > 0)
+                Else
+                    MessageBox.Show("Please enter an employee name", "Input Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
+            Case "Gender"
+                If Not String.IsNullOrEmpty(s) Then
+                    ShowEmployee(Function(x) StrComp(x.Gender, s, CompareMethod.Text) = 0)
+                Else
+                    MessageBox.Show("Please enter a gender", "Input Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
+            Case "Location"
+                If Not String.IsNullOrEmpty(s) Then
+                    ShowEmployee(Function(x) InStr(x.Posi, s, CompareMethod.Text) > 0)
+                Else
+                    MessageBox.Show("Please enter a location", "Input Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
+        End Select
+    End Sub
+
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Command1.Visible = True
         Command2.Visible = True
@@ -350,7 +378,7 @@ Public Class frmEmployee
     ''' Bindings are cleared first because adding a second binding to the same control property
     ''' throws. This lets the method be called again to reload.
     ''' </summary>
-    Private Async Function ShowEmployee() As Task(Of Task)
+    Private Async Function ShowEmployee(Optional match As Predicate(Of Employee) = Nothing) As Task(Of Task)
         Text1.DataBindings.Clear()
         Combo1.DataBindings.Clear()
         Text5.DataBindings.Clear()
@@ -374,6 +402,7 @@ Public Class frmEmployee
         ' has no Try block.
         Dim data = Await client.GetStringAsync("Employee/getemployeelist")
         Dim employees As List(Of Employee) = JsonConvert.DeserializeObject(Of List(Of Employee))(data)
+        If match IsNot Nothing Then employees = employees.FindAll(match)
         BindingSource1.DataSource = employees
 
         DataGridView1.DataSource = BindingSource1

@@ -57,6 +57,17 @@ Public Class Issue11
                   f.ComboBox2.Text = "Harbour Depot"
                   AppFixture.WaitUntil(Function() units() = Cat2)
                   f.Close()
+                  ' Home > Schedule shows the one Form7 modally; opened twice, its filters list each name once.
+                  Dim g = Global.drabeDex.My.MyProject.Forms.Form7
+                  For i = 1 To 2
+                      g.SchedulerDataStorage1.Appointments.DataSource = Nothing
+                      Dim t As New Timer With {.Interval = 50, .Enabled = True}
+                      AddHandler t.Tick, Sub()
+                                             If g.SchedulerDataStorage1.Appointments.DataSource IsNot Nothing Then t.Stop() : g.Close()
+                                         End Sub
+                      g.ShowDialog()
+                  Next
+                  Assert.Equal(g.ComboBox2.Items.Cast(Of Object).Distinct().Count(), g.ComboBox2.Items.Count)
               End Sub)
     End Sub
 

@@ -135,6 +135,7 @@ Public Class Issue13
                   Assert.Equal("B=390,Y=450", Redraw(c, Sub() Pick(f.ComboBox1, "All")))
                   Assert.Equal("B=3,Y=4", Points(c, , 1))
                   Assert.Equal("B=390", Redraw(c, Sub() Pick(f.ComboBox1, Tag & "T")))
+                  Assert.Equal("B=390", Redraw(c, Sub() Pick(f.ComboBox2, "All")))
                   Assert.Equal("M1=350,M2=40", Redraw(c, Sub() Pick(f.ComboBox2, Tag & "B")))
                   f.ComboBox3.Items.Add(Tag & "M1")
                   Assert.Equal("S1=100,S2=250", Redraw(c, Sub() f.ComboBox3.SelectedItem = Tag & "M1"))

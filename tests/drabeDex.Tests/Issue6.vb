@@ -49,6 +49,17 @@ Public Class Issue6
                   AppFixture.WaitUntil(Function() list().Any(Function(x) x.EmployeeName = name))
                   Assert.Single(fx.GetJson("Employee/getemployeelist").Where(Function(x) CStr(x("employeeName")) = name))
 
+                  ' Search: a field with no text is refused, a name lists its employee, All lists all again.
+                  f.ToolStripComboBox1.SelectedItem = "Employee name"
+                  f.ToolStripButton5.PerformClick()
+                  Assert.Contains("Input Required|Please enter an employee name", fx.Messages)
+                  f.ToolStripTextBox1.Text = name.ToLower()
+                  f.ToolStripButton5.PerformClick()
+                  AppFixture.WaitUntil(Function() list().Count = 1 AndAlso list()(0).EmployeeName = name)
+                  f.ToolStripComboBox1.SelectedItem = "All"
+                  f.ToolStripButton5.PerformClick()
+                  AppFixture.WaitUntil(Function() list().Count > 1)
+
                   f.BindingSource1.Position = list().FindIndex(Function(x) x.EmployeeName = name)
                   f.ToolStripButton2.PerformClick()
                   f.Text1.Text = name & " B"

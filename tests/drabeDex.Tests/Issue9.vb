@@ -125,20 +125,25 @@ Public Class Issue9
     <Fact>
     Sub DeleteRemovesACompleteContractWithItsLinesInvoiceAndPayments()
         Dim done = AddContract("d1", "Rental Now", "Complete", Today, Today), active = AddContract("d2", "Rental Now", "Check Out", Today, Today)
-        AddLine(done, "301.7")
-        fx.SendJson("POST", "Invoice/addInvoice", New With {.agreementNr = done, .invoiceNr = done & "inv"})
-        fx.SendJson("POST", "Payment/addPayment", New With {.InvoiceNr = done & "inv", .PaymentAmount = 50D})
+        For Each nr In {done, active}
+            AddLine(nr, "301.7")
+            fx.SendJson("POST", "Invoice/addInvoice", New With {.agreementNr = nr, .invoiceNr = nr & "inv"})
+            fx.SendJson("POST", "Payment/addPayment", New With {.InvoiceNr = nr & "inv", .PaymentAmount = 50D})
+        Next
         fx.Ui(Sub()
                   Dim f = Open()
                   For Each nr In {done, active}
                       Search(f, "Contract #", nr)
                       AppFixture.WaitUntil(Function() f.TextBox2.Text = nr)
                       fx.Answers.Enqueue(DialogResult.Yes)
-                      Click(f, f.ToolStripButton8)
+                      If nr = done Then Click(f, f.ToolStripButton8) Else f.ToolStripButton8.PerformClick()
                   Next
               End Sub)
         Assert.Contains("Message|The record was successfully deleted", fx.Messages)
         Assert.Contains("Message|This contract is not yet complete, The deletion cannot be made.", fx.Messages)
+        ' The refused contract keeps its lines, invoice and payments.
+        Assert.Equal({1, 1}, {"AgreementList/getAgreementListByAGNR", "Payment/getPaymentbyAgreementNr/"}.Select(Function(r) fx.GetJson(r & active).Count()))
+        Assert.NotEqual(JTokenType.Null, fx.GetJson("Invoice/getInvoicebyAGNR" & active).Type)
         Assert.Equal(0, fx.GetJson("AgreementNew/getByNr" & done).Count())
         Assert.Equal(0, fx.GetJson("AgreementList/getAgreementListByAGNR" & done).Count())
         Assert.Equal(0, fx.GetJson("Payment/getPaymentbyAgreementNr/" & done).Count())
