@@ -32,12 +32,14 @@ Module WebApi
     End Sub
 
     ' Binds each box to its field of the current record, or (bound False) unbinds and empties them for a new entry.
-    ' The grid shows the boxes' fields under the captions of their labels.
+    ' The grid shows the boxes' fields under the captions of their labels; it is bound afresh, as Mono builds no columns
+    ' for a list that bs gets after the grid was bound to it.
     Sub Bind(bs As BindingSource, grid As DataGridView, boxes As Control(), fields As String(), labels As Control(), Optional bound As Boolean = True)
         For i = 0 To boxes.Length - 1
             boxes(i).DataBindings.Clear()
             If bound Then boxes(i).DataBindings.Add(If(TypeOf boxes(i) Is DateTimePicker, "Value", "Text"), bs, fields(i), True) Else boxes(i).Text = ""
         Next
+        grid.DataSource = Nothing
         grid.DataSource = bs
         For Each col As DataGridViewColumn In grid.Columns
             Dim i = Array.FindIndex(fields, Function(f) String.Equals(f, col.DataPropertyName, StringComparison.OrdinalIgnoreCase))

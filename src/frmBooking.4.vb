@@ -195,6 +195,8 @@ Partial Public Class frmBooking
 
             ' The grid and the navigator share one BindingSource, so their current row stays in
             ' step.
+            ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+            BindingSource3.Position = 0
             BindingSource3.DataSource = agreementList
             DataGridView2.DataSource = BindingSource3
             BindingNavigator1.BindingSource = BindingSource3

@@ -159,6 +159,8 @@ Partial Public Class frmBooking1
         Try
             Dim jsonString = Await _httpClient.GetStringAsync($"AgreementList/getAgreementListByAGNR{sNr}")
             Dim AgreementList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of AgreementList))(jsonString)
+            ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+            BindingSource3.Position = 0
             BindingSource3.DataSource = AgreementList
             DataGridView2.DataSource = BindingSource3
             BindingNavigator1.BindingSource = BindingSource3

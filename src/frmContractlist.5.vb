@@ -41,6 +41,8 @@ Partial Public Class frmContractlist
             If data IsNot Nothing Then
                 ' The grid and navigator share one BindingSource, so selection and navigation stay
                 ' in step.
+                ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+                BindingSource4.Position = 0
                 BindingSource4.DataSource = data
                 DataGridView3.DataSource = BindingSource4
                 TSBindingNavigator.BindingSource = BindingSource4

@@ -60,6 +60,8 @@ Partial Public Class frmContractlist
 
             ' If there is no entry for this number, the grid keeps its previous data.
             If allAgreementLists.ContainsKey(agreementNr) Then
+                ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+                BindingSource3.Position = 0
                 BindingSource3.DataSource = allAgreementLists(agreementNr)
                 DataGridView2.DataSource = BindingSource3
                 BindingNavigator1.BindingSource = BindingSource3
@@ -69,6 +71,7 @@ Partial Public Class frmContractlist
 
 
             If allChargesTaxes.ContainsKey(agreementNr) Then
+                BindingSource1.Position = 0
                 BindingSource1.DataSource = allChargesTaxes(agreementNr)
                 DataGridView1.DataSource = BindingSource1
             End If

@@ -631,7 +631,7 @@ Partial Class frmContractlist
         Me.ToolStripTextBox1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(165, 46)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(165, 0)
         '
         'ToolStrip1
         '

@@ -165,7 +165,7 @@ Partial Class frmEmployee
         Me.ToolStripTextBox1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Microsoft YaHei UI", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(160, 48)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(160, 0)
         '
         'ToolStripButton5
         '

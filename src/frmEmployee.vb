@@ -374,6 +374,8 @@ Public Class frmEmployee
         ' has no Try block.
         Dim data = Await client.GetStringAsync("Employee/getemployeelist")
         Dim employees As List(Of Employee) = JsonConvert.DeserializeObject(Of List(Of Employee))(data)
+        ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+        BindingSource1.Position = 0
         BindingSource1.DataSource = employees
 
         DataGridView1.DataSource = BindingSource1

@@ -23,6 +23,8 @@ Public Class frmEquipment
 
     Private Async Sub ShowEQ(route As String)
         Try
+            ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+            BindingSource1.Position = 0
             BindingSource1.DataSource = Await GetList(Of frmChangeVehicle.QclbkEQ)(route)
             Bind(BindingSource1, DataGridView1, Boxes, Fields, Labels)
         Catch ex As Exception

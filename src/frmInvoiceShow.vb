@@ -638,6 +638,8 @@ Public Partial Class frmInvoiceShow
             Dim json As String = Await _httpClient.GetStringAsync("Invoice/getInvoicelist")
             Dim Invoicelist As List(Of Invoice) = JsonConvert.DeserializeObject(Of List(Of Invoice))(json)
 
+            ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+            BindingSource1.Position = 0
             BindingSource1.DataSource = Invoicelist
             Me.DataGridView1.DataSource = BindingSource1
             BindingNavigator1.BindingSource = BindingSource1
@@ -655,6 +657,7 @@ Public Partial Class frmInvoiceShow
             Dim json As String = Await _httpClient.GetStringAsync($"Invoice/getInvoicebyBillTo{sNr}")
             Dim Invoicelist As List(Of Invoice) = JsonConvert.DeserializeObject(Of List(Of Invoice))(json)
 
+            BindingSource1.Position = 0
             BindingSource1.DataSource = Invoicelist
             Me.DataGridView1.DataSource = BindingSource1
             BindingNavigator1.BindingSource = BindingSource1
@@ -674,6 +677,7 @@ Public Partial Class frmInvoiceShow
 
             ' Only the date search binds BindingSource3. The navigator is rebound to follow
             ' whichever source the grid shows now.
+            BindingSource3.Position = 0
             BindingSource3.DataSource = Invoicelist
             Me.DataGridView1.DataSource = BindingSource3
             BindingNavigator1.BindingSource = BindingSource3
@@ -691,6 +695,7 @@ Public Partial Class frmInvoiceShow
             Dim json As String = Await _httpClient.GetStringAsync($"Invoice/getInvoicebyCell{sNr}")
             Dim Invoicelist As List(Of Invoice) = JsonConvert.DeserializeObject(Of List(Of Invoice))(json)
 
+            BindingSource1.Position = 0
             BindingSource1.DataSource = Invoicelist
             Me.DataGridView1.DataSource = BindingSource1
             BindingNavigator1.BindingSource = BindingSource1
@@ -710,6 +715,7 @@ Public Partial Class frmInvoiceShow
             Dim lspm As New List(Of Invoice)
 
             If Not spm Is Nothing Then lspm.Add(spm)
+            BindingSource1.Position = 0
             BindingSource1.DataSource = lspm
             Me.DataGridView1.DataSource = BindingSource1
             BindingNavigator1.BindingSource = BindingSource1
@@ -726,6 +732,7 @@ Public Partial Class frmInvoiceShow
             Dim lspm As New List(Of Invoice)
 
             If Not spm Is Nothing Then lspm.Add(spm)
+            BindingSource1.Position = 0
             BindingSource1.DataSource = lspm
             Me.DataGridView1.DataSource = BindingSource1
             BindingNavigator1.BindingSource = BindingSource1
@@ -742,6 +749,7 @@ Public Partial Class frmInvoiceShow
             Dim json As String = Await _httpClient.GetStringAsync($"Payment/getPaymentbynrccgc/{sNr}")
             Dim pm As List(Of Payment) = JsonConvert.DeserializeObject(Of List(Of Payment))(json)
 
+            BindingSource2.Position = 0
             BindingSource2.DataSource = pm
             DataGridView2.DataSource = BindingSource2
             ConfigurePaymentGridView()

@@ -21,6 +21,8 @@ Public Class frmOtherFee
     ' Lists the records and empties the entry boxes.
     Private Async Sub ShowFees()
         Try
+            ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+            BindingSource1.Position = 0
             BindingSource1.DataSource = Await GetList(Of OtherFee)("OtherFee/getOtherFeelist")
             Bind(BindingSource1, DataGridView1, Boxes, Fields, {Label1, Label2, Label3, Label4}, False)
         Catch ex As Exception

@@ -14,6 +14,8 @@ Public Class frmTaxandCharges
 
     Private Async Function ShowTC() As Task
         Try
+            ' Under Mono a new list keeps the old row number, which throws past the end of a shorter list.
+            BindingSource1.Position = 0
             BindingSource1.DataSource = Await GetList(Of TaxAndCharges)("TaxAndCharges/getTaxAndChargeslist")
             DataGridView1.DataSource = BindingSource1
         Catch ex As Exception

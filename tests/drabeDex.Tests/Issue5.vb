@@ -73,7 +73,7 @@ Public Class Issue5
                   Assert.Equal("Perc(%)", f.ComboBox2.Text)
                   f.TextBox2.Text = "4"
                   f.Button2.PerformClick()
-                  AppFixture.WaitUntil(Function() CDec(row()("rate")) = 4)
+                  AppFixture.WaitUntil(Function() f.BindingSource1.List.Cast(Of frmTaxandCharges.TaxAndCharges).Any(Function(t) t.Descri = Tag AndAlso CDec(t.Rate) = 4))
                   Assert.Equal({"Per Day", "Perc(%)", "-"}, {"calculation", "valuesIn", "applicable"}.Select(Function(k) row()(k).ToString()))
                   f.BindingSource1.Position = n
                   Answer()
@@ -82,6 +82,7 @@ Public Class Issue5
                   f.Close()
               End Sub)
         Assert.Null(row())
+        Assert.Equal(2, fx.Messages.Count)
     End Sub
 
     <Fact>

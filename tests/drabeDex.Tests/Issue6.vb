@@ -57,7 +57,8 @@ Public Class Issue6
                   Assert.Equal({"555-0199", "Male"}, {CStr(Stored(name & " B")("phone")), CStr(Stored(name & " B")("gender"))})
 
                   f.ToolStripButton8.PerformClick()
-                  AppFixture.WaitUntil(Function() Stored(name & " B") Is Nothing)
+                  AppFixture.WaitUntil(Function() Stored(name & " B") Is Nothing AndAlso Not list().Any(Function(x) x.EmployeeName = name & " B"))
+                  f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(1)
                   f.Close()
               End Sub)
     End Sub

@@ -23,6 +23,7 @@ Public Class Issue7
 
     <Fact>
     Public Sub CustomerAddedInFrmCusIsFoundInFrmCusSeAndFillsBooking()
+        fx.SendJson("POST", "Customer/addCustomer", New With {.customerNumber = "L7", .customerName = "Lord Lovelace7"})
         fx.Ui(Sub()
                   Dim f = NewCustomer("Ada Lovelace7")
                   Dim nr = f.Text2.Text
@@ -31,9 +32,12 @@ Public Class Issue7
                   f.Close()
                   Dim s As New frmCusSe
                   s.Show()
+                  s.Button3.PerformClick()
                   s.TextBox1.Text = "lovelace7"
                   s.Button1.PerformClick()
-                  AppFixture.WaitUntil(Function() s.BindingSource1.Count = 1 AndAlso s.Text1.Text = nr)
+                  AppFixture.WaitUntil(Function() s.DataGridView1.RowCount = 2)
+                  s.DataGridView1.CurrentCell = s.DataGridView1.Rows(1).Cells(1)
+                  Assert.Equal(nr, s.Text1.Text)
                   s.Button2.PerformClick()
                   Dim b = drabeDex.My.MyProject.Forms.frmBooking
                   AppFixture.WaitUntil(Function() b.CustomerNumberTextBox.Text = nr)
@@ -81,12 +85,15 @@ Public Class Issue7
         Using bmp As New Bitmap(7, 5)
             bmp.Save(file, Imaging.ImageFormat.Png)
         End Using
+        fx.SendJson("POST", "Customer/addCustomer", New With {.customerNumber = "T7", .customerName = "Tess Other7"})
         fx.Ui(Sub()
+                  fx.Messages.Clear()
                   Dim f = NewCustomer("Alan Turing7")
                   f.UploadPicture(file)
                   AppFixture.WaitUntil(Function() f.PictureBox1.Image.Width = 7)
                   f.Command1.PerformClick()
                   AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text1.Text <> "")
+                  f.BindingSource1.Position = f.BindingSource1.Count - 1
                   f.ToolStripComboBox1.Text = "Turing7"
                   f.ToolStripButton5.PerformClick()
                   AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text3.Text = "Alan Turing7")
@@ -102,6 +109,7 @@ Public Class Issue7
                   AppFixture.WaitUntil(Function() f.Text1.Text = id)
                   f.ToolStripButton8.PerformClick()
                   AppFixture.WaitUntil(Function() fx.GetJson("Customer/getCustomerByStrTuring7").Count = 0)
+                  Assert.Empty(fx.Messages)
                   f.Close()
               End Sub)
     End Sub
@@ -120,17 +128,21 @@ Public Class Issue7
                   f.ComboBox4.Text = "Depot7"
                   f.Command1.PerformClick()
                   AppFixture.WaitUntil(Function() Not f.Command1.Visible AndAlso f.Text1.Text <> "")
+                  fx.Messages.Clear()
+                  f.BindingSource1.Position = f.BindingSource1.Count - 1
                   f.ToolStripComboBox1.SelectedIndex = 1
                   f.ToolStripComboBox2.Text = "Brand7"
                   f.ToolStripButton5.PerformClick()
                   AppFixture.WaitUntil(Function() f.BindingSource1.Count = 1 AndAlso f.Text2.Text = "SN-7-1")
                   Assert.Equal({"Loader7", "M7", "Depot7"}, {f.ComboBox1.Text, f.ComboBox3.Text, f.ComboBox4.Text})
+                  Assert.Empty(fx.Messages)
                   f.Close()
               End Sub)
     End Sub
 
     <Fact>
-    Public Sub MaintenanceRecordIsAddedToItsUnit()
+    Public Sub MaintenanceRecordIsAddedToItsUnitAndDeleted()
+        fx.SendJson("POST", "OtherFee/addOtherFee", New With {.serialNumber = "CAT-0001", .descri = "Filter 7", .amount = 20D})
         fx.Ui(Sub()
                   Dim f As New frmOtherFee
                   f.Show()
@@ -144,6 +156,11 @@ Public Class Issue7
                   Assert.Equal({"CAT-0001", "85.5"}, {CStr(fee("serialNumber")), CStr(fee("amount"))})
                   Assert.Equal(Newtonsoft.Json.Linq.JTokenType.Float, fee("amount").Type)
                   Assert.Equal("", f.Text1.Text)
+                  fx.Messages.Clear()
+                  f.BindingSource1.Position = f.BindingSource1.Count - 1
+                  f.Button2.PerformClick()
+                  AppFixture.WaitUntil(Function() Not f.BindingSource1.List.Cast(Of frmOtherFee.OtherFee).Any(Function(x) x.Descri = "Oil change 7"))
+                  Assert.Empty(fx.Messages)
                   f.Close()
               End Sub)
     End Sub

@@ -116,9 +116,13 @@ Public Class Issue9
                   AppFixture.WaitUntil(Function() f.TextBox2.Text = a AndAlso Rows(f.BindingSource3, "VeModel") = "301.7,EU22i")
                   Assert.Equal("Delivery,Cleaning", Rows(f.BindingSource1, "Descri"))
                   AppFixture.WaitUntil(Function() f.PictureBox1.Image?.Width = 7)
+                  fx.Messages.Clear()
+                  f.BindingSource3.Position = 1
+                  f.BindingSource1.Position = 1
                   f.BindingSource4.Position = 1
                   AppFixture.WaitUntil(Function() f.TextBox2.Text = b AndAlso Rows(f.BindingSource3, "VeModel") = "EU22i")
                   Assert.Equal("", Rows(f.BindingSource1, "Descri"))
+                  Assert.Empty(fx.Messages)
               End Sub)
     End Sub
 
