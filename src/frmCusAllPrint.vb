@@ -4,6 +4,7 @@ Public Class frmCusAllPrint
 
     Public Sub New()
         Text = "Customer List"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.CusAll.rdlc"
         Ranged = False
     End Sub
 

@@ -4,6 +4,7 @@ Public Class frmDBPrint
 
     Public Sub New()
         Text = "Summary Report"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.DB.rdlc"
     End Sub
 
     Protected Overrides Async Function GetReportAsync(d1 As Date, d2 As Date) As Task(Of DataTable())

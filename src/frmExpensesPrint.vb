@@ -4,6 +4,7 @@ Public Class frmExpensesPrint
 
     Public Sub New()
         Text = "Equipment maintenance records"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.Expenses.rdlc"
     End Sub
 
     Protected Overrides Async Function GetReportAsync(d1 As Date, d2 As Date) As Task(Of DataTable())

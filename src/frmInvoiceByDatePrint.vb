@@ -4,6 +4,7 @@ Public Class frmInvoiceByDatePrint
 
     Public Sub New()
         Text = "Invoice By Date"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.InvoiceByDate.rdlc"
     End Sub
 
     Protected Overrides Async Function GetReportAsync(d1 As Date, d2 As Date) As Task(Of DataTable())

@@ -4,6 +4,7 @@ Public Class frmRentalsByDatePrint
 
     Public Sub New()
         Text = "Rentals By Date"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.RentalsByDate.rdlc"
     End Sub
 
     Protected Overrides Async Function GetReportAsync(d1 As Date, d2 As Date) As Task(Of DataTable())

@@ -4,6 +4,7 @@ Public Class frmRentalsByVehiclePrint
 
     Public Sub New()
         Text = "Rentals By Equipment"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.RentalsByVehicle.rdlc"
     End Sub
 
     Protected Overrides Async Function GetReportAsync(d1 As Date, d2 As Date) As Task(Of DataTable())

@@ -4,6 +4,7 @@ Public Class frmRentalsGroupByCustomerPrint
 
     Public Sub New()
         Text = "Rentals By Customer"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.RentalsGroupByCustomer.rdlc"
     End Sub
 
     Protected Overrides Async Function GetReportAsync(d1 As Date, d2 As Date) As Task(Of DataTable())

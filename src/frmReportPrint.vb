@@ -1,6 +1,7 @@
 Imports Microsoft.Reporting.WinForms
 ' The eight report forms inherit this one: each reads its data sets from the API as DataTables (DataSet1, DataSet2, …)
-' and shows them in ReportViewer1. Reports over a period (Ranged) ask the date range first and load on "Show".
+' and shows them in ReportViewer1 through the report definition its constructor names (src/*.rdlc). Reports over a
+' period (Ranged) ask the date range first and load on "Show".
 Public Class frmReportPrint
     Protected Ranged As Boolean = True
 

@@ -4,6 +4,7 @@ Public Class frmVehicleAllPrint
 
     Public Sub New()
         Text = "Equipment List"
+        ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.VehicleAll.rdlc"
         Ranged = False
     End Sub
 

@@ -1,7 +1,11 @@
-' Stands in for Microsoft ReportViewer for Windows Forms (Microsoft.Reporting.WinForms). It renders no RDLC:
-' RefreshReport shows each data source's rows in a read-only grid, and Print prints those rows as text lines.
+' Stands in for Microsoft ReportViewer for Windows Forms (Microsoft.Reporting.WinForms). Of the RDLC report definition
+' named by LocalReport.ReportEmbeddedResource (a manifest resource of the program) it reads only the DataSets and their
+' Fields, and draws no layout: RefreshReport shows, for each data set the definition declares, a read-only grid of its
+' Fields (Name) taken from the data source of that name (DataField), and Print prints those rows as text lines. As the
+' real viewer, it shows an error and no rows when the definition is not set or not found, or a data set has no source.
 Imports System.Collections
 Imports System.ComponentModel
+Imports System.Data
 Imports System.Drawing
 Imports System.Drawing.Printing
 Imports System.Windows.Forms
@@ -49,6 +53,18 @@ Namespace Microsoft.Reporting.WinForms
 
         Public ReadOnly Property LocalReport As New LocalReport
         Public ReadOnly Property ServerReport As New ServerReport
+        ' What RefreshReport shows: a table per data set of the definition (named as the data set), or the error text.
+        Public ReadOnly Property Tables As IReadOnlyList(Of DataTable)
+            Get
+                Return shown
+            End Get
+        End Property
+        Public ReadOnly Property ErrorText As String
+            Get
+                Return err
+            End Get
+        End Property
+        Private shown As New List(Of DataTable), err As String
         Private ReadOnly body As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.White}
 
         Public Sub New()
@@ -60,12 +76,19 @@ Namespace Microsoft.Reporting.WinForms
 
         Public Sub RefreshReport()
             body.Controls.Clear()
-            For Each ds In LocalReport.DataSources
-                Dim rows = ds.Rows()
+            shown = New List(Of DataTable)
+            err = Nothing
+            Try
+                shown = Read()
+            Catch ex As Exception
+                err = ex.Message
+                body.Controls.Add(New Label With {.Dock = DockStyle.Top, .AutoSize = True, .ForeColor = Color.Red, .Text = err})
+            End Try
+            For Each t In shown
                 Dim grid As New DataGridView With {.Dock = DockStyle.Top, .ReadOnly = True, .AllowUserToAddRows = False, .BackgroundColor = Color.White,
-                    .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells, .DataSource = rows}
-                grid.Height = grid.ColumnHeadersHeight + (rows.Count + 1) * grid.RowTemplate.Height
-                Dim caption As New Label With {.Dock = DockStyle.Top, .Text = ds.Name, .Font = New Font(Font, FontStyle.Bold)}
+                    .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells, .DataSource = t}
+                grid.Height = grid.ColumnHeadersHeight + (t.Rows.Count + 1) * grid.RowTemplate.Height
+                Dim caption As New Label With {.Dock = DockStyle.Top, .Text = t.TableName, .Font = New Font(Font, FontStyle.Bold)}
                 body.Controls.Add(caption)
                 caption.BringToFront()
                 body.Controls.Add(grid)
@@ -73,15 +96,38 @@ Namespace Microsoft.Reporting.WinForms
             Next
         End Sub
 
+        ' The definition's data sets, each filled with its Fields from the data source of its name.
+        Private Function Read() As List(Of DataTable)
+            Dim name = LocalReport.ReportEmbeddedResource
+            Dim asm = AppDomain.CurrentDomain.GetAssemblies().FirstOrDefault(Function(a) Not a.IsDynamic AndAlso a.GetManifestResourceNames().Contains(name))
+            If asm Is Nothing Then Throw New Exception($"The report definition for report '{name}' has not been specified.")
+            Dim rdl As XDocument
+            Using s = asm.GetManifestResourceStream(name)
+                rdl = XDocument.Load(s)
+            End Using
+            Dim ns = rdl.Root.Name.Namespace, r As New List(Of DataTable)
+            For Each d In rdl.Root.Elements(ns + "DataSets").Elements(ns + "DataSet")
+                Dim src = LocalReport.DataSources.FirstOrDefault(Function(x) x.Name = d.@Name)
+                If src Is Nothing Then Throw New Exception($"A data source instance has not been supplied for the data source '{d.@Name}'.")
+                Dim rows = src.Rows(), props = ListBindingHelper.GetListItemProperties(rows), fields = d.Elements(ns + "Fields").Elements(ns + "Field").ToList()
+                Dim t As New DataTable(d.@Name)
+                fields.ForEach(Sub(f) t.Columns.Add(f.@Name, GetType(Object)))
+                For Each item In rows
+                    t.Rows.Add(fields.Select(Function(f) props.Find(f.Element(ns + "DataField").Value, True)?.GetValue(item)).ToArray())
+                Next
+                r.Add(t)
+            Next
+            Return r
+        End Function
+
         Public Function PrintDialog() As DialogResult
             Dim lines As New List(Of String)
-            For Each ds In LocalReport.DataSources
-                Dim rows = ds.Rows()
-                Dim props = ListBindingHelper.GetListItemProperties(rows).Cast(Of PropertyDescriptor)()
-                lines.Add(ds.Name)
-                lines.Add(String.Join(" | ", props.Select(Function(p) p.Name)))
-                For Each item In rows
-                    lines.Add(String.Join(" | ", props.Select(Function(p) Convert.ToString(p.GetValue(item)))))
+            If err IsNot Nothing Then lines.Add(err)
+            For Each t In shown
+                lines.Add(t.TableName)
+                lines.Add(String.Join(" | ", t.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
+                For Each row As DataRow In t.Rows
+                    lines.Add(String.Join(" | ", row.ItemArray.Select(Function(v) Convert.ToString(v))))
                 Next
                 lines.Add("")
             Next

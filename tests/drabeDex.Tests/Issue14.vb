@@ -46,7 +46,7 @@ Public Class Issue14
         Put("agreementNew", New With {.AgreementNr = nr, .CusNr = cus, .Fname = cus & " Co", .Lname = cus, .PickupDate = at, .InvoiceTotal = sum, .AmountPaid = paid, .AmountDue = sum - paid})
     End Sub
 
-    ' Opens the report, runs it for the range as the user does and returns its data sets.
+    ' Opens the report, runs it for the range as the user does and returns the data sets its viewer shows.
     Private Function Run(t As Type, a As Date, b As Date) As DataTable()
         Dim r As DataTable() = Nothing
         fx.Ui(Sub()
@@ -56,7 +56,7 @@ Public Class Issue14
                   f.DateTimePicker2.Value = b
                   f.Button1.PerformClick()
                   AppFixture.WaitUntil(Function() f.ReportViewer1.LocalReport.DataSources.Count > 0)
-                  r = f.ReportViewer1.LocalReport.DataSources.Select(Function(s) CType(s.Value, DataTable)).ToArray()
+                  r = f.ReportViewer1.Tables.ToArray()
                   f.Close()
               End Sub)
         Return r
@@ -101,6 +101,19 @@ Public Class Issue14
         Dim sum = Run(GetType(drabeDex.frmDBPrint), D1, D2)
         Assert.Equal({"Rentals|3|380.75", "Invoices|2|180.5", "Payments|2|130.5"}, Rows(sum(0)))
         Assert.Equal({3, 2, 2}, sum.Skip(1).Select(Function(t) t.Rows.Count))
+    End Sub
+
+    <Fact>
+    Public Sub AReportWhoseDefinitionIsMissingShowsTheViewersError()
+        fx.Ui(Sub()
+                  Dim f As New drabeDex.frmCusAllPrint
+                  f.ReportViewer1.LocalReport.ReportEmbeddedResource = "drabeDex.Removed.rdlc"
+                  f.Show()
+                  AppFixture.WaitUntil(Function() f.ReportViewer1.LocalReport.DataSources.Count > 0)
+                  Assert.Equal("The report definition for report 'drabeDex.Removed.rdlc' has not been specified.", f.ReportViewer1.ErrorText)
+                  Assert.Empty(f.ReportViewer1.Tables)
+                  f.Close()
+              End Sub)
     End Sub
 
     <Fact>

@@ -158,7 +158,7 @@ Public Class Issue9
                   For Each p As frmContractPrint In {New frmContractPrint, New frmAgreementPrint}
                       p.Show()
                       AppFixture.WaitUntil(Function() p.ReportViewer1.LocalReport.DataSources.Count = 5)
-                      Dim ds = p.ReportViewer1.LocalReport.DataSources.ToDictionary(Function(x) x.Name, Function(x) CType(x.Value, DataTable))
+                      Dim ds = p.ReportViewer1.Tables.ToDictionary(Function(x) x.TableName)
                       Dim n = If(TypeOf p Is frmAgreementPrint, 0, 1)
                       Assert.Equal(If(n = 1, a, b), ds("DataSet8").Rows(0)("agreementNr"))
                       Assert.Equal("drabeDex Equipment Rental", ds("DataSet2").Rows(0)("companyName"))
