@@ -455,6 +455,7 @@ Partial Public Class Check_InNew
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        Me.Close()
         Me.Dispose()
 
     End Sub

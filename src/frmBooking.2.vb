@@ -252,7 +252,7 @@ Partial Public Class frmBooking
 
 
     ''' <summary>
-    ''' The row check reads DataGridView2, so it has to run before Dispose tears the form down.
+    ''' The row check reads DataGridView2, so it has to run before the form closes.
     ''' </summary>
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         ' 如果未提交且表格中有数据，删除数据库中的未提交记录
@@ -261,7 +261,7 @@ Partial Public Class frmBooking
         End If
 
         ' 关闭窗口
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click

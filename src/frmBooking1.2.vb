@@ -216,12 +216,8 @@ Partial Public Class frmBooking1
     End Sub
 
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
-        ' Equipment added to an order that was never submitted is removed before the form is
-        ' disposed; nothing is deleted after submission or when the grid is empty.
-        If Not _isOrderSubmitted AndAlso DataGridView2.RowCount > 0 Then
-            DeleteUnsubmittedData()
-        End If
-        Me.Dispose()
+        ' Closing removes the equipment added to an order that was never submitted.
+        Me.Close()
     End Sub
 
     '添加设备

@@ -26,10 +26,10 @@ Partial Public Class frmBooking1
     End Function
 
     ''' <summary>
-    ''' As an Async Sub, its failures cannot reach a caller, so they are only written to the debug
-    ''' output.
+    ''' Its failures are only written to the debug output. The Closing handler awaits it, so the
+    ''' HTTP client is released after the deletion.
     ''' </summary>
-    Private Async Sub DeleteUnsubmittedData()
+    Private Async Function DeleteUnsubmittedData() As Task
         Try
             Me.Cursor = Cursors.WaitCursor
             Await AgListDeleteByNr(TextBox2.Text)
@@ -39,7 +39,7 @@ Partial Public Class frmBooking1
             ' Restored in Finally so the wait cursor clears even when the delete throws.
             Me.Cursor = Cursors.Default
         End Try
-    End Sub
+    End Function
 
 
     Private Async Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click

@@ -135,7 +135,7 @@ Partial Public Class frmBooking1
     End Sub
 
     Friend Shared Sub UpdateButtonStates(_isOrderSubmitted As Boolean, DataGridView2 As DataGridView, Button6 As Button, Button9 As Button, Button10 As Button, ToolStripButton1 As ToolStripButton, ToolStripButton8 As ToolStripButton)
-        Dim hasData As Boolean = DataGridView2.RowCount > 0
+        Dim hasData As Boolean = If(TryCast(DataGridView2.DataSource, BindingSource)?.Count, 0) > 0
 
         ' Master Print/Save button (Button6)
         Button6.Enabled = If(_isOrderSubmitted, False, hasData)
@@ -170,9 +170,9 @@ Partial Public Class frmBooking1
     ''' Lines are deleted only when the order was never submitted and the grid has rows, so
     ''' submitted orders keep their data.
     ''' </summary>
-    Private Sub frmBooking_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Async Sub frmBooking_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Not _isOrderSubmitted AndAlso DataGridView2.RowCount > 0 Then
-            DeleteUnsubmittedData()
+            Await DeleteUnsubmittedData()
         End If
         ' The HTTP client is released only after the deletion step has run.
         CleanupResources()

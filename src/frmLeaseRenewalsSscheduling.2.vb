@@ -142,7 +142,7 @@ Partial Public Class frmLeaseRenewalsSscheduling
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 

@@ -440,6 +440,7 @@ Public Class frmMain
     Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             frmBooking.ShowDialog()
+            frmBooking.Dispose()
         Catch ex As Exception
 
         End Try
@@ -459,6 +460,7 @@ Public Class frmMain
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
         Try
             frmBooking1.ShowDialog()
+            frmBooking1.Dispose()
         Catch ex As Exception
 
         End Try

@@ -102,13 +102,13 @@ Public Class frmMakeUpdate
             ' This message appears whatever status the server returned. The status only goes to
             ' the console.
             MsgBox("Update completed.", vbOKOnly + vbExclamation, "Message")
-            Call Me.Dispose()
+            Call Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Call Me.Dispose()
+        Call Me.Close()
 
     End Sub
     Private Sub frmMakeUpdate_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing

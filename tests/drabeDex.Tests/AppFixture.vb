@@ -80,6 +80,23 @@ Public Class AppFixture
         Loop
     End Sub
 
+    ' Runs show (the ShowDialog of a form's opener) while another window is open, and close inside the dialog's modal loop
+    ' once ready holds (or 15 s on); tells whether that window takes input again afterwards.
+    Public Shared Function OpenerEnabledAfter(show As Action, ready As Func(Of Boolean), close As Action) As Boolean
+        Dim until = DateTime.Now.AddSeconds(15)
+        Using opener As New Form, t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   If Not ready() AndAlso DateTime.Now < until Then Return
+                                   t.Stop()
+                                   close()
+                               End Sub
+            opener.Show()
+            t.Start()
+            show()
+            Return opener.Enabled
+        End Using
+    End Function
+
     Public Function GetJson(route As String) As JToken
         Using client As New WebClient()
             Return JToken.Parse(client.DownloadString(BaseUrl & route))

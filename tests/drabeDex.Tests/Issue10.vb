@@ -73,6 +73,9 @@ Public Class Issue10
                   Assert.Equal(300D, Amounts(Lines(nr)(0), "invoiceTotal")(0))
                   Assert.Equal({0D, 700D, 600D}, Amounts(Header(nr), "ethcharges", "invoiceTotal", "amountDue"))
                   f.Button4.PerformClick()
+                  ' The contract list's Check In shows it as a dialog.
+                  f = Global.drabeDex.My.MyProject.Forms.Check_InNew
+                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf f.ShowDialog, Function() f.DataGridView2.RowCount > 0, AddressOf f.Button4.PerformClick) AndAlso f.IsDisposed)
               End Sub)
     End Sub
 

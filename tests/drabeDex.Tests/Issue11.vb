@@ -168,6 +168,10 @@ Public Class Issue11
         Assert.Equal(d.AddDays(2), Line("renew")("returnDate").ToObject(Of Date))
         renew(d.AddDays(4), "50", "")
         renew(d.AddDays(4.5), "30", "")
+        fx.Ui(Sub()
+                  Dim f As New frmLeaseRenewalsSscheduling
+                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf f.ShowDialog, Function() f.SchedulerDataStorage1.Appointments.DataSource IsNot Nothing, AddressOf f.Button4.PerformClick) AndAlso f.IsDisposed)
+              End Sub)
         Dim l = Line("renew")
         Assert.Equal({"Yes", "80", d.AddDays(2).ToString("s")}, {CStr(l("renewal")), CStr(l("renewalCharges")), l("beforeRenewalDate").ToObject(Of Date).ToString("s")})
     End Sub

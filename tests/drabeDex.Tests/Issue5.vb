@@ -140,9 +140,9 @@ Public Class Issue5
         Assert.Equal({"Honda", "150", "500", "5", "80"}, {"vehicleTypeName", "weekHireCharge", "monthHireCharge", "hourHireCharge", "deposit"}.Select(Function(k) v(0)(k).ToString()))
     End Sub
 
-    ' Opens frmMakeUpdate for the brand chosen in frmCLSZ (as its dialog from Button1, or shown directly), lets it load,
-    ' gives it a picture file and runs act on it.
-    Private Function UpdateBrand(brand As String, act As Action(Of frmMakeUpdate), Optional modal As Boolean = True) As Byte()
+    ' Opens frmMakeUpdate for the brand chosen in frmCLSZ as its dialog from Button1, lets it load, gives it a picture file
+    ' and runs act on it; frmCLSZ takes input again after it.
+    Private Function UpdateBrand(brand As String, act As Action(Of frmMakeUpdate)) As Byte()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Tag & Guid.NewGuid().ToString("N") & ".png")
         Using b As New Bitmap(4, 4)
             b.SetPixel(1, 1, Color.Red)
@@ -155,19 +155,15 @@ Public Class Issue5
                   f.Combo1.Text = brand
                   Dim run As Action = Sub()
                                           Dim m = Global.drabeDex.My.MyProject.Forms.frmMakeUpdate
-                                          If Not modal Then m.Show()
                                           AppFixture.WaitUntil(Function() m.TextBox5.Text = brand AndAlso m.Label1.Text <> "Label1")
                                           m.TextBox2.Text = file
                                           act(m)
                                           If Not m.IsDisposed Then m.Button3.PerformClick()
                                       End Sub
-                  If modal Then
-                      f.BeginInvoke(run)
-                      f.Button1.PerformClick()
-                      AppFixture.WaitUntil(Function() f.Combo1.Items.Count > 0)
-                  Else
-                      run()
-                  End If
+                  f.BeginInvoke(run)
+                  f.Button1.PerformClick()
+                  Assert.True(f.Enabled)
+                  AppFixture.WaitUntil(Function() f.Combo1.Items.Count > 0)
                   f.Close()
               End Sub)
         Return IO.File.ReadAllBytes(file)
@@ -193,12 +189,11 @@ Public Class Issue5
     End Sub
 
     ' The off-screen Save (Button4) sends the chosen file (TextBox2), not the stored path of the old picture (TextBox1).
-    ' Shown directly: on Mono its Dispose inside a modal run leaves forms opened later disabled.
     <Fact>
     Sub BrandPictureIsSentByTheMultipartSave()
         Dim before = BrandImage("Caterpillar")
         fx.Messages.Clear()
-        Dim bytes = UpdateBrand("Caterpillar", Sub(m) m.Button4.PerformClick(), False)
+        Dim bytes = UpdateBrand("Caterpillar", Sub(m) m.Button4.PerformClick())
         Assert.Contains("Message|Update completed.", fx.Messages)
         Assert.NotEqual(before, BrandImage("Caterpillar"))
         Assert.Equal(bytes, fx.Server.Db.ReadFile(BrandImage("Caterpillar")))

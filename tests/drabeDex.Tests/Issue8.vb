@@ -75,6 +75,9 @@ Public Class Issue8
         fx.Ui(Sub()
                   Dim f = MyProject.Forms.frmBooking1
                   Dim nr = Open(f, 240D)
+                  f.TabControl1.SelectedTab = f.TabPage2
+                  Application.DoEvents()
+                  Assert.True(f.Button6.Enabled AndAlso f.ToolStripButton8.Enabled)
                   f.ComboBox2.SelectedIndex = 0
                   f.ComboBox1.SelectedIndex = 1
                   Tick(f.DataGridView1, 2)
@@ -90,19 +93,32 @@ Public Class Issue8
               End Sub)
     End Sub
 
+    ' Rental Now closes by its Close button, New Booking by its close box; shown from the main window's tool bar, either
+    ' leaves the windows usable and is a new form at the next opening.
     <Fact>
     Public Sub DeleteRemovesTheSelectedLineAndClosingUnsavedRemovesTheRest()
         fx.Ui(Sub()
                   Dim f = MyProject.Forms.frmBooking
                   Dim nr = Open(f, 100D, 200D)
                   fx.Messages.Clear()
-                  f.DataGridView2.CurrentCell = f.DataGridView2.Rows(1).Cells(1)
+                  f.DataGridView2.CurrentCell = f.DataGridView2.Rows(0).Cells(1)
                   f.ToolStripButton8.PerformClick()
                   AppFixture.WaitUntil(Function() f.DataGridView2.RowCount = 1)
-                  Assert.Equal("100", CStr(fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Single()("invoiceTotal")))
+                  Assert.Equal("200", CStr(fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Single()("invoiceTotal")))
                   Assert.Contains("Message|The record was successfully deleted", fx.Messages)
                   f.Button4.PerformClick()
                   AppFixture.WaitUntil(Function() Not fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Any())
+                  Dim m = Issue4.LogIn(fx, "admin", "admin")
+                  Dim b = MyProject.Forms.frmBooking1
+                  nr = Open(b, 300D)
+                  b.Close()
+                  AppFixture.WaitUntil(Function() Not fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Any())
+                  f = MyProject.Forms.frmBooking : b = MyProject.Forms.frmBooking1
+                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf m.ToolStripButton1.PerformClick, Function() f.DataGridView1.RowCount = 4, AddressOf f.Button4.PerformClick))
+                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf m.ToolStripButton8.PerformClick, Function() b.DataGridView1.RowCount = 4, AddressOf b.Close))
+                  Assert.True(m.Enabled AndAlso f.IsDisposed AndAlso b.IsDisposed)
+                  Assert.Empty(fx.Messages)
+                  m.Close()
               End Sub)
     End Sub
 
