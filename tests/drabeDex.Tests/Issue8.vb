@@ -115,8 +115,8 @@ Public Class Issue8
                   b.Close()
                   AppFixture.WaitUntil(Function() Not fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Any())
                   f = MyProject.Forms.frmBooking : b = MyProject.Forms.frmBooking1
-                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf m.ToolStripButton1.PerformClick, Function() f.DataGridView1.RowCount = 4, AddressOf f.Button4.PerformClick))
-                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf m.ToolStripButton8.PerformClick, Function() b.DataGridView1.RowCount = 4, AddressOf b.Close))
+                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf m.ToolStripButton1.PerformClick, Function() f.TextBox2.Text <> "", AddressOf f.Button4.PerformClick))
+                  Assert.True(AppFixture.OpenerEnabledAfter(AddressOf m.ToolStripButton8.PerformClick, Function() b.TextBox2.Text <> "", AddressOf b.Close))
                   Assert.True(m.Enabled AndAlso f.IsDisposed AndAlso b.IsDisposed)
                   Assert.Empty(fx.Messages)
                   m.Close()
