@@ -77,28 +77,25 @@ Public Class frmEmployee
     ' the text; All lists every one.
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
         Dim s As String = ToolStripTextBox1.Text
+        Dim match As Predicate(Of Employee), what As String
         Select Case ToolStripComboBox1.Text
             Case "All"
                 ShowEmployee()
+                Return
             Case "Employee name"
-                If Not String.IsNullOrEmpty(s) Then
-                    ShowEmployee(Function(x) InStr(x.EmployeeName, s, CompareMethod.Text) > 0)
-                Else
-                    MessageBox.Show("Please enter an employee name", "Input Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                End If
+                what = "an employee name" : match = Function(x) InStr(x.EmployeeName, s, CompareMethod.Text) > 0
             Case "Gender"
-                If Not String.IsNullOrEmpty(s) Then
-                    ShowEmployee(Function(x) StrComp(x.Gender, s, CompareMethod.Text) = 0)
-                Else
-                    MessageBox.Show("Please enter a gender", "Input Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                End If
+                what = "a gender" : match = Function(x) StrComp(x.Gender, s, CompareMethod.Text) = 0
             Case "Location"
-                If Not String.IsNullOrEmpty(s) Then
-                    ShowEmployee(Function(x) InStr(x.Posi, s, CompareMethod.Text) > 0)
-                Else
-                    MessageBox.Show("Please enter a location", "Input Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                End If
+                what = "a location" : match = Function(x) InStr(x.Posi, s, CompareMethod.Text) > 0
+            Case Else
+                Return
         End Select
+        If Not String.IsNullOrEmpty(s) Then
+            ShowEmployee(match)
+        Else
+            MessageBox.Show("Please enter " & what, "Input Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
