@@ -116,7 +116,7 @@ Partial Public Class Check_InNew
 
                 ' Image.FromFile throws if this file is missing and keeps it locked until the
                 ' image is disposed.
-                Dim sPath As String = Application.StartupPath & "\MakeImage\20240409103048.jpg"
+                Dim sPath As String = Path.Combine(Application.StartupPath, "MakeImage", "20240409103048.jpg")
 
                 PictureBox2.Image = Image.FromFile(sPath)
 
@@ -124,7 +124,7 @@ Partial Public Class Check_InNew
 
         Else
 
-            Dim sPath As String = Application.StartupPath & "\MakeImage\20240409103048.jpg"
+            Dim sPath As String = Path.Combine(Application.StartupPath, "MakeImage", "20240409103048.jpg")
 
             PictureBox2.Image = Image.FromFile(sPath)
 

@@ -341,7 +341,7 @@ Partial Public Class frmContractlist
     Private Sub LoadDefaultVehicleImage()
         Try
             ' Set default vehicle image
-            Dim defaultVehicleImagePath As String = Application.StartupPath & "\MakeImage\20240409103048.jpg"
+            Dim defaultVehicleImagePath As String = Path.Combine(Application.StartupPath, "MakeImage", "20240409103048.jpg")
             If File.Exists(defaultVehicleImagePath) Then
                 ' A missing file leaves PictureBox2 unchanged, and an existing file stays locked
                 ' while the image is in use.

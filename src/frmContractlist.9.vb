@@ -122,7 +122,7 @@ Partial Public Class frmContractlist
 
     Private Async Function ImageShow() As Task(Of Task)
         If TextBox33.Text = "" Then
-            Dim fNamePhotoP As String = Application.StartupPath & "\MakeImage\20240409103048.jpg"
+            Dim fNamePhotoP As String = Path.Combine(Application.StartupPath, "MakeImage", "20240409103048.jpg")
 
             ' Image.FromFile keeps this file locked until the image is disposed.
             PictureBox2.Image = Image.FromFile(fNamePhotoP)
@@ -138,7 +138,7 @@ Partial Public Class frmContractlist
             Dim fileStream As Stream = Await responseV.Content.ReadAsStreamAsync()
             PictureBox2.Image = Image.FromStream(fileStream)
         Else
-            Dim fNamePhotoP As String = Application.StartupPath & "\MakeImage\20240409103048.jpg"
+            Dim fNamePhotoP As String = Path.Combine(Application.StartupPath, "MakeImage", "20240409103048.jpg")
 
             PictureBox2.Image = Image.FromFile(fNamePhotoP)
         End If

@@ -225,7 +225,7 @@ Public Class frmMakeUpdate
         Try
             If Me.TextBox1.Text = "" Then
                 ' 如果TextBox1为空，则显示默认图片
-                Dim imagePath As String = Application.StartupPath & "\MakeImage\20240409103048.jpg"  ' 默认图片的路径
+                Dim imagePath As String = Path.Combine(Application.StartupPath, "MakeImage", "20240409103048.jpg")  ' 默认图片的路径
                 Me.PictureBox1.Image = Image.FromFile(imagePath)
             Else
                 ' 如果TextBox1不为空，则尝试从服务器获取图片

@@ -181,6 +181,7 @@ Namespace DevComponents.DotNetBar
         Protected Sub New()
             DoubleBuffered = True
             ResizeRedraw = True
+            SetStyle(ControlStyles.Selectable, False)
             AddHandler Hub.Changed, AddressOf Changed
         End Sub
 
