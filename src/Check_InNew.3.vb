@@ -90,6 +90,7 @@ Partial Public Class Check_InNew
 
 
         Catch exp As Exception
+            System.Windows.Forms.MessageBox.Show(exp.Message)
         End Try
     End Function
 
@@ -176,6 +177,7 @@ Partial Public Class Check_InNew
             DataGridView2.Columns(28).HeaderText = "Renewal Description"
 
         Catch exp As Exception
+            System.Windows.Forms.MessageBox.Show(exp.Message)
         End Try
 
     End Function
