@@ -53,6 +53,7 @@ Partial Public Class Check_InNew
                 MessageBox.Show("Error: " & response.StatusCode)
 
             End If
+            response.Dispose()
 
 
         Catch ex As Exception
@@ -60,6 +61,11 @@ Partial Public Class Check_InNew
             ' Covers connection failures and timeouts from PutAsync. The Uri built from myUrl
             ' above sits outside this Try, so a malformed myUrl throws to the caller.
             MessageBox.Show("Error: " + ex.Message)
+
+        Finally
+
+            contentPost.Dispose()
+            httpContent.Dispose()
 
         End Try
 
@@ -103,6 +109,10 @@ Partial Public Class Check_InNew
 
             MessageBox.Show("Error: " + ex.Message)
 
+        Finally
+
+            httpContent.Dispose()
+
         End Try
 
 
@@ -140,6 +150,10 @@ Partial Public Class Check_InNew
         Catch ex As Exception
 
             MessageBox.Show("Error: " + ex.Message)
+
+        Finally
+
+            httpContent.Dispose()
 
         End Try
 
@@ -181,6 +195,10 @@ Partial Public Class Check_InNew
         Catch ex As Exception
 
             MessageBox.Show("Error: " + ex.Message)
+
+        Finally
+
+            httpContent.Dispose()
 
         End Try
 
@@ -244,6 +262,10 @@ Partial Public Class Check_InNew
         Catch ex As Exception
 
             MessageBox.Show("Error: " + ex.Message)
+
+        Finally
+
+            httpContent.Dispose()
 
         End Try
 
