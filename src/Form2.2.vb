@@ -314,10 +314,11 @@ Partial Public Class Form2
     Private Sub PictureBox189_Click_1(sender As Object, e As EventArgs) Handles PictureBox189.Click
         Try
             ' ShowDialog throws InvalidOperationException when frmCLSZ is already visible, for
-            ' example after a modeless Show. The empty Catch discards that and any other
-            ' exception, so the click then does nothing and reports nothing.
+            ' example after a modeless Show. The Catch reports that and any other exception
+            ' to the user in a message box.
             frmCLSZ.ShowDialog()
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
     End Sub
