@@ -10,6 +10,8 @@ Imports drabeDex.frmLeaseRenewalsSscheduling
 Partial Public Class Sscheduling
     Inherits System.Windows.Forms.Form
 
+    Private _veNameRequest As Integer
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -99,7 +101,7 @@ Partial Public Class Sscheduling
 
 
     ''' <summary>
-    ''' Any failure is caught silently, so the detail boxes keep their earlier text.
+    ''' Any failure is reported to the user, and the detail boxes keep their earlier text.
     ''' </summary>
     Private Async Function ShowEquimentByStr(sStr As String) As Task
         Try
@@ -107,59 +109,66 @@ Partial Public Class Sscheduling
                 Return
             End If
 
-            Dim client As New HttpClient()
-            client.BaseAddress = New Uri(myUrl)
-            client.DefaultRequestHeaders.Accept.Clear()
-            client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
+            Using client As New HttpClient()
+                client.BaseAddress = New Uri(myUrl)
+                client.DefaultRequestHeaders.Accept.Clear()
+                client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
 
-            Dim response = Await client.GetStringAsync($"QCLBK/getQclbkEQByStrlist{sStr}")
+                Dim response = Await client.GetStringAsync($"QCLBK/getQclbkEQByStrlist{sStr}")
 
 
-            Dim qclbkList As List(Of QclbkEQ) = JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(response)
+                Dim qclbkList As List(Of QclbkEQ) = JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(response)
 
-            ' Only the first match is used; with no match, nothing is overwritten.
-            If qclbkList IsNot Nothing AndAlso qclbkList.Count > 0 Then
-                Dim qclbk = qclbkList(0)
-                TextBox6.Text = qclbk.SerialNumber
-                TextBox4.Text = qclbk.Brand
-                TextBox5.Text = qclbk.Model
-                DescriTextBox.Text = qclbk.Descri
-                TextBox9.Text = qclbk.Dtype
-                TextBox7.Text = qclbk.Ck
-                TextBox8.Text = CStr(qclbk.DOM.Value)
-            End If
+                ' Only the first match is used; with no match, nothing is overwritten.
+                If qclbkList IsNot Nothing AndAlso qclbkList.Count > 0 Then
+                    Dim qclbk = qclbkList(0)
+                    TextBox6.Text = qclbk.SerialNumber
+                    TextBox4.Text = qclbk.Brand
+                    TextBox5.Text = qclbk.Model
+                    DescriTextBox.Text = qclbk.Descri
+                    TextBox9.Text = qclbk.Dtype
+                    TextBox7.Text = qclbk.Ck
+                    TextBox8.Text = If(qclbk.DOM.HasValue, CStr(qclbk.DOM.Value), "")
+                End If
+            End Using
 
         Catch ex As Exception
+            MessageBox.Show($"Error in ShowEquimentByStr: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
     Private Async Function ShowByVeName(sName As String) As Task
         Try
             Dim client As HttpClient
             If String.IsNullOrEmpty(sName) Then Exit Function
+            _veNameRequest += 1
+            Dim request = _veNameRequest
 
             client = New HttpClient()
-            client.BaseAddress = New Uri(myUrl)
-            client.DefaultRequestHeaders.Accept.Clear()
-            client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
+            Using client
+                client.BaseAddress = New Uri(myUrl)
+                client.DefaultRequestHeaders.Accept.Clear()
+                client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
 
 
-            Dim response = Await client.GetStringAsync($"Vehicle/getVeByVeName{sName}")
-            Dim vehicleList As List(Of Vehicle) = JsonConvert.DeserializeObject(Of List(Of Vehicle))(response)
+                Dim response = Await client.GetStringAsync($"Vehicle/getVeByVeName{Uri.EscapeDataString(sName)}")
+                If request <> _veNameRequest Then Exit Function
+                Dim vehicleList As List(Of Vehicle) = JsonConvert.DeserializeObject(Of List(Of Vehicle))(response)
 
-            ' The image is cleared before the check, but the rate boxes keep their old values when
-            ' no vehicle matches.
-            TextBox33.Text = ""
+                ' The image is cleared before the check, but the rate boxes keep their old values when
+                ' no vehicle matches.
+                TextBox33.Text = ""
 
-            If vehicleList IsNot Nothing AndAlso vehicleList.Count > 0 Then
-                Dim vehicle = vehicleList(0)
-                TextBox19.Text = vehicle.DailyHireCharge
-                TextBox22.Text = vehicle.MonthHireCharge
-                TextBox16.Text = vehicle.Deposit
-                TextBox20.Text = vehicle.HourHireCharge
-                TextBox21.Text = vehicle.WeekHireCharge
-                TextBox33.Text = vehicle.VehicleMakeImage
+                If vehicleList IsNot Nothing AndAlso vehicleList.Count > 0 Then
+                    Dim vehicle = vehicleList(0)
+                    TextBox19.Text = vehicle.DailyHireCharge
+                    TextBox22.Text = vehicle.MonthHireCharge
+                    TextBox16.Text = vehicle.Deposit
+                    TextBox20.Text = vehicle.HourHireCharge
+                    TextBox21.Text = vehicle.WeekHireCharge
+                    TextBox33.Text = vehicle.VehicleMakeImage
 
-            End If
+                End If
+            End Using
 
         Catch ex As Exception
             MessageBox.Show($"Error in ShowByVeName: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -172,6 +181,7 @@ Partial Public Class Sscheduling
         Try
             ' An empty model writes "0" into the rate boxes without a request.
             If TextBox5.Text = "" Then
+                _veNameRequest += 1
                 TextBox19.Text = "0"
                 TextBox22.Text = "0"
                 TextBox16.Text = "0"
