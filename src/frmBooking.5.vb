@@ -113,11 +113,13 @@ Partial Public Class frmBooking
         Try
             Dim response As HttpResponseMessage
             If Not String.IsNullOrEmpty(TextBox32.Text) Then
-                response = Await _httpClient.GetAsync("VehicleType?fileroad=" + TextBox32.Text)
+                response = Await _httpClient.GetAsync("VehicleType?fileroad=" + Uri.EscapeDataString(TextBox32.Text))
 
                 If response.IsSuccessStatusCode Then
                     Using Stream = Await response.Content.ReadAsStreamAsync()
-                        PictureBox2.Image = Image.FromStream(Stream)
+                        Using img = Image.FromStream(Stream)
+                            PictureBox2.Image = New Bitmap(img)
+                        End Using
 
                     End Using
                 Else
