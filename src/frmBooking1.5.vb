@@ -129,7 +129,9 @@ Partial Public Class frmBooking1
                 ' default image.
                 If response.IsSuccessStatusCode Then
                     Using imageStream = Await response.Content.ReadAsStreamAsync()
-                        PictureBox2.Image = Image.FromStream(imageStream)
+                        Using streamImage = Image.FromStream(imageStream)
+                            PictureBox2.Image = New Bitmap(streamImage)
+                        End Using
                     End Using
                 Else
                     ' Xử lý trường hợp API không trả về hình ảnh thành công
