@@ -27,8 +27,7 @@ Partial Public Class frmChangeVehicle
         ' values.
         If Not String.IsNullOrEmpty(sStr) Then
 
-            ' Network or JSON failures are swallowed with no message, leaving the text boxes as
-            ' they were.
+            ' Network or JSON failures clear the text boxes and show the error.
             Try
                 Using httpClient = CreateHttpClient()
 
@@ -54,6 +53,13 @@ Partial Public Class frmChangeVehicle
 
 
             Catch ex As Exception
+                TextBox12.Text = ""
+                TextBox14.Text = ""
+                TextBox13.Text = ""
+                TextBox2.Text = ""
+                TextBox10.Text = ""
+                TextBox3.Text = ""
+                ShowError("ShowEquimentByStr", ex)
             End Try
 
         End If
@@ -82,6 +88,7 @@ Partial Public Class frmChangeVehicle
             Await PostDataAsync("AgreementList/AgreementUpdateQueryChangeEQAsync", sChangeEQ, HttpMethod.Put)
         Catch ex As Exception
             ShowError("UpdateQueryChangeEQ", ex)
+            Throw
         End Try
     End Function
 
@@ -123,10 +130,9 @@ Partial Public Class frmChangeVehicle
                     response = Await httpClient.PutAsync(url, content)
                 End If
 
-                ' A failed status only shows a message and does not throw, so callers carry on as
-                ' if the save worked.
+                ' A failed status throws, so callers do not carry on as if the save worked.
                 If Not response.IsSuccessStatusCode Then
-                    MessageBox.Show($"Error: {response.StatusCode}")
+                    Throw New HttpRequestException($"Error: {response.StatusCode}")
                 End If
             End Using
         Catch ex As Exception
