@@ -148,52 +148,54 @@ Partial Public Class frmChangeVehicle
         Dim conflicts As New List(Of String)()
 
         Try
-            Dim httpClient As New HttpClient()
-            ' Relative paths such as the one below resolve against myUrl, so myUrl needs its
-            ' trailing slash for the path to be appended rather than replace its last segment.
-            httpClient.BaseAddress = New Uri(myUrl)
-            httpClient.DefaultRequestHeaders.Accept.Clear()
-            httpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
+            Using httpClient As New HttpClient()
+                ' Relative paths such as the one below resolve against myUrl, so myUrl needs its
+                ' trailing slash for the path to be appended rather than replace its last segment.
+                httpClient.BaseAddress = New Uri(myUrl)
+                httpClient.DefaultRequestHeaders.Accept.Clear()
+                httpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
 
-            ' Get overdue agreements
-            Dim response As String = Await httpClient.GetStringAsync("AgreementList/getAgreementListByOverDue")
-            Dim agreements As List(Of AgreementList) = JsonConvert.DeserializeObject(Of List(Of AgreementList))(response)
+                ' Get overdue agreements
+                Dim response As String = Await httpClient.GetStringAsync("AgreementList/getAgreementListByOverDue")
+                Dim agreements As List(Of AgreementList) = JsonConvert.DeserializeObject(Of List(Of AgreementList))(response)
 
-            ' Covers an empty body or a JSON null as well as an empty list.
-            If agreements IsNot Nothing AndAlso agreements.Count > 0 Then
-                For Each agreement In agreements
-                    Dim equipID As String = String.Format("{0} {1} {2}", agreement.VePlateNr, agreement.VeBrand, agreement.VeModel)
+                ' Covers an empty body or a JSON null as well as an empty list.
+                If agreements IsNot Nothing AndAlso agreements.Count > 0 Then
+                    For Each agreement In agreements
+                        Dim equipID As String = String.Format("{0} {1} {2}", agreement.VePlateNr, agreement.VeBrand, agreement.VeModel)
 
-                    ' Only process if this is the equipment we're checking
-                    If equipID = equipmentIdentifier Then
-                        ' Overdue contracts without a return date are skipped and never count as a
-                        ' conflict.
-                        If agreement.ReturnDate.HasValue Then
-                            ' Check if this agreement's end date overlaps with our selected time
-                            Dim agreementEndDate As DateTime = agreement.ReturnDate.Value
-                            ' The overdue window runs from the due return time up to now. The
-                            ' pickup has already passed, so only this part of the contract can
-                            ' still clash with the selected period.
-                            Dim agreementCurrentDate As DateTime = Now()
+                        ' Only process if this is the equipment we're checking
+                        If equipID = equipmentIdentifier Then
+                            ' Overdue contracts without a return date are skipped and never count as a
+                            ' conflict.
+                            If agreement.ReturnDate.HasValue Then
+                                ' Check if this agreement's end date overlaps with our selected time
+                                Dim agreementEndDate As DateTime = agreement.ReturnDate.Value
+                                ' The overdue window runs from the due return time up to now. The
+                                ' pickup has already passed, so only this part of the contract can
+                                ' still clash with the selected period.
+                                Dim agreementCurrentDate As DateTime = Now()
 
-                            ' Check for overlap - this logic works with the fact that the pickup date has already passed
-                            If IsTimeOverlap(startTime, endTime, agreementEndDate, agreementCurrentDate) Then
-                                ' Whole hours from the due return time to the current time, shown
-                                ' in the message only. It does not decide whether a conflict
-                                ' exists.
-                                Dim hoursOverdue As Integer = CInt(DateDiff("h", agreementEndDate, agreementCurrentDate))
-                                Dim conflictMsg As String = String.Format("• Overdue Contract {0}: Should have returned at {1:yyyy-MM-dd HH:mm} (Currently {2} hours overdue) - Customer: {3} {4}",
-                                                                       agreement.AgreementNr, agreementEndDate, hoursOverdue, agreement.Fname, agreement.Lname)
-                                conflicts.Add(conflictMsg)
+                                ' Check for overlap - this logic works with the fact that the pickup date has already passed
+                                If IsTimeOverlap(startTime, endTime, agreementEndDate, agreementCurrentDate) Then
+                                    ' Whole hours from the due return time to the current time, shown
+                                    ' in the message only. It does not decide whether a conflict
+                                    ' exists.
+                                    Dim hoursOverdue As Integer = CInt(DateDiff("h", agreementEndDate, agreementCurrentDate))
+                                    Dim conflictMsg As String = String.Format("• Overdue Contract {0}: Should have returned at {1:yyyy-MM-dd HH:mm} (Currently {2} hours overdue) - Customer: {3} {4}",
+                                                                           agreement.AgreementNr, agreementEndDate, hoursOverdue, agreement.Fname, agreement.Lname)
+                                    conflicts.Add(conflictMsg)
+                                End If
                             End If
                         End If
-                    End If
-                Next
-            End If
+                    Next
+                End If
+            End Using
         Catch ex As Exception
-            ' A failed request or parse is only written to debug output. The list collected so far
-            ' is returned, so this source then adds no conflicts.
+            ' A failed request or parse is written to debug output and passed on, so the caller
+            ' treats the check as failed.
             Debug.WriteLine($"Error in CheckOverDueConflicts: {ex.Message}")
+            Throw
         End Try
 
         Return conflicts
