@@ -199,7 +199,7 @@ Partial Public Class frmChangeVehicle
     End Sub
 
     Private Sub frmChangeVehicle_ImeModeChanged(sender As Object, e As EventArgs) Handles Me.ImeModeChanged
-        Me.Dispose()
+
     End Sub
 
 
