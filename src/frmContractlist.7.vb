@@ -121,7 +121,9 @@ Partial Public Class frmContractlist
                             If allCustomerImages(imagePath) IsNot Nothing Then
                                 ' The PictureBox gets its own copy, so the cached image is never
                                 ' the one being displayed.
+                                Dim previousImage As Image = PictureBox1.Image
                                 PictureBox1.Image = CType(allCustomerImages(imagePath).Clone(), Image)
+                                If previousImage IsNot Nothing Then previousImage.Dispose()
                                 Return
                             End If
                         Catch ex As Exception
@@ -146,7 +148,9 @@ Partial Public Class frmContractlist
                                 ' Image.FromStream needs its stream open for the image's lifetime,
                                 ' so only clones outlive the Using block.
                                 Dim img = Image.FromStream(stream)
+                                Dim replacedImage As Image = PictureBox1.Image
                                 PictureBox1.Image = CType(img.Clone(), Image)
+                                If replacedImage IsNot Nothing Then replacedImage.Dispose()
                                 Try
                                     ' TryAdd leaves an existing entry in place when another call
                                     ' cached this path first.
