@@ -26,7 +26,9 @@ Partial Public Class frmContractlist
 
                         If response.IsSuccessStatusCode Then
                             Using stream = Await response.Content.ReadAsStreamAsync()
-                                PictureBox1.Image = Image.FromStream(stream)
+                                Using img = Image.FromStream(stream)
+                                    PictureBox1.Image = New Bitmap(img)
+                                End Using
                             End Using
                         Else
                             LoadDefaultCustomerImage()
