@@ -25,7 +25,6 @@ Public Class frmGYSLX
             MsgBox("The Default Payment method cannot be empty", 64, "Message")
         Else
             Dim t As Task(Of Task) = AddLX(newvalue)
-            MsgBox("Added successfully", 64, "Message")
         End If
 
     End Sub
@@ -40,8 +39,6 @@ Public Class frmGYSLX
                 ' The entry is identified by its displayed text, not by Gyslxid, so whatever is
                 ' typed in the box is what gets sent.
                 Dim t As Task(Of Task) = LXDelete(Combo1.Text)
-                MsgBox("Delete successful", 64, "Message")
-                Combo1.Text = ""
             Else
                 Exit Sub
             End If
@@ -59,7 +56,6 @@ Public Class frmGYSLX
             Exit Sub
         Else
             Dim t As Task(Of Task) = AddLY(newvalue)
-            MsgBox("Added successfully", 64, "Message")
 
         End If
 
@@ -71,8 +67,6 @@ Public Class frmGYSLX
             rtn = MsgBox("Are you sure that you want to delete the record", 4 + 256 + 16, "Message")
             If rtn = vbYes Then
                 Dim t As Task(Of Task) = LYDelete(ComboBox1.Text)
-                MsgBox("Delete successful", 64, "Message")
-                ComboBox1.Text = ""
             Else
                 Exit Sub
             End If
@@ -107,11 +101,13 @@ Public Class frmGYSLX
             httpclient.BaseAddress = New Uri(myUrl)
             ' The name is appended straight onto the route, so the server takes the entry to
             ' delete from the path.
-            Dim response As HttpResponseMessage = Await httpclient.DeleteAsync(String.Format("Gysly/deletegysly{0}", sMC))
+            Dim response As HttpResponseMessage = Await httpclient.DeleteAsync(String.Format("Gysly/deletegysly{0}", Uri.EscapeDataString(sMC)))
             If response.IsSuccessStatusCode = True Then
                 Dim result As String = Await response.Content.ReadAsStringAsync()
                 ' The drop-down is reloaded only after the server reports success. On failure it
                 ' keeps its current items.
+                MsgBox("Delete successful", 64, "Message")
+                ComboBox1.Text = ""
                 Dim t2 As Task(Of Task) = GYSLYShow()
             Else
                 MessageBox.Show("Error: " & response.StatusCode)
@@ -124,9 +120,11 @@ Public Class frmGYSLX
         Try
             Dim httpclient As HttpClient = New HttpClient()
             httpclient.BaseAddress = New Uri(myUrl)
-            Dim response As HttpResponseMessage = Await httpclient.DeleteAsync(String.Format("Gyslx/deletegyslx{0}", sMC))
+            Dim response As HttpResponseMessage = Await httpclient.DeleteAsync(String.Format("Gyslx/deletegyslx{0}", Uri.EscapeDataString(sMC)))
             If response.IsSuccessStatusCode = True Then
                 Dim result As String = Await response.Content.ReadAsStringAsync()
+                MsgBox("Delete successful", 64, "Message")
+                Combo1.Text = ""
                 Dim t2 As Task(Of Task) = GYSLXShow()
             Else
                 MessageBox.Show("Error: " & response.StatusCode)
@@ -148,6 +146,7 @@ Public Class frmGYSLX
             Dim response As HttpResponseMessage = Await httpclient.PostAsync("Gysly/addgyslx", stringContent)
             If response.IsSuccessStatusCode = True Then
                 Dim jsonList As String = Await response.Content.ReadAsStringAsync()
+                MsgBox("Added successfully", 64, "Message")
                 Dim t2 As Task(Of Task) = GYSLYShow()
             Else
                 MessageBox.Show("Error: " & response.StatusCode)
@@ -168,6 +167,7 @@ Public Class frmGYSLX
             Dim response As HttpResponseMessage = Await httpclient.PostAsync("Gyslx/addgyslx", stringContent)
             If response.IsSuccessStatusCode = True Then
                 Dim jsonList As String = Await response.Content.ReadAsStringAsync()
+                MsgBox("Added successfully", 64, "Message")
                 Dim t2 As Task(Of Task) = GYSLXShow()
             Else
                 MessageBox.Show("Error: " & response.StatusCode)

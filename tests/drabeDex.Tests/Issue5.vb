@@ -221,6 +221,24 @@ Public Class Issue5
     End Sub
 
     <Fact>
+    Sub PaymentMethodNamedWithAQuestionMarkIsDeleted()
+        Dim name = Tag & " Later?"
+        fx.Ui(Sub()
+                  Dim f As New frmGYSLX
+                  f.Show()
+                  Answer(name)
+                  f.Command1.PerformClick()
+                  AppFixture.WaitUntil(Function() f.Combo1.Items.Contains(name))
+                  f.Combo1.Text = name
+                  Answer()
+                  f.Button1.PerformClick()
+                  AppFixture.WaitUntil(Function() Not f.Combo1.Items.Contains(name))
+                  f.Close()
+              End Sub)
+        Assert.DoesNotContain(name, fx.GetJson("Gyslx/getgyslxlist").Select(Function(x) x("mc").ToString()))
+    End Sub
+
+    <Fact>
     Sub GeneralOptionsShowAndSaveTheApiAddress()
         fx.Messages.Clear()
         Try
