@@ -10,6 +10,7 @@ Public Partial Class frmInvoiceShow
     Private _isLoading As Boolean = False
     Private _httpClient As HttpClient
     Private _excelApp As Object = Nothing
+    Private _invoiceDeleted As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -295,7 +296,12 @@ Public Partial Class frmInvoiceShow
                     Next
 
                     ' 安全保存（仅使用SaveAs方法）
-                    workbook.SaveAs(fileName)
+                    If System.IO.Path.GetExtension(fileName).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
+                        ' 56 is xlExcel8, the 97-2003 format that matches the .xls extension.
+                        workbook.SaveAs(fileName, 56)
+                    Else
+                        workbook.SaveAs(fileName)
+                    End If
 
                     MessageBox.Show("Data exported successfully!", "Completed",
                           MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -337,11 +343,14 @@ Public Partial Class frmInvoiceShow
     End Sub
 
 
-    Private Sub ToolStripButton6_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
+    Private Async Sub ToolStripButton6_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
         Try
-            ' Modal; closing it raises Activated on this form, which reloads the current invoice's
-            ' payments.
+            ' Modal. The payment changes the invoice's paid and balance figures, so the invoice list
+            ' is reloaded after it closes, and the payments of the row then current.
             frmPayment1.ShowDialog()
+            Await ShowInvoice()
+            Dim InvoiceNR = DataGridView1.CurrentRow?.Cells(2).Value?.ToString()
+            If Not String.IsNullOrEmpty(InvoiceNR) Then Await ShowPaymentByNr(InvoiceNR)
         Catch ex As Exception
             ShowError("ToolStripButton6_Click_1", ex)
         End Try
@@ -761,8 +770,10 @@ Public Partial Class frmInvoiceShow
 
     Private Async Function InvoiceDelete(sID As Integer) As Task
         Try
+            _invoiceDeleted = False
             Dim response As HttpResponseMessage = Await _httpClient.DeleteAsync($"Invoice/deleteInvoice{sID}")
             If response.IsSuccessStatusCode Then
+                _invoiceDeleted = True
                 Await ShowInvoice()  ' 重新加载 Invoice 数据
             Else
                 ' 处理错误情况
@@ -906,11 +917,12 @@ Public Partial Class frmInvoiceShow
                 Dim InvoiceNr As String = Me.DataGridView1.CurrentRow().Cells(2).Value.ToString()
 
                 ' Payments are removed before the invoice. Both helpers report their own failures
-                ' and never throw, so the invoice delete and the success message run whatever the
-                ' payment delete returned.
+                ' and never throw, so the invoice delete runs whatever the payment delete returned,
+                ' and the success message only when the invoice delete succeeded.
                 Await PaymentDelete(InvoiceNr)
 
                 Await InvoiceDelete(result)
+                If Not _invoiceDeleted Then Exit Sub
                 MessageBox.Show("The record was successfully deleted", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
                 Await ShowInvoice()

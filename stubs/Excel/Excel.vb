@@ -53,7 +53,7 @@ Namespace Excel
             Return sheets(index - 1)
         End Function
 
-        Public Sub SaveAs(Filename As String)
+        Public Sub SaveAs(Filename As String, Optional FileFormat As Object = Nothing)
             File.WriteAllText(Filename, sheets(0).ToCsv(), New Text.UTF8Encoding(True))
         End Sub
 

@@ -136,14 +136,19 @@ Public Class Issue12
         fx.Ui(Sub()
                   Dim f = Open()
                   Search(f, "Invoice#", nr)
-                  Dim p As New frmPayment1()
-                  p.Show()
-                  AppFixture.WaitUntil(Function() p.ComboBox1.Items.Count > 0)
-                  p.ComboBox1.SelectedIndex = 0
-                  p.TextBox1.Text = "75"
-                  p.TextBox5.Text = "4111"
-                  p.Button1.PerformClick()
-                  AppFixture.WaitUntil(Function() p.IsDisposed)
+                  OnForm(Function(m) TypeOf m Is frmPayment1 AndAlso CType(m, frmPayment1).ComboBox1.Items.Count > 0,
+                         Sub(m)
+                             Dim p = CType(m, frmPayment1)
+                             p.ComboBox1.SelectedIndex = 0
+                             p.TextBox1.Text = "75"
+                             p.TextBox5.Text = "4111"
+                             p.Button1.PerformClick()
+                         End Sub)
+                  Click(f.ToolStripButton6)
+                  ' The invoice list is reloaded with the paid and balance figures the payment changed.
+                  Dim shown = Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(2).Value) = nr)
+                  AppFixture.WaitUntil(Function() shown() IsNot Nothing AndAlso CDec(shown().Cells(14).Value) = 225D)
+                  Assert.Equal(75D, CDec(shown().Cells(13).Value))
                   f.Close()
                   Dim l = MyProject.Forms.frmPaymentsList
                   l.Show()
