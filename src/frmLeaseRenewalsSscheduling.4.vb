@@ -224,10 +224,9 @@ Partial Public Class frmLeaseRenewalsSscheduling
                 End If
             End Using
         Catch ex As Exception
-            ' A failed request or parse returns an empty or partial list, so this check does not
-            ' block the renewal when the service fails.
+            ' A failed request or parse is passed on to the caller, which blocks the renewal.
             Debug.WriteLine($"Error in CheckRentalConflictsForRenewal: {ex.Message}")
-            ' Don't throw - just return the conflicts found so far
+            Throw
         End Try
         Return conflicts
     End Function
