@@ -612,7 +612,12 @@ Partial Public Class frmContractlist
                     Next
 
                     ' Save workbook
-                    xlWorkbook.SaveAs(filePath)
+                    ' 56 is xlExcel8, the 97-2003 workbook format that .xls requires.
+                    If System.IO.Path.GetExtension(filePath).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
+                        xlWorkbook.SaveAs(filePath, 56)
+                    Else
+                        xlWorkbook.SaveAs(filePath)
+                    End If
                     MessageBox.Show("Data exported successfully!", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 Finally

@@ -466,7 +466,12 @@ Public Partial Class frmInvoiceShow
             ' headers.
             excelSheet.Columns.AutoFit()
             ' 保存文件
-            excelBook.SaveAs(filename)
+            ' 56 is xlExcel8, the 97-2003 workbook format that .xls requires.
+            If System.IO.Path.GetExtension(filename).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
+                excelBook.SaveAs(filename, 56)
+            Else
+                excelBook.SaveAs(filename)
+            End If
             ' This message is modal while Excel is still open. The Finally releases Excel only
             ' after the user dismisses it.
             MessageBox.Show($"Data exported successfully to:{vbCrLf}{filename}",
