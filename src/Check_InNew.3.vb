@@ -212,7 +212,7 @@ Partial Public Class Check_InNew
         client.DefaultRequestHeaders.Accept.
             Add(New MediaTypeWithQualityHeaderValue("application/json"))
         Dim response As String =
-                Await client.GetStringAsync(String.Format("Vehicle/getVeByVeName{0}", sName))
+                Await client.GetStringAsync(String.Format("Vehicle/getVeByVeName{0}", Uri.EscapeDataString(sName)))
         Dim vehicles As List(Of Vehicle) =
                 JsonConvert.DeserializeObject(Of List(Of Vehicle))(response)
 

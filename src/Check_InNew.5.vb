@@ -85,7 +85,7 @@ Partial Public Class Check_InNew
         ' The name is appended with no separator. For example, "Civic" requests
         ' "Vehicle/getVeByVeNameCivic". GetStringAsync throws on a non-success status, and nothing
         ' here catches it.
-        Dim strResult As String = Await http.GetStringAsync(String.Format("Vehicle/getVeByVeName{0}", sName))
+        Dim strResult As String = Await http.GetStringAsync(String.Format("Vehicle/getVeByVeName{0}", Uri.EscapeDataString(sName)))
 
         Dim strdesertName = JsonConvert.DeserializeObject(Of List(Of Vehicle))(strResult)
 
@@ -106,7 +106,7 @@ Partial Public Class Check_InNew
         If TextBox68.Text <> "" Then
             Dim http As HttpClient = New HttpClient()
             http.BaseAddress = New Uri(myUrl)
-            Dim response As HttpResponseMessage = Await http.GetAsync("VehicleType?fileroad=" & TextBox68.Text)
+            Dim response As HttpResponseMessage = Await http.GetAsync("VehicleType?fileroad=" & Uri.EscapeDataString(TextBox68.Text))
 
             If response.IsSuccessStatusCode Then
                 Dim imageStream As Stream = Await response.Content.ReadAsStreamAsync()

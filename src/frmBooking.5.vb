@@ -48,7 +48,7 @@ Partial Public Class frmBooking
         Try
             ' An empty name skips the request and leaves the rate boxes as they were.
             If Not String.IsNullOrEmpty(sName) Then
-                Dim sResponse As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{sName}")
+                Dim sResponse As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{Uri.EscapeDataString(sName)}")
 
                 Dim lsVehicle = JsonConvert.DeserializeObject(Of List(Of Vehicle))(sResponse)
 
@@ -80,7 +80,7 @@ Partial Public Class frmBooking
 
         If Not String.IsNullOrEmpty(sName) Then
             Try
-                Dim sResponse As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{sName}")
+                Dim sResponse As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{Uri.EscapeDataString(sName)}")
 
                 Dim lsVehicle = JsonConvert.DeserializeObject(Of List(Of Vehicle))(sResponse)
 

@@ -66,7 +66,7 @@ Partial Public Class frmBooking1
         If Not String.IsNullOrEmpty(sName) Then
             Try
                 ' Sending a GET request to the "Vehicle" route
-                Dim response As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{sName}")
+                Dim response As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{Uri.EscapeDataString(sName)}")
 
                 ' Deserialize the JSON response to a list of Vehicle objects
                 Dim dbr = JsonConvert.DeserializeObject(Of List(Of Vehicle))(response)
@@ -100,7 +100,7 @@ Partial Public Class frmBooking1
                 TextBox33.Text = ""
             Else
                 ' Gửi yêu cầu đến Web API để lấy dữ liệu Vehicle
-                Dim response As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{sName}")
+                Dim response As String = Await _httpClient.GetStringAsync($"Vehicle/getVeByVeName{Uri.EscapeDataString(sName)}")
 
                 ' Chuyển đổi dữ liệu JSON thành danh sách đối tượng Vehicle
                 Dim vehicles = JsonConvert.DeserializeObject(Of List(Of Vehicle))(response)
@@ -124,7 +124,7 @@ Partial Public Class frmBooking1
                 LoadDefaultImage()
             Else
                 ' Sử dụng HttpClient để lấy ảnh từ Web API
-                Dim response = Await _httpClient.GetAsync("VehicleType?fileroad=" & TextBox33.Text)
+                Dim response = Await _httpClient.GetAsync("VehicleType?fileroad=" & Uri.EscapeDataString(TextBox33.Text))
                 ' A failure status does not throw, so it is checked here and falls back to the
                 ' default image.
                 If response.IsSuccessStatusCode Then

@@ -108,7 +108,7 @@ Partial Public Class frmContractlist
         ClientV.DefaultRequestHeaders.Accept.Add(
             New MediaTypeWithQualityHeaderValue("application/json"))
 
-        json = Await ClientV.GetStringAsync($"Vehicle/getVeByVeName{sName}")
+        json = Await ClientV.GetStringAsync($"Vehicle/getVeByVeName{Uri.EscapeDataString(sName)}")
         Contrac = JsonConvert.DeserializeObject(Of List(Of Vehicle))(json)
         ' With several matches the last vehicle's image name wins, and with none the box stays
         ' empty.
@@ -131,7 +131,7 @@ Partial Public Class frmContractlist
         Dim ClientV = New HttpClient()
         ClientV.BaseAddress = New Uri(myUrl)
 
-        Dim responseV = Await ClientV.GetAsync($"VehicleType?fileroad={TextBox33.Text}")
+        Dim responseV = Await ClientV.GetAsync($"VehicleType?fileroad={Uri.EscapeDataString(TextBox33.Text)}")
         If (responseV.IsSuccessStatusCode) Then
             ' The stream stays open because Image.FromStream needs it for as long as the image is
             ' used.

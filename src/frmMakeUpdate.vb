@@ -168,8 +168,8 @@ Public Class frmMakeUpdate
                 client.BaseAddress = New Uri(myUrl)
                 client.DefaultRequestHeaders.Accept.Clear()
                 client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
-                ' The name is appended straight after the route with no separator or URL encoding.
-                Dim result = Await client.GetStringAsync(String.Format("VehicleType/getVehicleTypeByNM{0}", sNM))
+                ' The name is escaped and appended straight after the route with no separator.
+                Dim result = Await client.GetStringAsync(String.Format("VehicleType/getVehicleTypeByNM{0}", Uri.EscapeDataString(sNM)))
                 Dim carTypes As List(Of VehicleType) = JsonConvert.DeserializeObject(Of List(Of VehicleType))(result)
                 BindingSource1.DataSource = carTypes
                 ' DataBindings.Add throws if the property is already bound, so this method must
@@ -232,8 +232,8 @@ Public Class frmMakeUpdate
                 Dim client As HttpClient = New HttpClient()
                 client.BaseAddress = New Uri(myUrl)
 
-                ' The stored path is sent as the query value without URL encoding.
-                Dim response As HttpResponseMessage = Await client.GetAsync("VehicleType?fileroad=" & Me.TextBox1.Text)
+                ' The stored path is escaped, as it is sent as a query value.
+                Dim response As HttpResponseMessage = Await client.GetAsync("VehicleType?fileroad=" & Uri.EscapeDataString(Me.TextBox1.Text))
                 If response.IsSuccessStatusCode Then
                     ' Image.FromStream needs the stream to stay open for as long as the image is
                     ' used, so the stream is not disposed here.
