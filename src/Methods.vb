@@ -157,8 +157,8 @@ Module Methods
     End Function
 
     ''' <summary>
-    ''' Any failure here, including a failed request or bad JSON, is only logged, so this check then
-    ''' adds no conflict lines.
+    ''' Any failure here, including a failed request or bad JSON, is logged and passed on, so the
+    ''' caller treats the period as taken.
     ''' </summary>
     Async Function CheckOverDueConflicts(equipmentIdentifier As String, startTime As Date, endTime As Date) As Task(Of List(Of String))
         Dim conflicts As New List(Of String)
@@ -202,6 +202,7 @@ Module Methods
             End Using
         Catch ex As Exception
             Debug.WriteLine($"Error in CheckOverDueConflicts: {ex.Message}")
+            Throw
         End Try
 
         Return conflicts
@@ -247,6 +248,7 @@ Module Methods
 
         Catch ex As Exception
             Debug.WriteLine($"Error in CheckRentalConflicts: {ex.Message}")
+            Throw
         End Try
 
         Return conflicts
@@ -290,6 +292,7 @@ Module Methods
             End Using
         Catch ex As Exception
             Debug.WriteLine($"Error in CheckBookingConflicts: {ex.Message}")
+            Throw
         End Try
 
         Return conflicts

@@ -45,10 +45,10 @@ Partial Public Class frmLeaseRenewalsSscheduling
                 End If
             End Using
         Catch ex As Exception
-            ' Any failure, whether from the request or from JSON parsing, is only written to debug
-            ' output. The list is returned as far as it was built, so the caller cannot tell a
-            ' failed fetch from a result with no clashes.
+            ' Any failure, whether from the request or from JSON parsing, is written to debug
+            ' output and passed on to the caller, which blocks the renewal.
             Debug.WriteLine($"Error in CheckOverDueConflictsForRenewal: {ex.Message}")
+            Throw
         End Try
 
         Return conflicts
@@ -78,6 +78,7 @@ Partial Public Class frmLeaseRenewalsSscheduling
             End Using
         Catch ex As Exception
             Debug.WriteLine($"Error in CheckBookingConflictsForRenewal: {ex.Message}")
+            Throw
         End Try
 
         Return conflicts
