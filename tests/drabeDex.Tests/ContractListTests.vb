@@ -1,11 +1,11 @@
 Imports Newtonsoft.Json.Linq
 Imports drabeDex
 
-' Issue 9: the contract list (categories, searches, a contract's lines and charges, delete) and the contract print.
+' The contract list (categories, searches, a contract's lines and charges, delete) and the contract print.
 <Collection("App")>
-Public Class Issue9
+Public Class ContractListTests
     Private ReadOnly fx As AppFixture
-    Private Shared ReadOnly Tag As String = "I9" & DateTime.Now.ToString("HHmmssfff")
+    Private ReadOnly Tag As String = "CL" & Guid.NewGuid().ToString("N").Substring(0, 8)
 
     Public Sub New(fx As AppFixture)
         Me.fx = fx
@@ -35,20 +35,20 @@ Public Class Issue9
         Return f
     End Function
 
-    ' This run's contracts in the list, by the names given to AddContract.
-    Private Shared Function Shown(f As frmContractlist) As String
+    ' This test's contracts in the list, by the names given to AddContract.
+    Private Function Shown(f As frmContractlist) As String
         Return String.Join(",", CType(f.BindingSource4.DataSource, List(Of frmContractlist.AgreementNew)).Select(Function(a) a.AgreementNr).
                            Where(Function(n) n.StartsWith(Tag)).Select(Function(n) n.Substring(Tag.Length)).OrderBy(Function(n) n))
     End Function
 
-    Private Shared Function Click(f As frmContractlist, b As Object) As String
+    Private Function Click(f As frmContractlist, b As Object) As String
         Dim before = f.BindingSource4.DataSource
         b.PerformClick()
         AppFixture.WaitUntil(Function() f.BindingSource4.DataSource IsNot before)
         Return Shown(f)
     End Function
 
-    Private Shared Function Search(f As frmContractlist, by As String, v As String) As String
+    Private Function Search(f As frmContractlist, by As String, v As String) As String
         f.ToolStripComboBox1.SelectedItem = by
         f.ToolStripTextBox1.Text = v
         Return Click(f, f.ToolStripButton5)

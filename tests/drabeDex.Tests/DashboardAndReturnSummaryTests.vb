@@ -4,12 +4,12 @@ Imports DevComponents.DotNetBar.Charts
 Imports Newtonsoft.Json.Linq
 Imports drabeDex
 
-' Issue 13: the dashboard (tiles, equipment status pie, revenue charts and statistics, the lists the tiles open)
+' The dashboard (tiles, equipment status pie, revenue charts and statistics, the lists the tiles open)
 ' and the return summary with its export.
 <Collection("App")>
-Public Class Issue13
+Public Class DashboardAndReturnSummaryTests
     Private ReadOnly fx As AppFixture
-    Private Shared ReadOnly Tag As String = "D13" & DateTime.Now.ToString("HHmmssfff")
+    Private Shared ReadOnly Tag As String = "DB" & DateTime.Now.ToString("HHmmssfff")
     Private Shared seeded As Boolean
 
     Public Sub New(fx As AppFixture)

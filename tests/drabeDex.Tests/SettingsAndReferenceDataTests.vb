@@ -1,11 +1,11 @@
 Imports drabeDex
 
-' Issue 5: company details, tax and charges, equipment types, brands and models, payment options, general options,
+' Company details, tax and charges, equipment types, brands and models, payment options, general options,
 ' password and about.
 <Collection("App")>
-Public Class Issue5
+Public Class SettingsAndReferenceDataTests
     Private ReadOnly fx As AppFixture
-    Private Shared ReadOnly Tag As String = "I5" & DateTime.Now.ToString("HHmmssfff")
+    Private Shared ReadOnly Tag As String = "SR" & DateTime.Now.ToString("HHmmssfff")
 
     Public Sub New(fx As AppFixture)
         Me.fx = fx

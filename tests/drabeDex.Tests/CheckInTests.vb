@@ -1,12 +1,12 @@
 Imports Newtonsoft.Json.Linq
 Imports drabeDex
 
-' Issue 10: check-in of a contract's lines, undo, renewal re-rating and settling (Check_InNew).
+' Check-in of a contract's lines, undo, renewal re-rating and settling (Check_InNew).
 ' Lines use the seed model 301.7: 20 an hour, 120 a day, 600 a week.
 <Collection("App")>
-Public Class Issue10
+Public Class CheckInTests
     Private ReadOnly fx As AppFixture
-    Private Shared ReadOnly Tag As String = "I10" & DateTime.Now.ToString("HHmmssfff")
+    Private Shared ReadOnly Tag As String = "CI" & DateTime.Now.ToString("HHmmssfff")
 
     Public Sub New(fx As AppFixture)
         Me.fx = fx

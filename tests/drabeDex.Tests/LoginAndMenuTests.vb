@@ -1,7 +1,7 @@
 Imports drabeDex.My
 
 <Collection("App")>
-Public Class Issue4
+Public Class LoginAndMenuTests
     Private ReadOnly fx As AppFixture
 
     Public Sub New(fx As AppFixture)
@@ -38,7 +38,7 @@ Public Class Issue4
 
     <Fact>
     Public Sub WrongOrEmptyEntryIsRefused()
-        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = "Issue4 No Login", .Birthday = Today, .PyTime = Today})
+        fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = "No Login Employee", .Birthday = Today, .PyTime = Today})
         fx.Ui(Sub()
                   For Each entry In {({"admin", "wrong"}), ({"", ""})}
                       Assert.Null(LogIn(fx, entry(0), entry(1)))

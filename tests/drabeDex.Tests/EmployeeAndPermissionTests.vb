@@ -1,7 +1,7 @@
 Imports drabeDex.My
 
 <Collection("App")>
-Public Class Issue6
+Public Class EmployeeAndPermissionTests
     Private ReadOnly fx As AppFixture
 
     Public Sub New(fx As AppFixture)
@@ -32,7 +32,7 @@ Public Class Issue6
 
     <Fact>
     Public Sub EmployeeIsAddedModifiedAndDeleted_NoNameNoAdd()
-        Dim name = "Issue6 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim name = "Employee " & Guid.NewGuid().ToString("N").Substring(0, 8)
         fx.Ui(Sub()
                   MyProject.Forms.LoginForm.Label5.Text = ",146,148,150,"
                   Dim f = MyProject.Forms.frmEmployee
@@ -76,16 +76,16 @@ Public Class Issue6
 
     <Fact>
     Public Sub PermissionGrantedAndRevokedInFrmPowerDecidesTheMenuAtLogin()
-        Dim user = "u" & Guid.NewGuid().ToString("N").Substring(0, 8), name = "Issue6 " & user
+        Dim user = "u" & Guid.NewGuid().ToString("N").Substring(0, 8), name = "Employee " & user
         fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = name, .Birthday = Today, .PyTime = Today})
         fx.Ui(Sub()
                   SavePowers(name, user, True, True)
-                  Dim m = Issue4.LogIn(fx, user, "pw")
+                  Dim m = LoginAndMenuTests.LogIn(fx, user, "pw")
                   Assert.True(m.员工信息ToolStripMenuItem.Enabled AndAlso m.权限设置ToolStripMenuItem.Enabled)
                   Assert.False(m.ToolStripButton9.Enabled)
                   m.Close()
                   SavePowers(name, user, False, True)
-                  m = Issue4.LogIn(fx, user, "pw")
+                  m = LoginAndMenuTests.LogIn(fx, user, "pw")
                   Assert.False(m.员工信息ToolStripMenuItem.Enabled)
                   Assert.True(m.权限设置ToolStripMenuItem.Enabled)
                   m.Close()
@@ -95,7 +95,7 @@ Public Class Issue6
 
     <Fact>
     Public Sub FrmEmployeeAndFrmPowerEditOneRecordWithoutLosingTheOtherFields()
-        Dim user = "u" & Guid.NewGuid().ToString("N").Substring(0, 8), name = "Issue6 " & user
+        Dim user = "u" & Guid.NewGuid().ToString("N").Substring(0, 8), name = "Employee " & user
         fx.SendJson("POST", "Employee/addemployee", New With {.EmployeeName = name, .Gender = "Female", .Birthday = New Date(1990, 5, 6), .PyTime = Today})
         fx.Ui(Sub()
                   SavePowers(name, user, True, False)

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports drabeDex.My
 
 <Collection("App")>
-Public Class Issue8
+Public Class BookingAndRentalTests
     Private ReadOnly fx As AppFixture
 
     Public Sub New(fx As AppFixture)
@@ -16,7 +16,7 @@ Public Class Issue8
         AppFixture.WaitUntil(Function() c("TextBox2").Text <> "" AndAlso CType(c("DataGridView1"), DataGridView).RowCount = 4)
         Dim nr = c("TextBox2").Text
         c("CustomerNumberTextBox").Text = "C" & nr
-        c("CustomerNameTextBox").Text = "Issue8 Customer"
+        c("CustomerNameTextBox").Text = "Booking Customer"
         For Each rent In rents
             fx.SendJson("POST", "AgreementList/addAgreementList", New With {.AgreementNr = nr, .VeBrand = "Caterpillar", .VeModel = "301.7",
                 .VePlateNr = "CAT-" & rent, .PickupDate = Now, .ReturnDate = Now.AddDays(2), .Totaldays = 2, .ChangesTotal = 0, .InvoiceTotal = rent, .Status = "CheckOut"})
@@ -109,7 +109,7 @@ Public Class Issue8
                   Assert.True(f.Button6.Enabled)
                   f.Button4.PerformClick()
                   AppFixture.WaitUntil(Function() Not fx.GetJson("AgreementList/getAgreementListByAGNR" & nr).Any())
-                  Dim m = Issue4.LogIn(fx, "admin", "admin")
+                  Dim m = LoginAndMenuTests.LogIn(fx, "admin", "admin")
                   Dim b = MyProject.Forms.frmBooking1
                   nr = Open(b, 300D)
                   b.Close()

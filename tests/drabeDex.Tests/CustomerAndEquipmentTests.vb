@@ -1,7 +1,7 @@
 Imports drabeDex
 
 <Collection("App")>
-Public Class Issue7
+Public Class CustomerAndEquipmentTests
     Private ReadOnly fx As AppFixture
 
     Public Sub New(fx As AppFixture)
@@ -81,7 +81,7 @@ Public Class Issue7
 
     <Fact>
     Public Sub CustomerPictureIsStoredAndShownAndTheCustomerIsModifiedAndDeleted()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "issue7-avatar.png")
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "customer-avatar.png")
         Using bmp As New Bitmap(7, 5)
             bmp.Save(file, Imaging.ImageFormat.Png)
         End Using

@@ -2,7 +2,7 @@ Imports System.Globalization
 Imports Newtonsoft.Json.Linq
 
 <Collection("App")>
-Public Class Issue14
+Public Class ReportTests
     Private ReadOnly fx As AppFixture
     Private Shared ReadOnly D1 As New Date(1999, 3, 10), D2 As Date = D1.AddDays(6)
     Private Shared seeded As Boolean
@@ -11,21 +11,21 @@ Public Class Issue14
         Me.fx = fx
         If seeded Then Return
         seeded = True
-        Rental("I14-0", "C1", D1.AddMinutes(-1), 0D, "I14U1", 9D)
-        Rental("I14-1", "C1", D1, 50.5D, "I14U1", 60.5D, "I14U2", 40D)
-        Rental("I14-2", "C1", D1.AddDays(3), 0D, "I14U1", 200.25D)
-        Rental("I14-3", "C2", D2.AddHours(15.5), 80D, "I14U2", 80D)
-        Rental("I14-4", "C2", D2.AddDays(1), 0D, "I14U1", 9D)
-        For Each x In {New With {.InvoiceNr = "I14-1", .DateOn = D1, .Amount = 100.5D, .Payments = 50.5D, .BalanceDue = 50D},
-                       New With {.InvoiceNr = "I14-3", .DateOn = D2.AddHours(15), .Amount = 80D, .Payments = 80D, .BalanceDue = 0D},
-                       New With {.InvoiceNr = "I14-4", .DateOn = D2.AddDays(1), .Amount = 9D, .Payments = 0D, .BalanceDue = 9D}}
+        Rental("RP-0", "C1", D1.AddMinutes(-1), 0D, "RPU1", 9D)
+        Rental("RP-1", "C1", D1, 50.5D, "RPU1", 60.5D, "RPU2", 40D)
+        Rental("RP-2", "C1", D1.AddDays(3), 0D, "RPU1", 200.25D)
+        Rental("RP-3", "C2", D2.AddHours(15.5), 80D, "RPU2", 80D)
+        Rental("RP-4", "C2", D2.AddDays(1), 0D, "RPU1", 9D)
+        For Each x In {New With {.InvoiceNr = "RP-1", .DateOn = D1, .Amount = 100.5D, .Payments = 50.5D, .BalanceDue = 50D},
+                       New With {.InvoiceNr = "RP-3", .DateOn = D2.AddHours(15), .Amount = 80D, .Payments = 80D, .BalanceDue = 0D},
+                       New With {.InvoiceNr = "RP-4", .DateOn = D2.AddDays(1), .Amount = 9D, .Payments = 0D, .BalanceDue = 9D}}
             Put("invoice", x)
             Put("payment", New With {.InvoiceNr = x.InvoiceNr, .DateOn = x.DateOn, .PaymentAmount = x.Payments})
         Next
-        For Each x In {New With {.DateOn = D1, .SerialNumber = "I14U1", .Descri = "oil", .Amount = 30.5D},
-                       New With {.DateOn = D1, .SerialNumber = "I14U2", .Descri = "tyre", .Amount = 7.25D},
-                       New With {.DateOn = D2.AddHours(15), .SerialNumber = "I14U1", .Descri = "filter", .Amount = 12D},
-                       New With {.DateOn = D2.AddDays(1), .SerialNumber = "I14U2", .Descri = "mast", .Amount = 99D}}
+        For Each x In {New With {.DateOn = D1, .SerialNumber = "RPU1", .Descri = "oil", .Amount = 30.5D},
+                       New With {.DateOn = D1, .SerialNumber = "RPU2", .Descri = "tyre", .Amount = 7.25D},
+                       New With {.DateOn = D2.AddHours(15), .SerialNumber = "RPU1", .Descri = "filter", .Amount = 12D},
+                       New With {.DateOn = D2.AddDays(1), .SerialNumber = "RPU2", .Descri = "mast", .Amount = 99D}}
             Put("otherFee", x)
         Next
     End Sub
@@ -68,36 +68,36 @@ Public Class Issue14
 
     <Fact>
     Public Sub EquipmentAndCustomerListsShowEveryStoredRecord()
-        Put("qclbk", New With {.SerialNumber = "I14-EQ", .Brand = "Linde", .Model = "H25"})
-        Put("cus", New With {.CustomerNumber = "I14-C", .CustomerName = "Issue14 Ltd"})
+        Put("qclbk", New With {.SerialNumber = "RP-EQ", .Brand = "Linde", .Model = "H25"})
+        Put("cus", New With {.CustomerNumber = "RP-C", .CustomerName = "Report Ltd"})
         Dim eq = Run(GetType(drabeDex.frmVehicleAllPrint), D1, D1)(0), cu = Run(GetType(drabeDex.frmCusAllPrint), D1, D1)(0)
         Assert.Equal(fx.Server.Db.T("qclbk").Count, eq.Rows.Count)
-        Assert.Contains("I14-EQ", Rows(eq, "serialNumber"))
+        Assert.Contains("RP-EQ", Rows(eq, "serialNumber"))
         Assert.Equal(fx.Server.Db.T("cus").Count, cu.Rows.Count)
-        Assert.Contains("I14-C|Issue14 Ltd", Rows(cu, "customerNumber", "customerName"))
+        Assert.Contains("RP-C|Report Ltd", Rows(cu, "customerNumber", "customerName"))
     End Sub
 
     <Fact>
     Public Sub RentalReportsListTheRangeAndTotalPerCustomerAndUnit()
         Dim byDate = Run(GetType(drabeDex.frmRentalsByDatePrint), D1, D2)
-        Assert.Equal({"I14-1", "I14-2", "I14-3"}, Rows(byDate(0), "agreementNr"))
+        Assert.Equal({"RP-1", "RP-2", "RP-3"}, Rows(byDate(0), "agreementNr"))
         Assert.Equal({"3|380.75|130.5|250.25"}, Rows(byDate(1)))
         Dim byCus = Run(GetType(drabeDex.frmRentalsGroupByCustomerPrint), D1, D2)
         Assert.Equal({"C1|C1 Co|C1|2|300.75|50.5|250.25", "C2|C2 Co|C2|1|80|80|0"}, Rows(byCus(0)))
         Assert.Equal(3, byCus(1).Rows.Count)
         Dim byUnit = Run(GetType(drabeDex.frmRentalsByVehiclePrint), D1, D2)
-        Assert.Equal({"I14U1|Linde|HI14U1|2|260.75", "I14U2|Linde|HI14U2|2|120"}, Rows(byUnit(0)))
+        Assert.Equal({"RPU1|Linde|HRPU1|2|260.75", "RPU2|Linde|HRPU2|2|120"}, Rows(byUnit(0)))
         Assert.Equal(4, byUnit(1).Rows.Count)
     End Sub
 
     <Fact>
     Public Sub InvoiceExpenseAndSummaryReportsTotalTheRange()
         Dim inv = Run(GetType(drabeDex.frmInvoiceByDatePrint), D1, D2)
-        Assert.Equal({"I14-1", "I14-3"}, Rows(inv(0), "invoiceNr"))
+        Assert.Equal({"RP-1", "RP-3"}, Rows(inv(0), "invoiceNr"))
         Assert.Equal({"2|180.5|130.5|50"}, Rows(inv(1)))
         Dim ex = Run(GetType(drabeDex.frmExpensesPrint), D1, D2)
         Assert.Equal({"oil", "tyre", "filter"}, Rows(ex(0), "descri"))
-        Assert.Equal({"I14U1|2|42.5", "I14U2|1|7.25"}, Rows(ex(1)))
+        Assert.Equal({"RPU1|2|42.5", "RPU2|1|7.25"}, Rows(ex(1)))
         Dim sum = Run(GetType(drabeDex.frmDBPrint), D1, D2)
         Assert.Equal({"Rentals|3|380.75", "Invoices|2|180.5", "Payments|2|130.5"}, Rows(sum(0)))
         Assert.Equal({3, 2, 2}, sum.Skip(1).Select(Function(t) t.Rows.Count))

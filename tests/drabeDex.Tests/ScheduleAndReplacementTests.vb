@@ -1,12 +1,12 @@
 Imports Newtonsoft.Json.Linq
 Imports drabeDex
 
-' Issue 11 (and the Sscheduling picker of issue 8): Form7, frmChangeVehicle, frmLeaseRenewalsSscheduling, Sscheduling.
+' The schedules and the Sscheduling picker that the booking forms open: Form7, frmChangeVehicle, frmLeaseRenewalsSscheduling, Sscheduling.
 ' Periods lie years ahead, each test in its own weeks, so no other test's lines clash with them.
 <Collection("App")>
-Public Class Issue11
+Public Class ScheduleAndReplacementTests
     Private ReadOnly fx As AppFixture
-    Private Shared ReadOnly Tag As String = "I11" & DateTime.Now.ToString("HHmmssfff")
+    Private Shared ReadOnly Tag As String = "SC" & DateTime.Now.ToString("HHmmssfff")
     Private Shared ReadOnly Base As Date = Today.AddYears(3).AddHours(9)
     Private Const Cat1 = "CAT-0001 Caterpillar 301.7", Cat2 = "CAT-0002 Caterpillar 301.7", Hon = "HON-0001 Honda EU22i"
 

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports drabeDex.My
 
 <Collection("App")>
-Public Class Issue12
+Public Class InvoiceTests
     Private ReadOnly fx As AppFixture
 
     Public Sub New(fx As AppFixture)
@@ -11,7 +11,7 @@ Public Class Issue12
 
     ' A contract with its invoice (balance 300) and the payments taken against it; returns the invoice number.
     Private Function Seed(billTo As String, dateOn As Date, ParamArray paid As Decimal()) As String
-        Dim nr = "C12" & Guid.NewGuid().ToString("N").Substring(0, 8), inv = "I" & nr
+        Dim nr = "CN" & Guid.NewGuid().ToString("N").Substring(0, 8), inv = "I" & nr
         fx.SendJson("POST", "AgreementNew/addAgreementNew", New With {.AgreementNr = nr, .FName = billTo, .InvoiceTotal = 300, .AmountPaid = 0, .AmountDue = 300})
         fx.SendJson("POST", "Invoice/addInvoice", New With {.agreementNr = nr, .invoiceNr = inv, .Billto = billTo, .dateOn = dateOn, .Payments = 0, .BalanceDue = 300})
         For Each m In paid
