@@ -31,7 +31,7 @@ Partial Public Class frmChangeVehicle
             Try
                 Using httpClient = CreateHttpClient()
 
-                    ' Step 1: Retrieve QCLBK records using the API
+                    ' Retrieve QCLBK records using the API
                     Dim responseBody = Await httpClient.GetStringAsync($"QCLBK/getQclbkEQByStrlist{sStr}")
                     Dim qclbkList As List(Of QclbkEQ) = JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(responseBody)
 

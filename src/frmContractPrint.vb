@@ -27,8 +27,7 @@ Public Class frmContractPrint
             Dim response As String = Await _httpClient.GetStringAsync($"{myUrl}{apiUrl}")
             ' The response must be a JSON array of flat objects. Any other shape throws and ends
             ' in the catch below.
-            Dim temp As DataTable = JsonConvert.DeserializeObject(Of DataTable)(response)
-            Return temp
+            Return JsonConvert.DeserializeObject(Of DataTable)(response)
         Catch ex As Exception
             MessageBox.Show($"接口请求失败：{ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' An empty table lets the report still render, with no rows for this dataset.
