@@ -30,16 +30,16 @@ Partial Public Class Check_InNew
 
         Dim contentPost = New StringContent(serializedParent, Encoding.UTF8, "application/json")
 
-        Dim httpContent As Http.HttpClient = New Http.HttpClient
+        Dim client As Http.HttpClient = New Http.HttpClient
 
         ' Define your base address
-        httpContent.BaseAddress = New System.Uri(myUrl)
+        client.BaseAddress = New System.Uri(myUrl)
 
         Try
 
             ' The relative path is resolved against BaseAddress. If myUrl does not end with "/",
             ' the last segment of myUrl is replaced instead of extended.
-            Dim response As HttpResponseMessage = Await httpContent.PutAsync("AgreementList/AgreementListCheckInAsync", contentPost)
+            Dim response As HttpResponseMessage = Await client.PutAsync("AgreementList/AgreementListCheckInAsync", contentPost)
 
             ' A non-success status does not throw. The status code is shown as its number, for
             ' example "Error: 404".
@@ -65,7 +65,7 @@ Partial Public Class Check_InNew
         Finally
 
             contentPost.Dispose()
-            httpContent.Dispose()
+            client.Dispose()
 
         End Try
 
@@ -84,14 +84,14 @@ Partial Public Class Check_InNew
 
         Dim contentPost = New StringContent(serializedParent, Encoding.UTF8, "application/json")
 
-        Dim httpContent As Http.HttpClient = New Http.HttpClient
+        Dim client As Http.HttpClient = New Http.HttpClient
 
         ' Define your base address
-        httpContent.BaseAddress = New System.Uri(myUrl)
+        client.BaseAddress = New System.Uri(myUrl)
 
         Try
 
-            Dim response As HttpResponseMessage = Await httpContent.PutAsync("AgreementList/AgreementCheckInUnDoAsync", contentPost)
+            Dim response As HttpResponseMessage = Await client.PutAsync("AgreementList/AgreementCheckInUnDoAsync", contentPost)
 
             If response.IsSuccessStatusCode Then
 
@@ -111,7 +111,7 @@ Partial Public Class Check_InNew
 
         Finally
 
-            httpContent.Dispose()
+            client.Dispose()
 
         End Try
 
@@ -126,14 +126,14 @@ Partial Public Class Check_InNew
 
         Dim contentPost = New StringContent(serializedParent, Encoding.UTF8, "application/json")
 
-        Dim httpContent As Http.HttpClient = New Http.HttpClient
+        Dim client As Http.HttpClient = New Http.HttpClient
 
         ' Define your base address
-        httpContent.BaseAddress = New System.Uri(myUrl)
+        client.BaseAddress = New System.Uri(myUrl)
 
         Try
 
-            Dim response As HttpResponseMessage = Await httpContent.PutAsync("AgreementNew/UpdatePaymentByCheckInAsync", contentPost)
+            Dim response As HttpResponseMessage = Await client.PutAsync("AgreementNew/UpdatePaymentByCheckInAsync", contentPost)
 
             If response.IsSuccessStatusCode Then
 
@@ -153,7 +153,7 @@ Partial Public Class Check_InNew
 
         Finally
 
-            httpContent.Dispose()
+            client.Dispose()
 
         End Try
 
@@ -171,14 +171,14 @@ Partial Public Class Check_InNew
 
         Dim contentPost = New StringContent(serializedParent, Encoding.UTF8, "application/json")
 
-        Dim httpContent As Http.HttpClient = New Http.HttpClient
+        Dim client As Http.HttpClient = New Http.HttpClient
 
         ' Define your base address
-        httpContent.BaseAddress = New System.Uri(myUrl)
+        client.BaseAddress = New System.Uri(myUrl)
 
         Try
 
-            Dim response As HttpResponseMessage = Await httpContent.PutAsync("Invoice/UpdateInvoiceByCheckInAsync", contentPost)
+            Dim response As HttpResponseMessage = Await client.PutAsync("Invoice/UpdateInvoiceByCheckInAsync", contentPost)
 
             If response.IsSuccessStatusCode Then
 
@@ -198,7 +198,7 @@ Partial Public Class Check_InNew
 
         Finally
 
-            httpContent.Dispose()
+            client.Dispose()
 
         End Try
 
@@ -218,9 +218,9 @@ Partial Public Class Check_InNew
     End Function
 
     Private Async Function PutJson(sPath As String, oBody As Object) As Task
-        Dim httpContent As New HttpClient With {.BaseAddress = New Uri(myUrl)}
+        Dim client As New HttpClient With {.BaseAddress = New Uri(myUrl)}
         Try
-            Dim response = Await httpContent.PutAsync(sPath, New StringContent(JsonConvert.SerializeObject(oBody), Encoding.UTF8, "application/json"))
+            Dim response = Await client.PutAsync(sPath, New StringContent(JsonConvert.SerializeObject(oBody), Encoding.UTF8, "application/json"))
             If Not response.IsSuccessStatusCode Then MessageBox.Show("Error: " & response.StatusCode)
         Catch ex As Exception
             MessageBox.Show("Error: " + ex.Message)
@@ -238,14 +238,14 @@ Partial Public Class Check_InNew
 
         Dim contentPost = New StringContent(serializedParent, Encoding.UTF8, "application/json")
 
-        Dim httpContent As Http.HttpClient = New Http.HttpClient
+        Dim client As Http.HttpClient = New Http.HttpClient
 
         ' Define your base address
-        httpContent.BaseAddress = New System.Uri(myUrl)
+        client.BaseAddress = New System.Uri(myUrl)
 
         Try
 
-            Dim response As HttpResponseMessage = Await httpContent.PutAsync("AgreementNew/UpdatePaymentUndoAsync", contentPost)
+            Dim response As HttpResponseMessage = Await client.PutAsync("AgreementNew/UpdatePaymentUndoAsync", contentPost)
 
             If response.IsSuccessStatusCode Then
 
@@ -265,7 +265,7 @@ Partial Public Class Check_InNew
 
         Finally
 
-            httpContent.Dispose()
+            client.Dispose()
 
         End Try
 

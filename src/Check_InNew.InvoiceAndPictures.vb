@@ -87,10 +87,10 @@ Partial Public Class Check_InNew
         ' here catches it.
         Dim strResult As String = Await http.GetStringAsync(String.Format("Vehicle/getVeByVeName{0}", Uri.EscapeDataString(sName)))
 
-        Dim strdesertName = JsonConvert.DeserializeObject(Of List(Of Vehicle))(strResult)
+        Dim vehicles = JsonConvert.DeserializeObject(Of List(Of Vehicle))(strResult)
 
         ' Each record overwrites the box, so the last record's image path wins.
-        For Each ve In strdesertName
+        For Each ve In vehicles
 
             TextBox68.Text = ve.VehicleMakeImage
         Next

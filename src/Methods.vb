@@ -321,18 +321,18 @@ Module Methods
 
             Using client As HttpClient = CreateHttpClient()
                 Dim json As String = Await client.GetStringAsync(url)
-                Dim rsho As List(Of QclbkEQ) = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(json)
-                If rsho IsNot Nothing Then
-                    For Each item In rsho.Where(If(keep, Function(q) True))
+                Dim units As List(Of QclbkEQ) = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of QclbkEQ))(json)
+                If units IsNot Nothing Then
+                    For Each item In units.Where(If(keep, Function(q) True))
                         ' The same text is used as resource id and caption, e.g. serial "A12",
                         ' brand "Ford", model "Transit" gives "A12 Ford Transit".
                         Dim resourceName As String = $"{item.SerialNumber} {item.Brand} {item.Model}"
-                        Dim staff1 As Resource = storage.CreateResource(resourceName, resourceName)
-                        storage.Resources.Items.Add(staff1)
+                        Dim unit As Resource = storage.CreateResource(resourceName, resourceName)
+                        storage.Resources.Items.Add(unit)
                         ' A repeated name still adds a second resource, but the cache keeps only
                         ' the first.
                         If Not resourceCache.ContainsKey(resourceName) Then
-                            resourceCache.Add(resourceName, staff1)
+                            resourceCache.Add(resourceName, unit)
                         End If
                     Next
                 End If

@@ -162,8 +162,8 @@ Partial Public Class frmBooking
         End Try
     End Sub
 
-    ' 添加 SurroundingSub 方法
-    Private Sub SurroundingSub()
+    ' 添加 MakePictureRound 方法
+    Private Sub MakePictureRound()
         ' The ellipse is built from the current client rectangle, so the clip only matches the
         ' box's size at the time of the call.
         Using ellipsePath As New GraphicsPath()

@@ -75,7 +75,7 @@ Partial Public Class frmBooking
         Await ShowRshopP()
         Await ShowRshopR()
 
-        SurroundingSub()
+        MakePictureRound()
         ' The booking number is shown as the absolute value of the seed, so it has no minus sign.
         TextBox2.Text = Math.Abs(GetRandomSeed()).ToString()
         TextBox58.Text = "0"

@@ -124,14 +124,14 @@ Partial Public Class frmBooking
                 If DataGridView1.Rows(i).Cells(0).Value = True Then
                     ' Columns 1 to 5 must keep the ShowTC order. An empty cell throws on ToString
                     ' and ends the loop.
-                    Dim descriptionc As String = DataGridView1.Rows(i).Cells(1).Value.ToString()
+                    Dim description As String = DataGridView1.Rows(i).Cells(1).Value.ToString()
                     Dim calculation As String = DataGridView1.Rows(i).Cells(2).Value.ToString()
                     Dim valuesIn As String = DataGridView1.Rows(i).Cells(3).Value.ToString()
                     Dim rate As Decimal = ParseDecimal(DataGridView1.Rows(i).Cells(4).Value)
                     Dim applicable As String = DataGridView1.Rows(i).Cells(5).Value.ToString()
                     ' Any description containing "tax" in any case, such as "Sales TAX", is
                     ' classed as Tax. Everything else is Charges.
-                    Dim kindoft As String = If(descriptionc.ToLower().Contains("tax"), "Tax", "Charges")
+                    Dim chargeType As String = If(description.ToLower().Contains("tax"), "Tax", "Charges")
                     ' Calculate the value based on Per Day or Per Agreement
                     Dim value As Decimal
                     ' Exact, case-sensitive match. Any other value is charged once per agreement.
@@ -146,13 +146,13 @@ Partial Public Class frmBooking
                     ' Prepare data to send to the database
                     Dim requestData = New With {
                         .AgreementNr = TextBox2.Text,
-                        .Descri = descriptionc,
+                        .Descri = description,
                         .Calculation = calculation,
                         .ValuesIn = valuesIn,
                         .Rate = rate,
                         .Applicable = applicable,
                         .Amount = value,
-                        .CTType = kindoft
+                        .CTType = chargeType
                     }
 
                     ' Serialize the data

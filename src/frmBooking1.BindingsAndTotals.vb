@@ -131,7 +131,7 @@ Partial Public Class frmBooking1
         End Try
     End Sub
 
-    Private Sub SurroundingSub()
+    Private Sub MakePictureRound()
         Using ellipsePath As New System.Drawing.Drawing2D.GraphicsPath()
             ' The picture box is clipped to an ellipse sized to its current client area; a later
             ' resize does not reshape it.

@@ -91,7 +91,7 @@ Partial Public Class frmBooking1
         Await DepositMethodShow()
         Await ShowRshopP()
         Await ShowRshopR()
-        SurroundingSub()
+        MakePictureRound()
 
         ' Initialize UI state
         TextBox2.Text = Math.Abs(GetRandomSeed()).ToString()

@@ -194,8 +194,8 @@ Partial Public Class frmBooking1
                 DataGridView1.Columns.Add(ddgC)
             End If
             Dim jsonString = Await _httpClient.GetStringAsync("TaxAndCharges/getTaxAndChargeslist")
-            Dim AgTby = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of TaxAndCharges))(jsonString)
-            BindingSource1.DataSource = AgTby
+            Dim taxAndChargesList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of TaxAndCharges))(jsonString)
+            BindingSource1.DataSource = taxAndChargesList
             DataGridView1.DataSource = BindingSource1
             Dim columnHeadersTaxCharges As String() = {"", "Description", "Calculation", "ValuesIn", "Rate", "Applicable"}
             ' Math.Min keeps the loop in range when the grid has fewer columns than headers, and

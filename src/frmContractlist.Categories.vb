@@ -83,7 +83,7 @@ Partial Public Class frmContractlist
                 itemNo += 1
             End While
 
-            SurroundingSub()
+            MakePictureRound()
 
         Catch ex As Exception
             MessageBox.Show(String.Format("Error in frmContractlist_Load: {0}", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -99,7 +99,7 @@ Partial Public Class frmContractlist
     Private Async Function ModelShow(ByVal sName As String) As Task(Of Task)
 
         Dim json As String
-        Dim Contrac As List(Of Vehicle)
+        Dim vehicles As List(Of Vehicle)
         Dim ClientV = New HttpClient()
         ' Cleared first so that no match leads ImageShow to the default picture.
         TextBox33.Text = ""
@@ -109,10 +109,10 @@ Partial Public Class frmContractlist
             New MediaTypeWithQualityHeaderValue("application/json"))
 
         json = Await ClientV.GetStringAsync($"Vehicle/getVeByVeName{Uri.EscapeDataString(sName)}")
-        Contrac = JsonConvert.DeserializeObject(Of List(Of Vehicle))(json)
+        vehicles = JsonConvert.DeserializeObject(Of List(Of Vehicle))(json)
         ' With several matches the last vehicle's image name wins, and with none the box stays
         ' empty.
-        For Each c In Contrac
+        For Each c In vehicles
             TextBox33.Text = c.VehicleMakeImage
         Next
 

@@ -28,7 +28,7 @@ Partial Public Class frmContractlist
     ''' for a square box. It uses the size at call time, so a later resize does not reshape it.
     ''' Errors only reach debug output.
     ''' </summary>
-    Private Sub SurroundingSub()
+    Private Sub MakePictureRound()
         Try
             Dim gp As New System.Drawing.Drawing2D.GraphicsPath()
             gp.AddEllipse(PictureBox1.ClientRectangle)
@@ -36,7 +36,7 @@ Partial Public Class frmContractlist
             PictureBox1.Region = rg
             gp.Dispose()
         Catch ex As Exception
-            Debug.WriteLine($"Error in SurroundingSub: {ex.Message}")
+            Debug.WriteLine($"Error in MakePictureRound: {ex.Message}")
         End Try
     End Sub
 

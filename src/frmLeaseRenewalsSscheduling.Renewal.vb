@@ -53,7 +53,7 @@ Partial Public Class frmLeaseRenewalsSscheduling
                 Me.Button6.Enabled = True
                 Return
             End If
-            Dim trackBoxText As String = frmContractlist.TextBox2.Text
+            Dim agreementNr As String = frmContractlist.TextBox2.Text
             Dim originalStart As DateTime = CombineDateAndTime(Me.DateTimePicker8.Value, Me.DateTimePicker5.Value)
             Dim originalEnd As DateTime = CombineDateAndTime(Me.DateTimePicker2.Value, Me.DateTimePicker1.Value)
             Dim originalCertificateEnd As DateTime = CombineDateAndTime(Me.DateTimePicker6.Value, Me.DateTimePicker7.Value)
@@ -96,7 +96,7 @@ Partial Public Class frmLeaseRenewalsSscheduling
                originalEnd,
                notes,
                CSng(Me.TextBox34.Text),
-      trackBoxText)
+      agreementNr)
             Else
                 Await Renewal(
     CInt(frmContractlist.TextBox27.Text),
@@ -105,7 +105,7 @@ Partial Public Class frmLeaseRenewalsSscheduling
                 originalCertificateEnd,
                 notes,
                 CSng(Me.TextBox34.Text),
-              trackBoxText)
+              agreementNr)
             End If
             ' After a successful renewal the button stays disabled. It is re-enabled only on the
             ' validation, conflict and error paths.

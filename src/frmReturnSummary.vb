@@ -67,10 +67,10 @@ Public Class frmReturnSummary
             _client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
             Dim json As String = Await _client.GetStringAsync("AgreementNew/getByTodaysreturn")
 
-            Dim AllAgreementsListNoAses As List(Of AgreementNew)
-            AllAgreementsListNoAses = JsonConvert.DeserializeObject(Of List(Of AgreementNew))(json)
+            Dim agreements As List(Of AgreementNew)
+            agreements = JsonConvert.DeserializeObject(Of List(Of AgreementNew))(json)
 
-            BindingSource1.DataSource = AllAgreementsListNoAses
+            BindingSource1.DataSource = agreements
             DataGridView1.DataSource = BindingSource1
 
             SetDgvHeader()
