@@ -1,5 +1,5 @@
 ' Part of the replacement for drabeDex's web API server: the lease renewal of a contract line (frmLeaseRenewalsSscheduling).
-Class SchedulingRoutes
+Class AgreementListRenewalRoutes
     Inherits Resource
 
     ' A renewal sets the fields sent and adds its amount to the line's renewal charges.
