@@ -97,6 +97,16 @@ Module Methods
         MessageBox.Show($"Error in {methodName}: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
+    ' Saves an Excel workbook in the format its extension asks for: 56 is xlExcel8, the 97-2003
+    ' format that .xls requires; any other extension keeps Excel's default format.
+    Sub SaveWorkbookAs(workbook As Object, path As String)
+        If IO.Path.GetExtension(path).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
+            workbook.SaveAs(path, 56)
+        Else
+            workbook.SaveAs(path)
+        End If
+    End Sub
+
     Async Function CheckReservedConflictsForRenewal(equipmentIdentifier As String, newStartTime As DateTime, newEndTime As DateTime, originalStartTime As DateTime, originalEndTime As DateTime) As Task(Of List(Of String))
         Dim conflicts As New List(Of String)
 

@@ -612,12 +612,7 @@ Partial Public Class frmContractlist
                     Next
 
                     ' Save workbook
-                    ' 56 is xlExcel8, the 97-2003 workbook format that .xls requires.
-                    If System.IO.Path.GetExtension(filePath).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
-                        xlWorkbook.SaveAs(filePath, 56)
-                    Else
-                        xlWorkbook.SaveAs(filePath)
-                    End If
+                    SaveWorkbookAs(xlWorkbook, filePath)
                     MessageBox.Show("Data exported successfully!", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 Finally

@@ -337,12 +337,7 @@ Public Class frmEmployee
                     Next
 
                     ' Save file
-                    ' 56 is xlExcel8, the 97-2003 workbook format that .xls requires.
-                    If System.IO.Path.GetExtension(exportPath).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
-                        workbook.SaveAs(exportPath, 56)
-                    Else
-                        workbook.SaveAs(exportPath)
-                    End If
+                    SaveWorkbookAs(workbook, exportPath)
                     MessageBox.Show("Data exported successfully!", "Completed",
                                    MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Finally

@@ -296,12 +296,7 @@ Public Partial Class frmInvoiceShow
                     Next
 
                     ' 安全保存（仅使用SaveAs方法）
-                    If System.IO.Path.GetExtension(fileName).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
-                        ' 56 is xlExcel8, the 97-2003 format that matches the .xls extension.
-                        workbook.SaveAs(fileName, 56)
-                    Else
-                        workbook.SaveAs(fileName)
-                    End If
+                    SaveWorkbookAs(workbook, fileName)
 
                     MessageBox.Show("Data exported successfully!", "Completed",
                           MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -466,12 +461,7 @@ Public Partial Class frmInvoiceShow
             ' headers.
             excelSheet.Columns.AutoFit()
             ' 保存文件
-            ' 56 is xlExcel8, the 97-2003 workbook format that .xls requires.
-            If System.IO.Path.GetExtension(filename).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
-                excelBook.SaveAs(filename, 56)
-            Else
-                excelBook.SaveAs(filename)
-            End If
+            SaveWorkbookAs(excelBook, filename)
             ' This message is modal while Excel is still open. The Finally releases Excel only
             ' after the user dismisses it.
             MessageBox.Show($"Data exported successfully to:{vbCrLf}{filename}",

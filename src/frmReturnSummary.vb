@@ -209,12 +209,7 @@ Public Class frmReturnSummary
                         Next
                     Next
 
-                    ' 56 is xlExcel8, the 97-2003 workbook format that .xls requires.
-                    If System.IO.Path.GetExtension(filePath).Equals(".xls", StringComparison.OrdinalIgnoreCase) Then
-                        workBook.SaveAs(filePath, 56)
-                    Else
-                        workBook.SaveAs(filePath)
-                    End If
+                    SaveWorkbookAs(workBook, filePath)
                     MessageBox.Show(String.Format("导出成功！{0}{1}", Environment.NewLine, filePath), "完成", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Finally
                     If workBook IsNot Nothing Then
