@@ -224,6 +224,8 @@ Partial Public Class Check_InNew
             If Not response.IsSuccessStatusCode Then MessageBox.Show("Error: " & response.StatusCode)
         Catch ex As Exception
             MessageBox.Show("Error: " + ex.Message)
+        Finally
+            client.Dispose()
         End Try
     End Function
 
