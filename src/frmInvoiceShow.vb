@@ -10,7 +10,6 @@ Public Partial Class frmInvoiceShow
     Private _isLoading As Boolean = False
     Private _httpClient As HttpClient
     Private _excelApp As Object = Nothing
-    Private _invoiceDeleted As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -763,13 +762,13 @@ Public Partial Class frmInvoiceShow
     End Function
 
 
-    Private Async Function InvoiceDelete(sID As Integer) As Task
+    ' True once the server has deleted the invoice.
+    Private Async Function InvoiceDelete(sID As Integer) As Task(Of Boolean)
         Try
-            _invoiceDeleted = False
             Dim response As HttpResponseMessage = Await _httpClient.DeleteAsync($"Invoice/deleteInvoice{sID}")
             If response.IsSuccessStatusCode Then
-                _invoiceDeleted = True
                 Await ShowInvoice()  ' 重新加载 Invoice 数据
+                Return True
             Else
                 ' 处理错误情况
                 MessageBox.Show($"Error deleting invoice: {response.StatusCode}")
@@ -777,6 +776,7 @@ Public Partial Class frmInvoiceShow
         Catch ex As Exception
             ShowError(NameOf(InvoiceDelete), ex)
         End Try
+        Return False
     End Function
 
     ''' <summary>
@@ -916,8 +916,7 @@ Public Partial Class frmInvoiceShow
                 ' and the success message only when the invoice delete succeeded.
                 Await PaymentDelete(InvoiceNr)
 
-                Await InvoiceDelete(result)
-                If Not _invoiceDeleted Then Exit Sub
+                If Not Await InvoiceDelete(result) Then Exit Sub
                 MessageBox.Show("The record was successfully deleted", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
                 Await ShowInvoice()
