@@ -115,11 +115,11 @@ Partial Public Class frmBooking
     ' Helper methods
     Private Function ParseDecimal(value As Object) As Decimal
         ' Nothing, blank text and unparsable text all come back as 0, because TryParse leaves
-        ' result at 0 on failure. Under the invariant culture "." is the decimal point and "," is
-        ' a group separator, so "1,234.50" reads as 1234.50 and "12,5" reads as 125.
+        ' result at 0 on failure. A cell holds a number or the service's text, both written in the
+        ' invariant culture, where "." is the decimal point: "1,234.50" reads as 1234.50.
         If value Is Nothing Then Return 0
 
-        Dim strValue As String = value.ToString()
+        Dim strValue As String = Convert.ToString(value, CultureInfo.InvariantCulture)
         If String.IsNullOrWhiteSpace(strValue) Then Return 0
 
         Dim result As Decimal = 0
@@ -128,14 +128,14 @@ Partial Public Class frmBooking
     End Function
 
     ''' <summary>
-    ''' Same rules as the Object overload. With Option Strict On, TextBox.Text arguments resolve to
-    ''' this overload.
+    ''' Control text, written in the current culture, is read in it: "12,5" is 12.5 under de-DE.
+    ''' TextBox.Text arguments resolve to this overload.
     ''' </summary>
     Private Function ParseDecimal(value As String) As Decimal
         If String.IsNullOrWhiteSpace(value) Then Return 0
 
         Dim result As Decimal = 0
-        Decimal.TryParse(value, NumberStyles.Any, CultureInfo.InvariantCulture, result)
+        Decimal.TryParse(value, NumberStyles.Any, CultureInfo.CurrentCulture, result)
         Return result
     End Function
 
@@ -368,9 +368,9 @@ Partial Public Class frmBooking
         End Try
     End Sub
 
-    Private Sub DataGridView1_Click(sender As Object, e As EventArgs) Handles DataGridView1.Click
-        ' Click fires for any click on the grid, so the row toggled is whatever CurrentRow is at
-        ' that moment.
+    Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ' Only a click on a row toggles it; a column header click changes nothing.
+        If e.RowIndex < 0 Then Return
         If _isOrderSubmitted Then
             MessageBox.Show("Order has been submitted, cannot modify charges.",
                                                "Order Submitted", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -445,14 +445,15 @@ Partial Public Class frmBooking
 
     ' Extra Charges
     Private Sub TextBox58_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox58.KeyPress
-        ' Allow only numbers, backspace, and decimal point for TextBox58
-        If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "." Then
+        ' Allow only numbers, backspace, and the current culture's decimal point for TextBox58
+        Dim point As String = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> point Then
             e.Handled = True
             Return
         End If
 
         ' Prevent multiple decimal points in TextBox58
-        If e.KeyChar = "." AndAlso TextBox58.Text.Contains(".") Then
+        If e.KeyChar = point AndAlso TextBox58.Text.Contains(point) Then
             e.Handled = True
         End If
     End Sub
@@ -536,6 +537,7 @@ Partial Public Class frmBooking
     Private Sub UpdateTotalsFromDeposit()
         TextBox27.Text = (ParseDecimal(TextBox28.Text) + ParseDecimal(TextBox58.Text) +
                          ParseDecimal(TextBox5.Text)).ToString("F2")
+        RecalculateTotals()
     End Sub
 
     Private Sub UpdateTotalsFromDiscount()

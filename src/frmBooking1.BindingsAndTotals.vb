@@ -89,7 +89,7 @@ Partial Public Class frmBooking1
     ''' </summary>
     Private Function ParseDecimal(value As Object) As Decimal
         If value Is Nothing Then Return 0
-        Dim strValue As String = value.ToString()
+        Dim strValue As String = Convert.ToString(value, CultureInfo.InvariantCulture)
         If String.IsNullOrWhiteSpace(strValue) Then Return 0
 
         Dim result As Decimal = 0
@@ -99,11 +99,12 @@ Partial Public Class frmBooking1
         Return result
     End Function
 
+    ' Control text is written in the current culture, so it is read in it.
     Private Function ParseDecimal(value As String) As Decimal
         If String.IsNullOrWhiteSpace(value) Then Return 0
 
         Dim result As Decimal = 0
-        Decimal.TryParse(value, NumberStyles.Any, CultureInfo.InvariantCulture, result)
+        Decimal.TryParse(value, NumberStyles.Any, CultureInfo.CurrentCulture, result)
         Return result
     End Function
 
@@ -275,7 +276,9 @@ Partial Public Class frmBooking1
         AxBarCodeWiz3.Barcode = TextBox2.Text
     End Sub
 
-    Private Sub DataGridView1_Click(sender As Object, e As EventArgs) Handles DataGridView1.Click
+    Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ' Only a click on a row toggles it; a column header click changes nothing.
+        If e.RowIndex < 0 Then Return
         ' Charges are locked once the order is submitted.
         If _isOrderSubmitted Then
             MessageBox.Show("Order has been submitted, cannot modify charges.",
@@ -420,10 +423,11 @@ Partial Public Class frmBooking1
         End If
     End Sub
     Private Sub TextBox58_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox58.KeyPress
-        ' Allows digits, backspace and a single decimal point.
-        If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "." Then
+        ' Allows digits, backspace and a single decimal point of the current culture.
+        Dim point As String = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> point Then
             e.Handled = True
-        ElseIf e.KeyChar = "." AndAlso TextBox58.Text.Contains(".") Then
+        ElseIf e.KeyChar = point AndAlso TextBox58.Text.Contains(point) Then
             e.Handled = True
         End If
     End Sub
@@ -513,6 +517,7 @@ Partial Public Class frmBooking1
 
     Private Sub UpdateTotalsFromDeposit()
         TextBox27.Text = (ParseDecimal(TextBox28.Text) + ParseDecimal(TextBox58.Text) + ParseDecimal(TextBox5.Text)).ToString("F2")
+        RecalculateTotals()
     End Sub
 
     Private Sub UpdateTotalsFromDiscount()
@@ -666,6 +671,8 @@ Partial Public Class frmBooking1
     ''' </summary>
     Private Sub Label7_TextChanged(sender As Object, e As EventArgs) Handles Label7.TextChanged
         Try
+            ' Only a tax that is ticked is recomputed; a removed tax stays at 0.
+            If Label21.Text <> "yes" Then Return
             If Label7.Text = "no" Then
                 TextBox30.Text = (ParseDecimal(TextBox27.Text) * ParseDecimal(Label8.Text)).ToString("F2")
             ElseIf Label7.Text = "yes" Then

@@ -26,10 +26,13 @@ Public Class BookingAndRentalTests
         Return nr
     End Function
 
-    ' Clicks a charge row (2 = 5% discount, 3 = 10% tax in the seed).
+    ' Clicks a charge row with the mouse (0 = 25 cleaning fee, 2 = 5% discount, 3 = 10% tax in the seed), or the column
+    ' header for row -1.
     Private Shared Sub Tick(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(1)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+        Dim r = grid.GetCellDisplayRectangle(1, row, False), at = New IntPtr((r.Y + r.Height \ 2) << 16 Or (r.X + r.Width \ 2))
+        For Each m In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {Message.Create(grid.Handle, m, New IntPtr(If(m = &H201, 1, 0)), at)})
+        Next
     End Sub
 
     Private Function Contract(nr As String) As Newtonsoft.Json.Linq.JToken
@@ -89,6 +92,46 @@ Public Class BookingAndRentalTests
                   Dim c = Contract(nr)
                   Assert.Equal({"Booking", "Main Street Shop", "Harbour Depot", "23.75"},
                                {c("actionType"), c("pickupLocation"), c("returnLocation"), c("taxTotal")}.Select(Function(v) CStr(v)))
+                  f.Close()
+              End Sub)
+    End Sub
+
+    ' A deposit alone reaches the grand total, a header click ticks nothing, and amounts written with a decimal comma read back.
+    <Fact>
+    Public Sub DepositsHeaderClicksAndACommaCultureKeepTheRentalTotalsRight()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        fx.Ui(Sub()
+                  Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                  Try
+                      Dim f = MyProject.Forms.frmBooking
+                      Open(f, 240D)
+                      f.TextBox25.Text = "50"
+                      Assert.Equal("290,00", f.TextBox42.Text)
+                      Tick(f.DataGridView1, 2)
+                      Tick(f.DataGridView1, -1)
+                      Tick(f.DataGridView1, 3)
+                      Assert.Equal({"14,50", "27,55", "303,05"}, {f.TextBox48.Text, f.TextBox30.Text, f.TextBox42.Text})
+                      f.Button4.PerformClick()
+                  Finally
+                      Threading.Thread.CurrentThread.CurrentCulture = culture
+                  End Try
+              End Sub)
+    End Sub
+
+    ' A fixed charge alone reaches the grand total, and a tax taken off stays off when a discount is ticked after it.
+    <Fact>
+    Public Sub AChargeAloneAndARemovedTaxKeepTheBookingTotalsRight()
+        fx.Ui(Sub()
+                  Dim f = MyProject.Forms.frmBooking1
+                  Open(f, 240D)
+                  f.TabControl1.SelectedTab = f.TabPage2
+                  Application.DoEvents()
+                  Tick(f.DataGridView1, 0)
+                  Assert.Equal("265.00", f.TextBox42.Text)
+                  Tick(f.DataGridView1, 3)
+                  Tick(f.DataGridView1, 3)
+                  Tick(f.DataGridView1, 2)
+                  Assert.Equal({"13.25", "0", "251.75"}, {f.TextBox48.Text, f.TextBox30.Text, f.TextBox42.Text})
                   f.Close()
               End Sub)
     End Sub
