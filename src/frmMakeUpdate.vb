@@ -73,9 +73,8 @@ Public Class frmMakeUpdate
 
             Dim VehicleTypeName As String = TextBox5.Text
             Dim imagePath As String = TextBox2.Text
-            ' GetRandomSeed can return Int32.MinValue, and Math.Abs throws OverflowException for
-            ' it. The Catch below then shows that message and nothing is sent.
-            Dim VehicleTypeId As Integer = Math.Abs(GetRandomSeed()).ToString()
+            ' The record's own ID, the one the request URL ends with.
+            Dim VehicleTypeId As String = Me.Label1.Text
             Using client As New HttpClient()
                 client.BaseAddress = New Uri(myUrl)
 
@@ -96,11 +95,11 @@ Public Class frmMakeUpdate
                     Console.WriteLine("File uploaded successfully!")
                 Else
                     Console.WriteLine("Error uploading file.")
+                    ' The Catch below shows it, and the form stays open.
+                    Throw New HttpRequestException("Error uploading file.")
                 End If
 
             End Using
-            ' This message appears whatever status the server returned. The status only goes to
-            ' the console.
             MsgBox("Update completed.", vbOKOnly + vbExclamation, "Message")
             Call Me.Close()
         Catch ex As Exception
@@ -140,10 +139,12 @@ Public Class frmMakeUpdate
         Dim back As Task(Of Task) = UpdateType()
 
         Dim imagePath As String = TextBox2.Text
+        ' With no new picture chosen only the brand is updated.
+        If imagePath = "" Then Exit Sub
         Using client As New WebClient()
             Try
                 ' UploadFile throws WebException on a non-success status. Other exceptions, such
-                ' as an empty path, are not caught here.
+                ' as a missing file, are not caught here.
                 client.UploadFile(myUrl & "vehicleType/upload2", "POST", imagePath)
                 MessageBox.Show("Image uploaded successfully!")
             Catch ex As WebException
@@ -252,7 +253,7 @@ Public Class frmMakeUpdate
             Dim n As String = Me.TextBox1.Text
             ' The new image path keeps the folder part of TextBox1 and swaps in the file name
             ' picked in TextBox2. For example, "MakeImage\old.jpg" and "C:\pics\new.png" give
-            ' "MakeImage\new.png".
+            ' "MakeImage\new.png". With no picture picked, the old path stays.
             Dim o As String = Mid(n, InStrRev(n, "\") + 1)
             Dim p As Integer = o.Length
             Dim q As String = Me.TextBox1.Text
@@ -260,7 +261,7 @@ Public Class frmMakeUpdate
             Dim s13 As String = n.Remove(Len(n) - p)
             Dim s15 As String = Me.TextBox2.Text
             Dim s17 As String = Mid(s15, InStrRev(s15, "\") + 1)
-            Dim s16 As String = s13 & s17
+            Dim s16 As String = If(s15 = "", n, s13 & s17)
 
             Dim data = New With {
                 .VehicleTypeID = Me.Label1.Text,

@@ -12,6 +12,7 @@ Class VehicleRoutes
         a.Map("POST", P & "upload2", Function(r) r.Files.Select(Function(f) r.Db.SaveFile(f.File, f.Data)).ToList())
         a.Map("POST", P & "uploadmodel", Function(r) r.Files.Select(Function(f) r.Db.SaveFile(Stamp(f), f.Data)).ToList())
         a.Map("PUT", P & "updateBrand", Function(r)
+                                             If S(r.B, "vehicleTypeId") <> r.V Then Throw New ArgumentException("The body's ID is not the one in the URL.")
                                              For Each f In r.Files
                                                  r.B("makeImage") = "MakeImage\" & r.Db.SaveFile(Stamp(f), f.Data)
                                              Next

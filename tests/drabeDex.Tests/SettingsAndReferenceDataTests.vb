@@ -201,6 +201,29 @@ Public Class SettingsAndReferenceDataTests
         Assert.Single(fx.GetJson("VehicleType/getVehicleTypeByNMCaterpillar"))
     End Sub
 
+    ' Saving a new name with no picture chosen keeps the stored picture; a save the server refuses says so and stays open.
+    <Fact>
+    Sub BrandSavedWithoutAPictureKeepsItAndARefusedSaveSaysSo()
+        Dim kept = Tag & "Kept", gone = Tag & "Gone"
+        fx.Server.Db.Add("vehicleType", Newtonsoft.Json.Linq.JObject.FromObject(New With {.VehicleTypeName = kept, .MakeImage = "MakeImage\" & Tag & ".jpg"}))
+        fx.Server.Db.Add("vehicleType", Newtonsoft.Json.Linq.JObject.FromObject(New With {.VehicleTypeName = gone}))
+        UpdateBrand(kept, Sub(m)
+                              m.TextBox2.Text = ""
+                              m.TextBox5.Text = kept & "2"
+                              m.Button8.PerformClick()
+                              AppFixture.WaitUntil(Function() fx.GetJson("VehicleType/getVehicleTypeByNM" & kept & "2").Any())
+                          End Sub)
+        Assert.Equal("MakeImage\" & Tag & ".jpg", BrandImage(kept & "2"))
+        fx.Messages.Clear()
+        UpdateBrand(gone, Sub(m)
+                              fx.Server.Db.Delete("vehicleType", Function(x) CStr(x("vehicleTypeName")) = gone)
+                              m.Button4.PerformClick()
+                              Assert.False(m.IsDisposed)
+                          End Sub)
+        Assert.Contains(fx.Messages, Function(x) x.EndsWith("|Error uploading file."))
+        Assert.DoesNotContain("Message|Update completed.", fx.Messages)
+    End Sub
+
     <Fact>
     Sub DepositMethodIsAddedAndDeletedInPaymentOptions()
         Dim stored = Function() fx.GetJson("Gysly/getgyslylist").Count(Function(x) x("mc").ToString() = Tag)
