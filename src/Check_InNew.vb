@@ -25,10 +25,10 @@ Partial Public Class Check_InNew
             Dim path As String
             Dim img As String
             ' Only the file name after the last backslash is kept, and the image is loaded from
-            ' the Vehicle folder under the startup path.
+            ' the Vehicle folder under the startup path; a missing file leaves the picture as it was.
             path = Mid(TextBox33.Text, (InStrRev(TextBox33.Text, "\") + 1))
             img = Application.StartupPath & "\Vehicle\" + path
-            Me.PictureBox2.Image = Image.FromFile(img)
+            If File.Exists(img) Then Me.PictureBox2.Image = Image.FromFile(img)
 
         Else
 

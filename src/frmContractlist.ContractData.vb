@@ -118,9 +118,9 @@ Partial Public Class frmContractlist
             Case "Date"
                 ' A value that is not a Tuple(Of DateTime, DateTime) throws InvalidCastException
                 ' here, outside the Try, so the caller receives it instead of a message box. Both
-                ' dates are written with the current culture's default format.
+                ' dates are written as yyyy-MM-dd, as the reports send them.
                 Dim dateRange = DirectCast(value, Tuple(Of DateTime, DateTime))
-                url = $"AgreementNew/getAgreementNewbyDate/{dateRange.Item1},{dateRange.Item2}"
+                url = $"AgreementNew/getAgreementNewbyDate/{dateRange.Item1:yyyy-MM-dd},{dateRange.Item2:yyyy-MM-dd}"
         End Select
         ' An unknown filter sends no request and returns Nothing, the same result a failed request
         ' gives.

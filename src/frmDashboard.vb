@@ -145,11 +145,11 @@ Partial Public Class frmDashboard
 
     ''' <summary>
     ''' The model filter is read together with the make in ComboBox2. Choosing "All" for the model
-    ''' shows every make, whatever make is selected.
+    ''' shows every model of the selected make, or every make when the make is "All" too.
     ''' </summary>
     Private Sub ComboBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         If ComboBox3.Text = "All" Then
-            InitChartMakeAll()
+            If ComboBox2.Text = "All" Then InitChartMakeAll() Else InitChartMake(ComboBox2.Text)
             Exit Sub
         End If
         InitChartMakeAndModel(ComboBox2.Text, ComboBox3.Text)

@@ -167,7 +167,7 @@ Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub Command1_Click(sender As System.Object, e As System.EventArgs) Handles Command1.Click
+    Private Async Sub Command1_Click(sender As System.Object, e As System.EventArgs) Handles Command1.Click
 
         ' Checks run in order: name, then phone, then gender. Only the first failing field gets an
         ' error, and fields that pass have their errors cleared.
@@ -184,9 +184,10 @@ Public Class frmEmployee
                 Else
                     ErrorProvider1.SetError(Combo1, "")
 
-                    ' Not awaited. AddEmployee reloads the list itself only when the server
-                    ' reports success.
-                    AddEmployee()
+                    ' Awaited, with AddEmployee's own reload, so the two reloads don't bind the
+                    ' boxes at the same time. AddEmployee reloads only when the server reports
+                    ' success.
+                    Await AddEmployee()
 
 
                     ShowEmployee()
@@ -493,7 +494,7 @@ Public Class frmEmployee
             If response.IsSuccessStatusCode Then
                 Dim updateMyStore As String = Await response.Content.ReadAsStringAsync()
 
-                ShowEmployee()
+                Await ShowEmployee()
             Else
                 MessageBox.Show("Error: " & CInt(response.StatusCode))
             End If

@@ -182,10 +182,10 @@ Public Partial Class frmInvoiceShow
     ' 添加安全的数值转换方法
     Private Function ParseDecimal(value As Object) As Decimal
         ' Nothing, blank or unparsable input returns 0 rather than throwing. "1,234.50" parses as
-        ' 1234.5 and "abc" as 0.
+        ' 1234.5 and "abc" as 0; a number is written in the invariant culture before it is read.
         If value Is Nothing Then Return 0
 
-        Dim str = value.ToString()
+        Dim str = Convert.ToString(value, CultureInfo.InvariantCulture)
         If String.IsNullOrWhiteSpace(str) Then Return 0
 
         Dim result As Decimal = 0

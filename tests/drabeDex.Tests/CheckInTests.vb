@@ -60,6 +60,10 @@ Public Class CheckInTests
         fx.Ui(Sub()
                   Dim f = Open(nr)
                   AppFixture.WaitUntil(Function() f.TextBox65.Text = "100")
+                  ' A picture name with no file in the Vehicle folder leaves the picture as it was.
+                  Dim picture = f.PictureBox2.Image
+                  f.TextBox33.Text = "no such picture.jpg"
+                  Assert.Same(picture, f.PictureBox2.Image)
                   CheckIn(f, nr, 0)
                   Dim l = Lines(nr)
                   Assert.Equal("5", CStr(l(0)("eth")))

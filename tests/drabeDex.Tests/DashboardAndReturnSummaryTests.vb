@@ -139,6 +139,8 @@ Public Class DashboardAndReturnSummaryTests
                   Assert.Equal("M1=350,M2=40", Redraw(c, Sub() Pick(f.ComboBox2, Tag & "B")))
                   f.ComboBox3.Items.Add(Tag & "M1")
                   Assert.Equal("S1=100,S2=250", Redraw(c, Sub() f.ComboBox3.SelectedItem = Tag & "M1"))
+                  f.ComboBox3.Items.Add("All")
+                  Assert.Equal("M1=350,M2=40", Redraw(c, Sub() f.ComboBox3.SelectedItem = "All"))
                   f.ComboBox3.Text = "All"
                   Assert.Equal("S1=100,S2=250,S3=40", Redraw(c, Sub() f.Button2.PerformClick()))
                   Assert.Equal("Y=450", Redraw(c, Sub() Pick(f.ComboBox1, Tag & "U")))
