@@ -70,6 +70,17 @@ Public Class AppFixture
         Next
     End Sub
 
+    ' Runs action on the calling thread under the named culture, then puts the thread's culture back.
+    Public Shared Sub InCulture(name As String, action As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ' Pumps the message loop until the condition holds, so async handlers of the forms can finish.
     Public Shared Sub WaitUntil(condition As Func(Of Boolean), Optional seconds As Integer = 15)
         Dim until = DateTime.Now.AddSeconds(seconds)

@@ -99,23 +99,17 @@ Public Class BookingAndRentalTests
     ' A deposit alone reaches the grand total, a header click ticks nothing, and amounts written with a decimal comma read back.
     <Fact>
     Public Sub DepositsHeaderClicksAndACommaCultureKeepTheRentalTotalsRight()
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        fx.Ui(Sub()
-                  Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-                  Try
-                      Dim f = MyProject.Forms.frmBooking
-                      Open(f, 240D)
-                      f.TextBox25.Text = "50"
-                      Assert.Equal("290,00", f.TextBox42.Text)
-                      Tick(f.DataGridView1, 2)
-                      Tick(f.DataGridView1, -1)
-                      Tick(f.DataGridView1, 3)
-                      Assert.Equal({"14,50", "27,55", "303,05"}, {f.TextBox48.Text, f.TextBox30.Text, f.TextBox42.Text})
-                      f.Button4.PerformClick()
-                  Finally
-                      Threading.Thread.CurrentThread.CurrentCulture = culture
-                  End Try
-              End Sub)
+        fx.Ui(Sub() AppFixture.InCulture("de-DE", Sub()
+                                                       Dim f = MyProject.Forms.frmBooking
+                                                       Open(f, 240D)
+                                                       f.TextBox25.Text = "50"
+                                                       Assert.Equal("290,00", f.TextBox42.Text)
+                                                       Tick(f.DataGridView1, 2)
+                                                       Tick(f.DataGridView1, -1)
+                                                       Tick(f.DataGridView1, 3)
+                                                       Assert.Equal({"14,50", "27,55", "303,05"}, {f.TextBox48.Text, f.TextBox30.Text, f.TextBox42.Text})
+                                                       f.Button4.PerformClick()
+                                                   End Sub))
     End Sub
 
     ' A fixed charge alone reaches the grand total, and a tax taken off stays off when a discount is ticked after it.

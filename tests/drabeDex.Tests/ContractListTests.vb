@@ -91,17 +91,13 @@ Public Class ContractListTests
                   Assert.Equal("s2", Search(f, "Contract #", Tag & "s2"))
                   Assert.Equal("s1,s2", Search(f, "Customer Name", ln.ToLower()))
                   ' Under en-GB too, where the day comes first.
-                  Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-                  Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
-                  Try
-                      Dim d As New frmReservationsAgreementDate
-                      d.Show()
-                      d.DateTimePicker1.Value = #3/1/2031#
-                      d.DateTimePicker2.Value = #3/10/2031#
-                      Assert.Equal("s1", Click(f, d.Button1))
-                  Finally
-                      Threading.Thread.CurrentThread.CurrentCulture = culture
-                  End Try
+                  AppFixture.InCulture("en-GB", Sub()
+                                                    Dim d As New frmReservationsAgreementDate
+                                                    d.Show()
+                                                    d.DateTimePicker1.Value = #3/1/2031#
+                                                    d.DateTimePicker2.Value = #3/10/2031#
+                                                    Assert.Equal("s1", Click(f, d.Button1))
+                                                End Sub)
               End Sub)
     End Sub
 
